@@ -1,0 +1,86 @@
+Public Class F_crewequip
+    Private Lang As String
+    Private isStart As Boolean
+    Public Sub ChangeLang(ByVal str As String)
+        Lang = str
+        ' Lang must be a column name of crewEquip. Column 0 then shows names in that language, and
+        ' rows whose name there is '※' are hidden. This replaces the whole filter, so any combo or
+        ' search conditions are dropped.
+        DGV_crewEquip.Columns(0).DataPropertyName = Lang
+        crewEquipBindingSource.Filter = Lang & "<>'※'"
+    End Sub
+
+    Private Sub F_crewEquip_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.crewEquipTableAdapter.Fill(Me.ShipDataSet.crewEquip)
+        ChangeLang(F_menu.CB_Lang.Text)
+        CB_Type1.SelectedIndex = 0
+        CB_crewEquipSkill.SelectedIndex = 0
+        CB_Type3.SelectedIndex = 0
+        CB_Type2.SelectedIndex = 0
+        CB_Type.SelectedIndex = 0
+        ' isStart is set last so the SelectedIndex = 0 assignments above, which raise
+        ' SelectedIndexChanged, do not rebuild the filter during load.
+        Me.isStart = True
+    End Sub
+
+    Private Sub CB_T_search_Text_SelectedIndexChanged(sender As Object, e As EventArgs) Handles T_search.TextChanged, CB_Type1.SelectedIndexChanged, CB_Type2.SelectedIndexChanged, CB_Type3.SelectedIndexChanged, CB_crewEquipSkill.SelectedIndexChanged, CB_Type.SelectedIndexChanged
+        If isStart Then changeFilter()
+    End Sub
+
+    Sub changeFilter()
+        ' Index 0 of every combo is the blank entry and adds no condition.
+        Dim str As String = "有效性=1"
+
+        If CB_Type.SelectedIndex > 0 Then str &= " and 分类='" & CB_Type.Text & "'"
+        If CB_Type1.SelectedIndex > 0 Then str &= " and 类型1='" & CB_Type1.Text & "'"
+        If CB_Type2.SelectedIndex > 0 Then str &= " and 类型2='" & CB_Type2.Text & "'"
+        If CB_Type3.SelectedIndex > 0 Then str &= " and 类型3='" & CB_Type3.Text & "'"
+        If CB_crewEquipSkill.SelectedIndex > 0 Then str &= " and 所需技能='" & CB_crewEquipSkill.Text & "'"
+        If Not T_search.Text = "" Then str &= " and " & Lang & " like '%" & EscapeLike(T_search.Text) & "%'"
+        crewEquipBindingSource.Filter = str & " and " & Lang & "<>'※'"
+    End Sub
+
+    ''' <summary>
+    ''' Wraps LIKE wildcards in brackets and doubles single quotes, e.g. "5%'s" becomes "5[%]''s".
+    ''' </summary>
+    Private Function EscapeLike(ByVal value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
+                sb.Append("[").Append(c).Append("]")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString().Replace("'", "''")
+    End Function
+
+    Private Sub Label10_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub DGV_crewEquip_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_crewEquip.CellContentClick
+
+    End Sub
+
+    Private Sub Label5_Click(sender As Object, e As EventArgs) Handles Label5.Click
+
+    End Sub
+
+    Private Sub L_disc_Click(sender As Object, e As EventArgs) Handles L_disc.Click
+
+    End Sub
+
+    Private Sub Label6_Click(sender As Object, e As EventArgs) Handles Label6.Click
+
+    End Sub
+
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
+
+    End Sub
+
+    Private Sub 名称1_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class F_maker
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 工具TToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 帮助HToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 使用说明MToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 更新履历LToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 截图ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 截图并保存ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 剪切ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 复制ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 粘贴ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 撤消ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 重做ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 剪切TToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents filelgoTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents webClient As System.Net.WebClient
+    Friend WithEvents PB2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB3 As System.Windows.Forms.PictureBox
+    Friend WithEvents B_getPic As System.Windows.Forms.Button
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents ShipSkillBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ShipSkillTableAdapter As DOL_ShipMaker.shipDataSetTableAdapters.shipSkillTableAdapter
+    Friend WithEvents 辅助ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 船体查询ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents L_uper As System.Windows.Forms.Label
+    Friend WithEvents UperBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UperTableAdapter As DOL_ShipMaker.shipDataSetTableAdapters.uperTableAdapter
+    Friend WithEvents CB_GSkill4 As System.Windows.Forms.ComboBox
+    Friend WithEvents OrigBS_jc As System.Windows.Forms.BindingSource
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents CB_arm25 As System.Windows.Forms.CheckBox
+    Friend WithEvents RegionBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents RegionTableAdapter As DOL_ShipMaker.shipDataSetTableAdapters.regionTableAdapter
+End Class

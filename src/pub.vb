@@ -1,0 +1,102 @@
+Imports System.Security.Cryptography
+Imports System.IO
+Module pub
+    Public Sub CreateDirtory(ByVal path As String)
+        If System.IO.File.Exists(path) = False Then
+            Dim parts() As String = path.Split("\")
+            Dim str As String = String.Empty
+            ' The last segment is treated as the file name, so only its parent folders are
+            ' created.
+            For i As Integer = 0 To parts.Length - 1 - 1
+                str = str & parts(i).Trim & "\"
+                If System.IO.Directory.Exists(str) = False Then
+                    System.IO.Directory.CreateDirectory(str)
+                End If
+            Next
+        End If
+    End Sub
+    Public Function FileToMD5(ByVal Path As String) As String
+        '文件路径
+        Dim oFileStream As New FileStream(Path, FileMode.Open, FileAccess.Read)
+        '声明一个MD5加密对象
+        Dim md5Hasher As New MD5CryptoServiceProvider()
+        '计算文件的 MD5 值来校验文件的完整性
+        Dim hash() As Byte = md5Hasher.ComputeHash(oFileStream)
+        oFileStream.Close()
+        Dim md5 As String = ""
+        Dim i As Integer
+        For i = 0 To hash.Length - 1
+            ' Hex drops leading zeros, so single-digit bytes are padded to keep the result at 32
+            ' uppercase characters.
+            If Hex(hash(i)).Length = 1 Then
+                md5 &= "0" & Hex(hash(i))
+            Else
+                md5 &= Hex(hash(i))
+            End If
+        Next
+        Return md5
+    End Function
+    Public Sub Startexe(ByVal filepath As String)
+        '启动文件
+        Try
+            Process.Start(filepath)
+        Catch ex As System.Exception
+            MessageBox.Show("无法找到[" & filepath & "]文件")
+        End Try
+
+    End Sub
+    Public Function toInt(ByVal a As Single) As Integer
+        ' CLng rounds a*10000 to the nearest whole number, so the quotient can land one above a.
+        ' The next line corrects that, giving a floor: 2.99999 gives 3 then 2, and -1.5 gives -1
+        ' then -2.
+        Dim truncated As Single = CLng(a * 10000) \ 10000
+        If truncated > a Then truncated -= 1 '防止单精度导致的出错
+        Return truncated
+    End Function
+    Public Function toIntUp(ByVal a As Double) As Integer
+        ' Any fractional part rounds up: 2.3 becomes 3, while 2.0 stays 2.
+        If (a - toInt(a)) > 0 Then
+            a = toInt(a) + 1
+        End If
+        a = toInt(a)
+        Return a
+    End Function
+    Public Function FileTrue(ByVal str As String) As Boolean
+        Try
+            If System.IO.File.Exists(str) = True Then
+                Dim fi As New System.IO.FileInfo(str)
+                ' Zero-length files count as missing.
+                If fi.Length <= 0 Then
+                    Return False
+                Else
+                    Return True
+                End If
+            Else
+                Return False
+            End If
+        Catch exp As System.ApplicationException
+            Return False
+        End Try
+
+
+    End Function
+    Public Function FileGood(ByVal str As String) As Boolean
+        Try
+            If System.IO.File.Exists(str) = True Then
+                Dim fi As New System.IO.FileInfo(str)
+                If fi.Length <= 1 Then '大于1当目标文件从服务器端下载成功时检测
+                    Return False
+                Else
+                    Return True
+                End If
+            Else
+                Return False
+            End If
+        Catch exp As System.ApplicationException
+            Return False
+        End Try
+
+
+    End Function
+
+End Module
