@@ -7,6 +7,143 @@ Partial Public Class shipDataSet
     Partial Public Class punishDataTable
         Inherits Global.System.Data.TypedTableBase(Of punishRow)
         
+        Private columnID As Global.System.Data.DataColumn
+        
+        Private column转向 As Global.System.Data.DataColumn
+        
+        Private _column_25 As Global.System.Data.DataColumn
+        
+        Private _column_24 As Global.System.Data.DataColumn
+        
+        Private _column_23 As Global.System.Data.DataColumn
+        
+        Private _column_22 As Global.System.Data.DataColumn
+        
+        Private _column_21 As Global.System.Data.DataColumn
+        
+        Private _column_20 As Global.System.Data.DataColumn
+        
+        Private _column_19 As Global.System.Data.DataColumn
+        
+        Private _column_18 As Global.System.Data.DataColumn
+        
+        Private _column_17 As Global.System.Data.DataColumn
+        
+        Private _column_16 As Global.System.Data.DataColumn
+        
+        Private _column_15 As Global.System.Data.DataColumn
+        
+        Private _column_14 As Global.System.Data.DataColumn
+        
+        Private _column_13 As Global.System.Data.DataColumn
+        
+        Private _column_12 As Global.System.Data.DataColumn
+        
+        Private _column_11 As Global.System.Data.DataColumn
+        
+        Private _column_10 As Global.System.Data.DataColumn
+        
+        Private _column_9 As Global.System.Data.DataColumn
+        
+        Private _column_8 As Global.System.Data.DataColumn
+        
+        Private _column_7 As Global.System.Data.DataColumn
+        
+        Private _column_6 As Global.System.Data.DataColumn
+        
+        Private _column_5 As Global.System.Data.DataColumn
+        
+        Private _column_4 As Global.System.Data.DataColumn
+        
+        Private _column_3 As Global.System.Data.DataColumn
+        
+        Private _column_2 As Global.System.Data.DataColumn
+        
+        Private _column_1 As Global.System.Data.DataColumn
+        
+        Private column0 As Global.System.Data.DataColumn
+        
+        Private column1 As Global.System.Data.DataColumn
+        
+        Private column2 As Global.System.Data.DataColumn
+        
+        Private column3 As Global.System.Data.DataColumn
+        
+        Private column4 As Global.System.Data.DataColumn
+        
+        Private column5 As Global.System.Data.DataColumn
+        
+        Private column6 As Global.System.Data.DataColumn
+        
+        Private column7 As Global.System.Data.DataColumn
+        
+        Private column8 As Global.System.Data.DataColumn
+        
+        Private column9 As Global.System.Data.DataColumn
+        
+        Private column10 As Global.System.Data.DataColumn
+        
+        Private column11 As Global.System.Data.DataColumn
+        
+        Private column12 As Global.System.Data.DataColumn
+        
+        Private column13 As Global.System.Data.DataColumn
+        
+        Private column14 As Global.System.Data.DataColumn
+        
+        Private column15 As Global.System.Data.DataColumn
+        
+        Private column16 As Global.System.Data.DataColumn
+        
+        Private column17 As Global.System.Data.DataColumn
+        
+        Private column18 As Global.System.Data.DataColumn
+        
+        Private column19 As Global.System.Data.DataColumn
+        
+        Private column20 As Global.System.Data.DataColumn
+        
+        Private column21 As Global.System.Data.DataColumn
+        
+        Private column22 As Global.System.Data.DataColumn
+        
+        Private column23 As Global.System.Data.DataColumn
+        
+        Private column24 As Global.System.Data.DataColumn
+        
+        Private column25 As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "punish"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event punishRowChanging As punishRowChangeEventHandler
+        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event punishRowChanged As punishRowChangeEventHandler
         

@@ -111,6 +111,90 @@ Partial Public Class shipDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "quest"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnID = MyBase.Columns("ID")
+            Me.columnNO = MyBase.Columns("NO")
+            Me.column分类 = MyBase.Columns("分类")
+            Me.column任务名 = MyBase.Columns("任务名")
+            Me.column有效性 = MyBase.Columns("有效性")
+            Me.column繁体 = MyBase.Columns("繁体")
+            Me.column日文 = MyBase.Columns("日文")
+            Me.columnEN = MyBase.Columns("EN")
+            Me.column角色1 = MyBase.Columns("角色1")
+            Me.column角色2 = MyBase.Columns("角色2")
+            Me.column角色3 = MyBase.Columns("角色3")
+            Me.column角色4 = MyBase.Columns("角色4")
+            Me.column角色5 = MyBase.Columns("角色5")
+            Me.column类别 = MyBase.Columns("类别")
+            Me.column委托地点 = MyBase.Columns("委托地点")
+            Me.column委托人 = MyBase.Columns("委托人")
+            Me.column难度 = MyBase.Columns("难度")
+            Me.column需要技能 = MyBase.Columns("需要技能")
+            Me.column文化圈 = MyBase.Columns("文化圈")
+            Me.column期限 = MyBase.Columns("期限")
+            Me.column定金 = MyBase.Columns("定金")
+            Me.column报酬 = MyBase.Columns("报酬")
+            Me.column内容 = MyBase.Columns("内容")
+            Me.column冒声望条件 = MyBase.Columns("冒声望条件")
+            Me.column商声望条件 = MyBase.Columns("商声望条件")
+            Me.column战声望条件 = MyBase.Columns("战声望条件")
+            Me.column坏名声条件 = MyBase.Columns("坏名声条件")
+            Me.column声望上限 = MyBase.Columns("声望上限")
+            Me.column国籍条件 = MyBase.Columns("国籍条件")
+            Me.column职业条件 = MyBase.Columns("职业条件")
+            Me.column前提任务条件 = MyBase.Columns("前提任务条件")
+            Me.column前提发现物条件 = MyBase.Columns("前提发现物条件")
+            Me.column必要入港条件 = MyBase.Columns("必要入港条件")
+            Me.column选择概率 = MyBase.Columns("选择概率")
+            Me.column年代条件 = MyBase.Columns("年代条件")
+            Me.column完成地图条件 = MyBase.Columns("完成地图条件")
+            Me._column获得经验值_声望 = MyBase.Columns("获得经验值/声望")
+            Me.column是否发现物 = MyBase.Columns("是否发现物")
+            Me.column发现物 = MyBase.Columns("发现物")
+            Me.columndis繁体 = MyBase.Columns("dis繁体")
+            Me.columndis日文 = MyBase.Columns("dis日文")
+            Me.columndisEN = MyBase.Columns("disEN")
+            Me.column发现物类别 = MyBase.Columns("发现物类别")
+            Me._column发现物经验值_声望 = MyBase.Columns("发现物经验值/声望")
+            Me.column发现物相关任务 = MyBase.Columns("发现物相关任务")
+            Me.column获得道具 = MyBase.Columns("获得道具")
+            Me.column下一个任务 = MyBase.Columns("下一个任务")
+            Me.column年代称号 = MyBase.Columns("年代称号")
+            Me.column任务步骤 = MyBase.Columns("任务步骤")
+            Me.column传说触发条件 = MyBase.Columns("传说触发条件")
+            Me.column学术限定 = MyBase.Columns("学术限定")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
             Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnID)
@@ -263,6 +347,18 @@ Partial Public Class shipDataSet
             Me.column传说触发条件.MaxLength = 255
             Me.column学术限定.MaxLength = 255
         End Sub
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event questRowChanging As questRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event questRowChanged As questRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event questRowDeleting As questRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event questRowDeleted As questRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -444,6 +540,34 @@ Partial Public Class shipDataSet
         Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
             MyBase.New(info, context)
             Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnID = MyBase.Columns("ID")
+            Me.column中文 = MyBase.Columns("中文")
+            Me.column繁体 = MyBase.Columns("繁体")
+            Me.column日文 = MyBase.Columns("日文")
+            Me.columnEN = MyBase.Columns("EN")
+            Me.column解锁任务 = MyBase.Columns("解锁任务")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID)
+            Me.column中文 = New Global.System.Data.DataColumn("中文", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column中文)
+            Me.column繁体 = New Global.System.Data.DataColumn("繁体", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column繁体)
+            Me.column日文 = New Global.System.Data.DataColumn("日文", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column日文)
+            Me.columnEN = New Global.System.Data.DataColumn("EN", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEN)
+            Me.column解锁任务 = New Global.System.Data.DataColumn("解锁任务", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column解锁任务)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
