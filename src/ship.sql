@@ -98,6 +98,16 @@ CREATE VIEW "itemShop 查询" AS SELECT items.中文 AS items_中文, items.繁�
 -- bookSource
 
 -- city
+INSERT INTO city VALUES (1, '里斯本', '里斯本', 'リスボン', 'Lisbon', '15700,3080', 0, 0, 0, 'LSB', '伊比利亚', 1200);
+INSERT INTO city VALUES (2, '塞维利亚', '塞維利亞', 'セビリア', 'Seville', '15900,3260', 0, 0, 1, 'SWLY', '伊比利亚', 900);
+INSERT INTO city VALUES (3, '伦敦', '倫敦', 'ロンドン', 'London', '16160,2360', 0, 0, 2, 'LD', '北欧', 1100);
+INSERT INTO city VALUES (4, '阿姆斯特丹', '阿姆斯特丹', 'アムステルダム', 'Amsterdam', '100,2300', 4, -4, 3, 'AMSTD', '北欧', 1000);
+INSERT INTO city VALUES (5, '威尼斯', '威尼斯', 'ヴェネツィア', 'Venice', '800,2800', 0, 0, 4, 'WNS', '意大利', 1000);
+INSERT INTO city VALUES (6, '伊斯坦布尔', '伊斯坦堡', 'イスタンブール', 'Istanbul', '1500,3000', 0, 0, 5, 'YSTBE', '奥斯曼', 1000);
+INSERT INTO city VALUES (7, '开普敦', '開普敦', 'ケープ', 'Cape Town', '1800,6800', 0, 0, 6, 'KPD', '非洲', 300);
+INSERT INTO city VALUES (8, '卡利卡特', '卡利卡特', 'カリカット', 'Calicut', '4900,4400', 0, 0, 7, 'KLKT', '印度', 600);
+INSERT INTO city VALUES (9, '泉州', '泉州', '泉州', 'Quanzhou', '7700,3700', 0, 0, 8, 'QZ', '东亚', 800);
+INSERT INTO city VALUES (10, '古代遗迹', '古代遺跡', '古代遺跡', 'Ancient Ruins', '9000,5000', 0, 0, 9, 'GDYJ', '无', 0);
 
 -- cityGoods
 
