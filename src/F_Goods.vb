@@ -43,8 +43,8 @@ Public Class F_Goods
 
     Public Sub updataGoods()
         Dim str As String = ""
-        If LB_type2.SelectedValue >= 0 Then
-            str = "type=" & LB_type2.SelectedValue & " and "
+        If GoodsTypeBindingSource.Current.row("ID") >= 0 Then
+            str = "type=" & GoodsTypeBindingSource.Current.row("ID") & " and "
         End If
 
         If T_search.Text <> "" Then

@@ -19,7 +19,7 @@ Public Class F_album
         If AlbumBindingSource.Count > 0 Then
             ' SelectedValue follows the current album because the list box is bound to the same
             ' binding source. With no albums, the old filters stay as they are.
-            AlbumSBindingSource.Filter = "mID=" & LB_list1.SelectedValue
+            AlbumSBindingSource.Filter = "mID=" & AlbumBindingSource.Current.row("ID")
             cityBindingSource.Filter = "ID=" & AlbumBindingSource.Current.row("cityID")
         End If
     End Sub

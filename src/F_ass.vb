@@ -96,7 +96,7 @@ Public Class F_ass
         If AssistantBindingSource.Count > 0 Then
             ' Load waits for the download; on failure the network label is shown.
             Try
-                PB1.Load("http://assets.example/DOL_ShipMaker/asspic/" & Me.AssistantBindingSource.Current.row("图片") & ".png")
+                PB1.Load(My.Settings.assetsHost & "DOL_ShipMaker/asspic/" & Me.AssistantBindingSource.Current.row("图片") & ".png")
                 PB1.Visible = True
                 L_net.Visible = False
             Catch ex As Exception

@@ -16,14 +16,14 @@ Public Class F_cityShop
         changeLang(F_menu.CB_Lang.Text)
 
         CityBindingSource.Filter = "type<6"
-        ItemShop查询BindingSource.Filter = "cityID=" & LB_city.SelectedValue
+        ItemShop查询BindingSource.Filter = "cityID=" & CityBindingSource.Current.row("ID")
 
     End Sub
 
 
     Private Sub CityBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles CityBindingSource.CurrentChanged
         If CityBindingSource.Count >= 1 Then
-            ItemShop查询BindingSource.Filter = "cityID=" & LB_city.SelectedValue
+            ItemShop查询BindingSource.Filter = "cityID=" & CityBindingSource.Current.row("ID")
         End If
     End Sub
 
@@ -45,7 +45,7 @@ Public Class F_cityShop
             ItemShop查询BindingSource.Filter = "items_" & Lang & " like '%" & Replace(T_item.Text, "'", "''") & "%'"
 
         Else
-            ItemShop查询BindingSource.Filter = "cityID=" & LB_city.SelectedValue
+            ItemShop查询BindingSource.Filter = "cityID=" & CityBindingSource.Current.row("ID")
         End If
     End Sub
 
@@ -59,7 +59,7 @@ Public Class F_cityShop
 
     Private Sub LB_city_MouseClick(sender As Object, e As MouseEventArgs) Handles LB_city.MouseClick
         If CityBindingSource.Count >= 1 Then
-            ItemShop查询BindingSource.Filter = "cityID=" & LB_city.SelectedValue
+            ItemShop查询BindingSource.Filter = "cityID=" & CityBindingSource.Current.row("ID")
         End If
     End Sub
 

@@ -4,10 +4,10 @@ Public Class F_crewequip
     Public Sub ChangeLang(ByVal str As String)
         Lang = str
         ' Lang must be a column name of crewEquip. Column 0 then shows names in that language, and
-        ' rows whose name there is '※' are hidden. This replaces the whole filter, so any combo or
-        ' search conditions are dropped.
+        ' the filter is rebuilt: invalid rows and rows whose name there is '※' are hidden, and the
+        ' combo and search conditions stay.
         DGV_crewEquip.Columns(0).DataPropertyName = Lang
-        crewEquipBindingSource.Filter = Lang & "<>'※'"
+        changeFilter()
     End Sub
 
     Private Sub F_crewEquip_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -117,7 +117,7 @@ Public Class F_equip
         ' With no rows, the previous picture stays shown.
         If EquipBindingSource.Count > 0 Then
             Dim IMG As String = EquipBindingSource.Current.row("图") & ".JPG"
-            Dim netpic As String = "https://www.gamedata.example/shipdata/image/equip/" & IMG
+            Dim netpic As String = My.Settings.gamedataHost & "shipdata/image/equip/" & IMG
             Try
                 ' Load blocks until done; any failure shows L_net instead.
                 Me.PB1.Load(netpic)

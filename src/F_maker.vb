@@ -115,4 +115,462 @@ Partial Public Class F_maker
     Private Declare Function PathFileExists Lib "shlwapi.dll" Alias "PathFileExistsA" (ByVal pszPath As String) As Long
 
 
+    Private Sub F_maker_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Lang = F_menu.CB_Lang.Text
+        '读取数据,船只放在最后,因为填充船只会移动当前行
+        Me.ProListTableAdapter.Fill(Me.ShipDataSet.proList)
+        Me.FormulaTableAdapter.Fill(Me.ShipDataSet.formula)
+        Me.ShipTypeTableAdapter.Fill(Me.ShipDataSet.shipType)
+        Me.ProLimitTableAdapter.Fill(Me.ShipDataSet.proLimit)
+        Me.ProLimit2TableAdapter.Fill(Me.ShipDataSet.proLimit2)
+        Me.GlimitTableAdapter.Fill(Me.ShipDataSet.Glimit)
+        Me.GlistTableAdapter.Fill(Me.ShipDataSet.Glist)
+        Me.GdataTableAdapter.Fill(Me.ShipDataSet.Gdata)
+        Me.PanelingTableAdapter.Fill(Me.ShipDataSet.paneling)
+        Me.PartTableAdapter.Fill(Me.ShipDataSet.part)
+        Me.NCshipTableAdapter.Fill(Me.ShipDataSet.NCship)
+        Me.OrigSkillTableAdapter.Fill(Me.ShipDataSet.origSkill)
+        Me.HullTableAdapter.Fill(Me.ShipDataSet.hull)
+        Me.FsShipTableAdapter.Fill(Me.ShipDataSet.fsShip)
+        Me.PunishTableAdapter.Fill(Me.ShipDataSet.punish)
+        Me.ArmTableAdapter.Fill(Me.ShipDataSet.arm)
+        Me.SailTableAdapter.Fill(Me.ShipDataSet.sail)
+        Me.BackSailTableAdapter.Fill(Me.ShipDataSet.backSail)
+        Me.ShipSkillTableAdapter.Fill(Me.ShipDataSet.shipSkill)
+        Me.UperTableAdapter.Fill(Me.ShipDataSet.uper)
+        Me.RegionTableAdapter.Fill(Me.ShipDataSet._region)
+        Me.CityTableAdapter.Fill(Me.ShipDataSet.city)
+        Me.ShipTableAdapter.Fill(Me.ShipDataSet.ship)
+        ' Row 0 of origSkill is the no-skill entry, flagged both 专用 and 继承 so every list keeps it.
+        OrigBS_zy.Filter = "专用=True"  '专用技能
+        OrigBS_jc.Filter = "继承=True"  '可继承技能
+
+        ' One entry per DG_Pro row, in stat order 耐 纵 横 划 转 抗 甲 员 炮 仓.
+        Dim n As Integer = ShipDataSet.proList.Rows.Count
+        ReDim perList(13), Range(2), Cabin(2), Cannon(2)
+        ' streData(i,0/1/2) = lower sum, upper sum, mean sum; hullData(i,0/1/2) = ship, plating, hull.
+        ReDim streData(n - 1, 2), streFixData(n - 1), strePunishData(n - 1), hullData(n - 1, 2)
+        ReDim Gdata(n - 1), GskillData(n - 1)
+        ' armData(i) is the sail preview and armData(n+i) the armour preview of stat i.
+        ReDim armData(2 * n - 1), armIndex(12)
+        ReDim fileLog(9), Rec(4, 0)
+        cb_sails = New ComboBox() {CB_sail1, CB_sail2, CB_sail3, CB_sail4, CB_sail5, CB_sail6}
+        cb_backSails = New ComboBox() {CB_backSail1, CB_backSail2}
+        cb_arms = New ComboBox() {CB_arm1, CB_arm2, CB_arm3}
+
+        '配件说明,按ID-1存放
+        ReDim partTooltips(ShipDataSet.part.Rows.Count - 1)
+        Dim i, k As Integer
+        For i = 0 To ShipDataSet.part.Rows.Count - 1
+            Dim str As String = ""
+            With ShipDataSet.part.Rows(i)
+                For k = 1 To 3
+                    If .Item("部位" & k) > 0 Then
+                        If str <> "" Then str &= vbCrLf
+                        str &= ShipDataSet.proList.Rows(.Item("部位" & k) - 1).Item("属性") & " " & .Item("下限" & k) & "~" & .Item("上限" & k)
+                    End If
+                Next
+            End With
+            partTooltips(i) = str
+        Next
+        '有效果图的装材
+        ReDim panelPicState(ShipDataSet.paneling.Rows.Count - 1)
+        For i = 0 To ShipDataSet.paneling.Rows.Count - 1
+            panelPicState(i) = IO.File.Exists(Application.StartupPath & "\panelpic\" & ShipDataSet.paneling.Rows(i).Item("pic") & ".jpg")
+        Next
+
+        changeLang(Lang)
+        CB_order.SelectedIndex = 0
+        CB_GLV.SelectedIndex = 0
+        CB_GSkill1.SelectedIndex = 0
+        CB_GSkill2.SelectedIndex = 0
+        CB_GSkill3.SelectedIndex = 0
+        CB_GSkill4.SelectedIndex = 0
+        CB_findSkill1.SelectedIndex = 0
+        CB_findSkill2.SelectedIndex = 0
+        CB_origSkill.SelectedIndex = 0
+        For Each cb As ComboBox In cb_sails
+            cb.SelectedIndex = 0
+        Next
+        For Each cb As ComboBox In cb_backSails
+            cb.SelectedIndex = 0
+        Next
+        For Each cb As ComboBox In cb_arms
+            cb.SelectedIndex = 0
+        Next
+        isViewLimit = CB_viewLimit.Checked
+        shipFilter()
+        start = True
+        loadShip()
+    End Sub
+
+    '切换语言
+    Public Sub changeLang(ByVal str As String)
+        Lang = str
+        LB_shiplist.DisplayMember = Lang
+        LB_city.DisplayMember = Lang
+        T_name.DataBindings.Clear()
+        T_name.DataBindings.Add(New System.Windows.Forms.Binding("Text", ShipBindingSource, Lang, True))
+        If start = True Then
+            shipFilter()
+            fsCity()
+        End If
+    End Sub
+
+    '检索船只
+    Sub shipFilter()
+        Dim str As String = "有效性=True and 冒<=" & NUD_LV1.Value & " and 商<=" & NUD_LV2.Value & " and 战<=" & NUD_LV3.Value
+        ' A leading value no ship has keeps each list valid when no box is checked.
+        Dim list As String = "0"  '大小
+        If CB_isLight.Checked Then list &= ",1"
+        If CB_isStandard.Checked Then list &= ",2"
+        If CB_isHeavy.Checked Then list &= ",3"
+        str &= " and 大小 in (" & list & ")"
+        list = "0"  '类型
+        If CB_isAdventure.Checked Then list &= ",1"
+        If CB_isTrade.Checked Then list &= ",2"
+        If CB_isBattle.Checked Then list &= ",3"
+        str &= " and 类型 in (" & list & ")"
+        list = "-1"  '动力:0帆船,1排船
+        If CB_isSail.Checked Then list &= ",0"
+        If CB_isCombined.Checked Then list &= ",1"
+        str &= " and 动力 in (" & list & ")"
+        ' With both boxes off the two clauses exclude each other, so no ship is left.
+        If CB_isNC.Checked = False Then str &= " and 抽奖NO=0"  '不要抽奖船
+        If CB_noNC.Checked = False Then str &= " and 抽奖NO>0"  '不要野生船
+        ' 技能 holds skill IDs between commas (",1,3,"), so one ID cannot match inside another.
+        If CB_findSkill1.SelectedIndex > 0 Then str &= " and 技能 like '%," & CB_findSkill1.SelectedValue & ",%'"
+        If CB_findSkill2.SelectedIndex > 0 Then str &= " and 技能 like '%," & CB_findSkill2.SelectedValue & ",%'"
+        If TB_search.Text <> "" Then
+            Dim text As String = TB_search.Text.Replace("'", "''")
+            Dim find As String = Lang & " like '%" & text & "%' or 缩写 like '%" & text & "%'"  '船名或简拼
+            If IsNumeric(TB_search.Text) Then find &= " or 抽奖NO=" & Val(TB_search.Text)  '抽奖NO
+            str &= " and (" & find & ")"
+        End If
+        ShipBindingSource.Filter = str
+        ' The combo text is the column name; 名称 is the name in the current language. Stats sort
+        ' from the largest.
+        If CB_order.SelectedIndex <= 0 Then
+            ShipBindingSource.Sort = Lang & " ASC"
+        ElseIf CB_order.SelectedIndex >= 4 And CB_order.SelectedIndex <= 13 Then
+            ShipBindingSource.Sort = CB_order.Text & " DESC"
+        Else
+            ShipBindingSource.Sort = CB_order.Text & " ASC"
+        End If
+    End Sub
+
+    Private Sub shipFilter_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_LV1.ValueChanged, NUD_LV2.ValueChanged, NUD_LV3.ValueChanged, CB_isLight.CheckedChanged, CB_isStandard.CheckedChanged, CB_isHeavy.CheckedChanged, CB_isAdventure.CheckedChanged, CB_isTrade.CheckedChanged, CB_isBattle.CheckedChanged, CB_isSail.CheckedChanged, CB_isCombined.CheckedChanged, CB_isNC.CheckedChanged, CB_noNC.CheckedChanged, CB_findSkill1.SelectedIndexChanged, CB_findSkill2.SelectedIndexChanged, CB_order.SelectedIndexChanged, TB_search.TextChanged
+        If start = True Then shipFilter()
+    End Sub
+
+    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.Click
+        NUD_LV1.Focus()
+        NUD_LV1.Select(0, 4)
+    End Sub
+
+    '选择船只
+    Private Sub LB_shiplist_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LB_shiplist.SelectedIndexChanged, L_ID.TextChanged
+        ' Both fire for one change of ship; oldShipNO lets only the first load it.
+        If start = False Or ShipBindingSource.Current Is Nothing Then Return
+        If ShipBindingSource.Current.row("NO") <> oldShipNO Then loadShip()
+    End Sub
+
+    '读取船只数据
+    Sub loadShip()
+        Dim row As DataRow = ShipBindingSource.Current.row
+        start = False
+        oldShipNO = row("NO")
+        Dim i As Integer
+        Dim proName() As String = {"耐", "纵", "横", "划", "转", "抗", "甲"}
+        For i = 0 To 6
+            hullData(i, 0) = row(proName(i))  '船只标准值
+        Next
+        hullData(7, 0) = row("初始船员")
+        hullData(8, 0) = row("初始炮仓")
+        hullData(9, 0) = row("初始仓库")
+
+        ' Slots follow the size: 1/2/2 special equipment and 1/2/3 extra armour.
+        armNUM = row("大小")  '追加装甲
+        backsailNUM = Math.Min(armNUM, 2)  '特殊装备
+        L_backsailNUM.Text = backsailNUM
+        L_armNUM.Text = armNUM
+        For i = 0 To cb_sails.Length - 1
+            cb_sails(i).Enabled = i < row("主纵") + row("主横")  '主帆数
+        Next
+        For i = 0 To cb_backSails.Length - 1
+            cb_backSails(i).Enabled = i < backsailNUM
+        Next
+        For i = 0 To cb_arms.Length - 1
+            cb_arms(i).Enabled = i < armNUM
+        Next
+        '出处
+        Dim nc() As DataRow = ShipDataSet.NCship.Select("NO=" & row("NO"))
+        If nc.Length > 0 Then
+            L_NC.Text = nc(0).Item("出处")
+        Else
+            L_NC.Text = "造船"
+        End If
+
+        '仓位:初始船员和初始炮仓为上限,必要船员为船仓下限
+        Range(1) = row("总仓")
+        setMakeShipLV()
+        reqCabin = row("必要船员")
+        Cabin(0) = toIntUp(row("必要船员"))
+        Cabin(1) = row("初始船员")
+        Cabin(2) = Cabin(1)
+        Cannon(0) = 1
+        Cannon(1) = row("初始炮仓")
+        Cannon(2) = Cannon(1)
+        NUD_cabinNUM.Minimum = Cabin(0)
+        NUD_cabinNUM.Maximum = Cabin(2)
+        NUD_cabinNUM.Value = Cabin(1)
+        L_cabin.Text = "船仓 (" & Cabin(0) & "-" & Cabin(2) & ")"
+        NUD_cannonNUM.Minimum = Cannon(0)
+        NUD_cannonNUM.Maximum = Cannon(2)
+        NUD_cannonNUM.Value = Cannon(1)
+        L_cannon.Text = "炮仓 (" & Cannon(0) & "-" & Cannon(2) & ")"
+        NUD_rangeNUM.Value = Range(1)
+        CB_rangePer.SelectedIndex = 7
+
+        '强化次数:配方表一行一次强化
+        streLimit = row("强化上限")
+        Dim oldRows As Integer = DG_formula.RowCount
+        For i = streLimit To oldRows - 1  '去掉多出行的配件
+            If DG_formula.Item(1, i).Value = True Then
+                For k As Integer = 0 To 3
+                    If partIDs(k, i) > 0 Then delPart(partIDs(k, i))
+                Next
+            End If
+        Next
+        DG_formula.RowCount = streLimit
+        ReDim Preserve partIDs(3, streLimit - 1)
+        ReDim Preserve isChecked(streLimit - 1)
+        For i = oldRows To streLimit - 1
+            DG_formula.Item(0, i).Value = i + 1
+            DG_formula.Item(1, i).Value = True
+            isChecked(i) = True
+        Next
+
+        '装材,FS造船,船体
+        FsShipBindingSource.Filter = "船ID=" & row("ID")
+        CB_paneling.SelectedValue = row("初始材质")
+        setPaneling()
+        setHull()
+        fsCity()
+        '文化圈,造船费用
+        regionList = Split(row("文化圈"), ",")
+        CB_culture.Items.Clear()
+        For Each str As String In regionList
+            If str <> "" Then CB_culture.Items.Add(str)
+        Next
+        L_nm_HB.Text = row("标准价格")
+        '可选船技能
+        For Each cb As ComboBox In New ComboBox() {CB_fs1, CB_fs2, CB_fs3, CB_fs4}
+            cb.Items.Clear()
+            cb.Items.Add("")
+            For Each skill As DataRow In ShipDataSet.shipSkill.Select("船ID=" & row("ID"), "ID")
+                cb.Items.Add(skill.Item("技能"))
+            Next
+            cb.SelectedIndex = 0
+        Next
+
+        start = True
+        If CB_culture.Items.Count > 0 Then
+            CB_culture.SelectedIndex = 0
+        Else
+            CityBindingSource.Filter = "ID<0"  '不能普通造船
+        End If
+        setPunish()
+        upRange()
+        CB_shiptype.SelectedValue = row("船型")
+        L_shiptype.Text = CB_shiptype.Text
+        calculateResults()
+    End Sub
+
+    '计算结果
+    Sub calculateResults()
+        Dim n As Integer = DG_Pro.RowCount
+        ' proLimit, proLimit2 and hull hold 耐…仓 from column 2, in DG_Pro row order.
+        Dim limit As DataRow
+        If CB_OR.Checked = True Then  '超限强化
+            limit = ShipDataSet.proLimit2.Select("大小=" & ShipBindingSource.Current.row("大小"))(0)
+        Else
+            limit = ShipDataSet.proLimit.Select("大小=" & ShipBindingSource.Current.row("大小"))(0)
+        End If
+        Dim i As Integer
+        For i = 0 To n - 1
+            Dim std, G, stre, punish, result As Int64
+            ' Rows 7-9 (cabin, cannon, cargo) are set by upRange from the hold boxes.
+            If i < 7 Then
+                std = hullData(i, 0) + hullData(i, 1) + hullData(i, 2)
+                DG_Pro.Item(1, i).Value = std
+            Else
+                std = DG_Pro.Item(1, i).Value
+            End If
+            G = Gdata(i) + GskillData(i)
+            DG_Pro.Item(2, i).Value = G
+            If isViewLimit = True Then
+                DG_Pro.Item(3, i).Value = streData(i, 0) & "~" & streData(i, 1)
+            Else
+                DG_Pro.Item(3, i).Value = streData(i, 2)
+            End If
+            DG_Pro.Item(4, i).Value = limit.Item(i + 2)
+            ' The mean enhancement counts up to the cap shown.
+            stre = Math.Min(streData(i, 2), Convert.ToInt64(limit.Item(i + 2)))
+            Select Case i
+                Case 1, 2, 3, 5
+                    punish = strePunishData(i)
+                Case 4
+                    punish = punishTurn
+                Case Else
+                    punish = 0
+            End Select
+            DG_Pro.Item(6, i).Value = punish
+
+            result = std + stre + streFixData(i)
+            If CB_isG.Checked = True Then result += G
+            If CB_isPunish.Checked = True Then result += punish
+            If CB_isAddSail.Checked = True Then result += armData(i)
+            If CB_isAddArm.Checked = True Then result += armData(n + i)
+            DG_Pro.Item(5, i).Value = result
+        Next
+        hold = DG_Pro.Item(1, 9).Value
+
+        '已用强化次数/强化上限
+        Dim used As Integer = 0
+        For i = 0 To DG_formula.RowCount - 1
+            If DG_formula.Item(1, i).Value = True And (partIDs(0, i) > 0 Or partIDs(1, i) > 0 Or partIDs(2, i) > 0 Or partIDs(3, i) > 0) Then used += 1
+        Next
+        L_streLimit.Text = used & "/" & streLimit
+    End Sub
+
+    Private Sub CB_isPunish_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_isPunish.CheckedChanged
+        If start = True Then
+            setPunish()
+            calculateResults()
+        End If
+    End Sub
+
+    Private Sub CB_isG_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_isG.CheckedChanged
+        If start = True Then calculateResults()
+    End Sub
+
+    Private Sub CB_viewLimit_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_viewLimit.CheckedChanged
+        isViewLimit = CB_viewLimit.Checked
+        If start = True Then calculateResults()
+    End Sub
+
+    '输入修正值
+    Private Sub DG_Pro_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG_Pro.CellValueChanged
+        ' calculateResults writes columns 1-6 only, so this does not re-enter.
+        If start = False Or e.ColumnIndex <> 7 Or e.RowIndex < 0 Then Return
+        streFixData(e.RowIndex) = Val(DG_Pro.Item(7, e.RowIndex).Value & "")
+        calculateResults()
+    End Sub
+
+    '装材数值
+    Sub setPaneling()
+        Dim i As Integer
+        For i = 0 To 6
+            hullData(i, 1) = PanelingBindingSource.Current.row(i + 2)
+        Next
+    End Sub
+
+    '船体数值,只在勾选船体时计算
+    Sub setHull()
+        Dim i As Integer
+        For i = 0 To 6
+            hullData(i, 2) = 0
+        Next
+        If Check_hull.Checked = False Or FsShipBindingSource.Current Is Nothing Then Return
+        Dim rows() As DataRow = ShipDataSet.hull.Select("船体='" & FsShipBindingSource.Current.row("船体").Replace("'", "''") & "'")
+        If rows.Length = 0 Then Return
+        For i = 0 To 6
+            hullData(i, 2) = rows(0).Item(i + 2)
+        Next
+    End Sub
+
+    Private Sub CB_paneling_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_paneling.SelectedIndexChanged
+        If start = True Then
+            setPaneling()
+            calculateResults()
+        End If
+    End Sub
+
+    Private Sub CB_hull_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_hull.SelectedValueChanged, Check_hull.CheckedChanged
+        If start = True Then
+            setHull()
+            calculateResults()
+        End If
+    End Sub
+
+    'FS造船:材质即装材,地点
+    Private Sub CB_fsPaneling_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_fsPaneling.SelectedValueChanged, CB_fsPaneling.TextChanged
+        If start = False Or FsShipBindingSource.Current Is Nothing Then Return
+        fsCity()
+        Dim rows() As DataRow = ShipDataSet.paneling.Select("名称='" & FsShipBindingSource.Current.row("材质").Replace("'", "''") & "'")
+        If rows.Length > 0 Then CB_paneling.SelectedValue = rows(0).Item("ID")
+        setHull()
+        calculateResults()
+    End Sub
+
+    'FS造船地点,按当前语言显示
+    Sub fsCity()
+        LB_fsCity.Items.Clear()
+        If FsShipBindingSource.Current Is Nothing Then Return
+        For Each str As String In Split(FsShipBindingSource.Current.row("地点"), ",")
+            Dim city() As DataRow = ShipDataSet.city.Select("中文='" & str.Replace("'", "''") & "'")
+            If city.Length > 0 Then
+                LB_fsCity.Items.Add(city(0).Item(Lang))
+            Else
+                LB_fsCity.Items.Add(str)
+            End If
+        Next
+    End Sub
+
+    '文化圈内可造船的城市
+    Private Sub CB_culture_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_culture.SelectedIndexChanged, CB_culture.TextChanged
+        If start = False Or CB_culture.SelectedIndex < 0 Then Return
+        CityBindingSource.Filter = "文化圈='" & CB_culture.Text.Replace("'", "''") & "' and 发展度>=" & ShipBindingSource.Current.row("发展度")
+    End Sub
+
+    '地图定位
+    Private Sub LB_city_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LB_city.MouseDoubleClick, LB_fsCity.MouseDoubleClick
+        Dim city As String = sender.Text
+        If city = "" Then Return
+        F_world.Visible = True
+        F_world.TB_search.Text = city
+    End Sub
+
+    '自绘下拉框:有效果图的装材用蓝色
+    Private Sub CB_DrawItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles CB_paneling.DrawItem, CB_origSkill.DrawItem, CB_fs1.DrawItem, CB_fs2.DrawItem, CB_fs3.DrawItem, CB_fs4.DrawItem
+        If e.Index < 0 Then Return
+        Dim cb As ComboBox = sender
+        Dim textColor As Color = e.ForeColor
+        If cb Is CB_paneling AndAlso panelPicState(e.Index) = True Then textColor = Color.Blue
+        e.DrawBackground()
+        TextRenderer.DrawText(e.Graphics, cb.GetItemText(cb.Items(e.Index)), e.Font, e.Bounds, textColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
+        e.DrawFocusRectangle()
+    End Sub
+
+    Private Sub CB_MeasureItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MeasureItemEventArgs) Handles CB_paneling.MeasureItem, CB_origSkill.MeasureItem, CB_fs1.MeasureItem, CB_fs2.MeasureItem, CB_fs3.MeasureItem, CB_fs4.MeasureItem
+        e.ItemHeight = sender.Font.Height + 4
+    End Sub
+
+    '船材统计中双击查看配方
+    Private Sub DG_partCount_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+        If e.RowIndex < 0 Then Return
+        Dim name As String = DG_partCount.Item(0, e.RowIndex).Value & ""
+        Dim part() As DataRow = ShipDataSet.part.Select(Lang & "='" & name.Replace("'", "''") & "'")
+        If part.Length = 0 Then Return
+        Dim rows() As DataRow = ShipDataSet.formula.Select("partID=" & part(0).Item("ID"))
+        If rows.Length = 0 Then Return
+        Dim row As DataRow = rows(0)
+        Dim str As String = name & "：" & row("材料名字1") & row("材料数量1") & " + " & row("材料名字2") & row("材料数量2") & " + " & row("材料名字3") & row("材料数量3")
+        If IsDBNull(row("材料名字4")) = False Then
+            str &= " + " & row("材料名字4") & row("材料数量4")
+        End If
+        MsgBox(str, , "船材配方")
+    End Sub
+
 End Class

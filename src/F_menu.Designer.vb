@@ -38,6 +38,15 @@ Partial Class F_menu
         Me.B_equip = New System.Windows.Forms.Button()
         Me.B_fg = New System.Windows.Forms.Button()
         Me.B_Alchemy = New System.Windows.Forms.Button()
+        Me.B_discovery = New System.Windows.Forms.Button()
+        Me.B_legacy = New System.Windows.Forms.Button()
+        Me.B_pet = New System.Windows.Forms.Button()
+        Me.B_star = New System.Windows.Forms.Button()
+        Me.B_work = New System.Windows.Forms.Button()
+        Me.B_quest = New System.Windows.Forms.Button()
+        Me.B_map = New System.Windows.Forms.Button()
+        Me.B_maker = New System.Windows.Forms.Button()
+        Me.B_hull = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'CB_Lang
@@ -176,11 +185,101 @@ Partial Class F_menu
         Me.B_Alchemy.Text = "质变炼金"
         Me.B_Alchemy.UseVisualStyleBackColor = True
         '
+        'B_discovery
+        '
+        Me.B_discovery.Location = New System.Drawing.Point(12, 268)
+        Me.B_discovery.Name = "B_discovery"
+        Me.B_discovery.Size = New System.Drawing.Size(125, 26)
+        Me.B_discovery.TabIndex = 15
+        Me.B_discovery.Text = "发现物"
+        Me.B_discovery.UseVisualStyleBackColor = True
+        '
+        'B_legacy
+        '
+        Me.B_legacy.Location = New System.Drawing.Point(143, 268)
+        Me.B_legacy.Name = "B_legacy"
+        Me.B_legacy.Size = New System.Drawing.Size(125, 26)
+        Me.B_legacy.TabIndex = 16
+        Me.B_legacy.Text = "遗产"
+        Me.B_legacy.UseVisualStyleBackColor = True
+        '
+        'B_pet
+        '
+        Me.B_pet.Location = New System.Drawing.Point(12, 300)
+        Me.B_pet.Name = "B_pet"
+        Me.B_pet.Size = New System.Drawing.Size(125, 26)
+        Me.B_pet.TabIndex = 17
+        Me.B_pet.Text = "宠物"
+        Me.B_pet.UseVisualStyleBackColor = True
+        '
+        'B_star
+        '
+        Me.B_star.Location = New System.Drawing.Point(143, 300)
+        Me.B_star.Name = "B_star"
+        Me.B_star.Size = New System.Drawing.Size(125, 26)
+        Me.B_star.TabIndex = 18
+        Me.B_star.Text = "星空调查"
+        Me.B_star.UseVisualStyleBackColor = True
+        '
+        'B_work
+        '
+        Me.B_work.Location = New System.Drawing.Point(12, 332)
+        Me.B_work.Name = "B_work"
+        Me.B_work.Size = New System.Drawing.Size(125, 26)
+        Me.B_work.TabIndex = 19
+        Me.B_work.Text = "职业"
+        Me.B_work.UseVisualStyleBackColor = True
+        '
+        'B_quest
+        '
+        Me.B_quest.Location = New System.Drawing.Point(143, 332)
+        Me.B_quest.Name = "B_quest"
+        Me.B_quest.Size = New System.Drawing.Size(125, 26)
+        Me.B_quest.TabIndex = 20
+        Me.B_quest.Text = "任务"
+        Me.B_quest.UseVisualStyleBackColor = True
+        '
+        'B_map
+        '
+        Me.B_map.Location = New System.Drawing.Point(12, 364)
+        Me.B_map.Name = "B_map"
+        Me.B_map.Size = New System.Drawing.Size(125, 26)
+        Me.B_map.TabIndex = 21
+        Me.B_map.Text = "地图"
+        Me.B_map.UseVisualStyleBackColor = True
+        '
+        'B_maker
+        '
+        Me.B_maker.Location = New System.Drawing.Point(143, 364)
+        Me.B_maker.Name = "B_maker"
+        Me.B_maker.Size = New System.Drawing.Size(125, 26)
+        Me.B_maker.TabIndex = 22
+        Me.B_maker.Text = "造船"
+        Me.B_maker.UseVisualStyleBackColor = True
+        '
+        'B_hull
+        '
+        Me.B_hull.Location = New System.Drawing.Point(12, 396)
+        Me.B_hull.Name = "B_hull"
+        Me.B_hull.Size = New System.Drawing.Size(125, 26)
+        Me.B_hull.TabIndex = 23
+        Me.B_hull.Text = "船体"
+        Me.B_hull.UseVisualStyleBackColor = True
+        '
         'F_menu
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(280, 274)
+        Me.ClientSize = New System.Drawing.Size(280, 434)
+        Me.Controls.Add(Me.B_hull)
+        Me.Controls.Add(Me.B_maker)
+        Me.Controls.Add(Me.B_map)
+        Me.Controls.Add(Me.B_quest)
+        Me.Controls.Add(Me.B_work)
+        Me.Controls.Add(Me.B_star)
+        Me.Controls.Add(Me.B_pet)
+        Me.Controls.Add(Me.B_legacy)
+        Me.Controls.Add(Me.B_discovery)
         Me.Controls.Add(Me.B_Alchemy)
         Me.Controls.Add(Me.B_fg)
         Me.Controls.Add(Me.B_equip)
@@ -220,4 +319,13 @@ Partial Class F_menu
     Friend WithEvents B_equip As Button
     Friend WithEvents B_fg As Button
     Friend WithEvents B_Alchemy As Button
+    Friend WithEvents B_discovery As Button
+    Friend WithEvents B_legacy As Button
+    Friend WithEvents B_pet As Button
+    Friend WithEvents B_star As Button
+    Friend WithEvents B_work As Button
+    Friend WithEvents B_quest As Button
+    Friend WithEvents B_map As Button
+    Friend WithEvents B_maker As Button
+    Friend WithEvents B_hull As Button
 End Class

@@ -56,4 +56,31 @@ Public Class F_menu
     Private Sub B_Alchemy_Click(sender As Object, e As EventArgs) Handles B_Alchemy.Click
         openForm(F_Alchemy)
     End Sub
+    Private Sub B_discovery_Click(sender As Object, e As EventArgs) Handles B_discovery.Click
+        openForm(F_discovery)
+    End Sub
+    Private Sub B_legacy_Click(sender As Object, e As EventArgs) Handles B_legacy.Click
+        openForm(F_legacy)
+    End Sub
+    Private Sub B_pet_Click(sender As Object, e As EventArgs) Handles B_pet.Click
+        openForm(F_pet)
+    End Sub
+    Private Sub B_star_Click(sender As Object, e As EventArgs) Handles B_star.Click
+        openForm(F_star)
+    End Sub
+    Private Sub B_work_Click(sender As Object, e As EventArgs) Handles B_work.Click
+        openForm(F_work)
+    End Sub
+    Private Sub B_quest_Click(sender As Object, e As EventArgs) Handles B_quest.Click
+        openForm(F_quest)
+    End Sub
+    Private Sub B_map_Click(sender As Object, e As EventArgs) Handles B_map.Click
+        openForm(F_map)
+    End Sub
+    Private Sub B_maker_Click(sender As Object, e As EventArgs) Handles B_maker.Click
+        openForm(F_maker)
+    End Sub
+    Private Sub B_hull_Click(sender As Object, e As EventArgs) Handles B_hull.Click
+        openForm(F_hull)
+    End Sub
 End Class

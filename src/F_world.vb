@@ -282,9 +282,12 @@ Public Class F_world
         rootPic1 = New Bitmap(loadImage.Width, loadImage.Height)
         rootGrap1 = Graphics.FromImage(rootPic1)
     End Sub
+    ''' <summary>
+    ''' Reads the position from the strip in img (getCap fills it first, see Timer_up_Tick) and
+    ''' draws the track, the heading and the speed.
+    ''' </summary>
     Public Sub upXY()
 
-        getCap()
         pointNow = getXY()
 
         If pointNow.Y <> 0 Then
@@ -400,6 +403,10 @@ Public Class F_world
                     lineGrap.DrawLine(Pens.Red, New PointF(pointNow.X / 4 * zoom, pointNow.Y / 4 * zoom), New PointF(point_new.X / 4 * zoom, point_new.Y / 4 * zoom))
                     If isBorder Then
                         lineGrap.DrawLine(Pens.Red, New PointF(p1.X / 4 * zoom, p1.Y / 4 * zoom), New PointF(p2.X / 4 * zoom, p2.Y / 4 * zoom))
+                    End If
+                    ' 直线定位: a straight line from the ship to the right-clicked point (game units).
+                    If isGpsLine Then
+                        lineGrap.DrawLine(Pens.Yellow, New PointF(pointNow.X / 4 * zoom, pointNow.Y / 4 * zoom), New PointF(gpsPoint.X / 4 * zoom, gpsPoint.Y / 4 * zoom))
                     End If
 
 
@@ -592,6 +599,7 @@ Public Class F_world
     End Sub
 
     Private Sub Timer_up_Tick(sender As Object, e As EventArgs) Handles Timer_up.Tick
+        getCap()
         upXY()
     End Sub
 
@@ -927,8 +935,9 @@ Public Class F_world
         TextBox1.Text = Int(newP.X / zoom) & "," & Int(newP.Y / zoom)
 
 
+        ' gpsPoint is kept in game units, like TextBox1, so the line upXY draws to it survives a zoom.
         If e.Button = MouseButtons.Right Then
-            gpsPoint = newP
+            gpsPoint = New Point(Int(newP.X / zoom), Int(newP.Y / zoom))
         End If
     End Sub
 
@@ -967,6 +976,8 @@ Public Class F_world
         ' An empty box removes the filter. The filter also decides which cities redrawFont draws.
         If TB_search.Text = "" Then
             Me.CityBindingSource.Filter = ""
+            redrawFont()
+            doDrag()
         Else
 
             Dim strongArry() As String
@@ -985,17 +996,22 @@ Public Class F_world
                 Dim A_byte As Integer
                 A_byte = Asc(Strings.Left(TB_search.Text, 1))
                 ' If the first character is in ASCII 65..122, the 缩写 column is searched by
-                ' uppercase prefix. Anything else matches a substring of the current language
-                ' column.
+                ' uppercase prefix, or the current language column (EN names) by substring.
+                ' Anything else matches a substring of the current language column.
                 If A_byte >= 65 And A_byte <= 122 Then
 
 
-                    Me.CityBindingSource.Filter = " 缩写 like '" & EscapeLike(UCase(TB_search.Text)) & "%'"
+                    Me.CityBindingSource.Filter = " 缩写 like '" & EscapeLike(UCase(TB_search.Text)) & "%' or " & Lang & " like '%" & EscapeLike(TB_search.Text) & "%'"
 
                 Else
 
                     Me.CityBindingSource.Filter = Lang & " like '%" & EscapeLike(TB_search.Text) & "%'"
                 End If
+                ' Draws only the listed cities and centres the first, also when it was already
+                ' the list's first row (then the list raises no change).
+                redrawFont()
+                doDrag()
+                LB_name_SelectedValueChanged(LB_name, e)
 
 
             End If
@@ -1090,6 +1106,8 @@ Public Class F_world
     End Sub
 #End Region
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' A grid edit stays pending in its row until EndEdit, and Update skips pending rows.
+        Me.CityBindingSource.EndEdit()
         Me.CityTableAdapter.Update(Me.ShipDataSet.city)
         redrawFont()
         doDrag()
@@ -1098,6 +1116,7 @@ Public Class F_world
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If TextBox1.Text <> "" Then
             SeaAreaBindingSource.Current.row("坐标") = TextBox1.Text
+            Me.SeaAreaBindingSource.EndEdit()
             Me.SeaAreaTableAdapter.Update(Me.ShipDataSet.seaArea)
             redrawFont()
             doDrag()
@@ -1105,17 +1124,17 @@ Public Class F_world
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        If TextBox1.Text <> "" Then
-            Me.SeaAreaTableAdapter.Update(Me.ShipDataSet.seaArea)
-            redrawFont()
-            doDrag()
-        End If
+        ' Saves the grid's edits as they are; unlike Button2 it needs no clicked coordinate.
+        Me.SeaAreaBindingSource.EndEdit()
+        Me.SeaAreaTableAdapter.Update(Me.ShipDataSet.seaArea)
+        redrawFont()
+        doDrag()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Saves the base map with its layers at the current zoom. The track and heading layers are
         ' not included.
-        Dim strPath As String = Application.StartupPath & "\map1.png"
+        Dim strPath As String = Application.StartupPath & "/map1.png"
         loadPic.Save(strPath, Imaging.ImageFormat.Png)
     End Sub
 
@@ -1187,6 +1206,11 @@ Public Class F_world
         Else
             RB_help.Visible = True
         End If
+    End Sub
+
+    ' F2 shows or hides the city and sea-area editor (GroupBox1); KeyPreview brings the key here.
+    Private Sub F_world_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F2 Then GroupBox1.Visible = Not GroupBox1.Visible
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ListBox1.SelectedIndexChanged

@@ -2860,7 +2860,14 @@ Partial Public Class shipDataSet
         Inherits Global.System.Data.TypedTableBase(Of Global.System.Data.DataRow)
                 Private columnID As Global.System.Data.DataColumn
                 Private columnpartID As Global.System.Data.DataColumn
-                Private column配方 As Global.System.Data.DataColumn
+                Private column材料名字1 As Global.System.Data.DataColumn
+                Private column材料数量1 As Global.System.Data.DataColumn
+                Private column材料名字2 As Global.System.Data.DataColumn
+                Private column材料数量2 As Global.System.Data.DataColumn
+                Private column材料名字3 As Global.System.Data.DataColumn
+                Private column材料数量3 As Global.System.Data.DataColumn
+                Private column材料名字4 As Global.System.Data.DataColumn
+                Private column材料数量4 As Global.System.Data.DataColumn
                 <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -2894,7 +2901,14 @@ Partial Public Class shipDataSet
         Friend Sub InitVars()
             Me.columnID = MyBase.Columns("ID")
             Me.columnpartID = MyBase.Columns("partID")
-            Me.column配方 = MyBase.Columns("配方")
+            Me.column材料名字1 = MyBase.Columns("材料名字1")
+            Me.column材料数量1 = MyBase.Columns("材料数量1")
+            Me.column材料名字2 = MyBase.Columns("材料名字2")
+            Me.column材料数量2 = MyBase.Columns("材料数量2")
+            Me.column材料名字3 = MyBase.Columns("材料名字3")
+            Me.column材料数量3 = MyBase.Columns("材料数量3")
+            Me.column材料名字4 = MyBase.Columns("材料名字4")
+            Me.column材料数量4 = MyBase.Columns("材料数量4")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2904,8 +2918,22 @@ Partial Public Class shipDataSet
             MyBase.Columns.Add(Me.columnID)
             Me.columnpartID = New Global.System.Data.DataColumn("partID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnpartID)
-            Me.column配方 = New Global.System.Data.DataColumn("配方", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.column配方)
+            Me.column材料名字1 = New Global.System.Data.DataColumn("材料名字1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column材料名字1)
+            Me.column材料数量1 = New Global.System.Data.DataColumn("材料数量1", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column材料数量1)
+            Me.column材料名字2 = New Global.System.Data.DataColumn("材料名字2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column材料名字2)
+            Me.column材料数量2 = New Global.System.Data.DataColumn("材料数量2", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column材料数量2)
+            Me.column材料名字3 = New Global.System.Data.DataColumn("材料名字3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column材料名字3)
+            Me.column材料数量3 = New Global.System.Data.DataColumn("材料数量3", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column材料数量3)
+            Me.column材料名字4 = New Global.System.Data.DataColumn("材料名字4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column材料名字4)
+            Me.column材料数量4 = New Global.System.Data.DataColumn("材料数量4", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column材料数量4)
         End Sub
     End Class
     
@@ -3418,9 +3446,6 @@ Partial Public Class shipDataSet
                 Private column转 As Global.System.Data.DataColumn
                 Private column抗 As Global.System.Data.DataColumn
                 Private column甲 As Global.System.Data.DataColumn
-                Private column员 As Global.System.Data.DataColumn
-                Private column炮 As Global.System.Data.DataColumn
-                Private column仓 As Global.System.Data.DataColumn
                 <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -3461,9 +3486,6 @@ Partial Public Class shipDataSet
             Me.column转 = MyBase.Columns("转")
             Me.column抗 = MyBase.Columns("抗")
             Me.column甲 = MyBase.Columns("甲")
-            Me.column员 = MyBase.Columns("员")
-            Me.column炮 = MyBase.Columns("炮")
-            Me.column仓 = MyBase.Columns("仓")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3487,12 +3509,6 @@ Partial Public Class shipDataSet
             MyBase.Columns.Add(Me.column抗)
             Me.column甲 = New Global.System.Data.DataColumn("甲", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column甲)
-            Me.column员 = New Global.System.Data.DataColumn("员", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.column员)
-            Me.column炮 = New Global.System.Data.DataColumn("炮", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.column炮)
-            Me.column仓 = New Global.System.Data.DataColumn("仓", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.column仓)
         End Sub
     End Class
     

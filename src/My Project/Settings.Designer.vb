@@ -36,6 +36,30 @@ Namespace My
                 Return CType(Me("shipConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://assets.example/")>  _
+        Public Property assetsHost() As String
+            Get
+                Return CType(Me("assetsHost"),String)
+            End Get
+            Set
+                Me("assetsHost") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.gamedata.example/")>  _
+        Public Property gamedataHost() As String
+            Get
+                Return CType(Me("gamedataHost"),String)
+            End Get
+            Set
+                Me("gamedataHost") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

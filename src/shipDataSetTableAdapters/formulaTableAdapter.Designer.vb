@@ -109,7 +109,14 @@ Namespace shipDataSetTableAdapters
             tableMapping.DataSetTable = "formula"
             tableMapping.ColumnMappings.Add("ID", "ID")
             tableMapping.ColumnMappings.Add("partID", "partID")
-            tableMapping.ColumnMappings.Add("配方", "配方")
+            tableMapping.ColumnMappings.Add("材料名字1", "材料名字1")
+            tableMapping.ColumnMappings.Add("材料数量1", "材料数量1")
+            tableMapping.ColumnMappings.Add("材料名字2", "材料名字2")
+            tableMapping.ColumnMappings.Add("材料数量2", "材料数量2")
+            tableMapping.ColumnMappings.Add("材料名字3", "材料名字3")
+            tableMapping.ColumnMappings.Add("材料数量3", "材料数量3")
+            tableMapping.ColumnMappings.Add("材料名字4", "材料名字4")
+            tableMapping.ColumnMappings.Add("材料数量4", "材料数量4")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
@@ -126,7 +133,7 @@ Namespace shipDataSetTableAdapters
             Me._commandCollection = New Global.Mono.Data.Sqlite.SqliteCommand(0) {}
             Me._commandCollection(0) = New Global.Mono.Data.Sqlite.SqliteCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT ID, partID, 配方 FROM formula"
+            Me._commandCollection(0).CommandText = "SELECT ID, partID, 材料名字1, 材料数量1, 材料名字2, 材料数量2, 材料名字3, 材料数量3, 材料名字4, 材料数量4 FROM formula"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

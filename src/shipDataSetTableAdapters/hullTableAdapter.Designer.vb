@@ -116,9 +116,6 @@ Namespace shipDataSetTableAdapters
             tableMapping.ColumnMappings.Add("转", "转")
             tableMapping.ColumnMappings.Add("抗", "抗")
             tableMapping.ColumnMappings.Add("甲", "甲")
-            tableMapping.ColumnMappings.Add("员", "员")
-            tableMapping.ColumnMappings.Add("炮", "炮")
-            tableMapping.ColumnMappings.Add("仓", "仓")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
@@ -135,7 +132,7 @@ Namespace shipDataSetTableAdapters
             Me._commandCollection = New Global.Mono.Data.Sqlite.SqliteCommand(0) {}
             Me._commandCollection(0) = New Global.Mono.Data.Sqlite.SqliteCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT ID, 船体, 耐, 纵, 横, 划, 转, 抗, 甲, 员, 炮, 仓 FROM hull"
+            Me._commandCollection(0).CommandText = "SELECT ID, 船体, 耐, 纵, 横, 划, 转, 抗, 甲 FROM hull"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

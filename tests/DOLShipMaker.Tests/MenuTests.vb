@@ -16,4 +16,29 @@ Public Class MenuTests
         Next
         Assert.Equal(74, ds.Tables.Count)
     End Sub
+
+    <Fact>
+    Sub ButtonOpensItsFormWithRows()
+        UI.Run(Sub()
+                   UI.Menu().B_cityShop.PerformClick()
+                   Dim f = UI.Forms.F_cityShop
+                   Assert.True(f.Visible)
+                   Assert.True(f.LB_city.Items.Count >= 2)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub LanguageChangeRelabelsOpenForms()
+        UI.Run(Sub()
+                   Dim m = UI.Menu()
+                   m.B_cityShop.PerformClick()
+                   Dim f = UI.Forms.F_cityShop
+                   m.CB_Lang.SelectedIndex = 3
+                   Assert.Equal("Lisbon", f.LB_city.GetItemText(f.LB_city.Items(0)))
+                   m.CB_Lang.SelectedIndex = 0
+                   Assert.Equal("里斯本", f.LB_city.GetItemText(f.LB_city.Items(0)))
+                   f.Close()
+               End Sub)
+    End Sub
 End Class

@@ -1,0 +1,98 @@
+Imports System.Reflection
+Imports DOL_ShipMaker
+
+Public Class MakerTests
+    Private Shared Function OpenMaker() As F_maker
+        UI.Menu().B_maker.PerformClick()
+        Return UI.Forms.F_maker
+    End Function
+
+    Private Shared Sub Choose(f As F_maker, name As String)
+        For i = 0 To f.LB_shiplist.Items.Count - 1
+            If f.LB_shiplist.GetItemText(f.LB_shiplist.Items(i)) = name Then f.LB_shiplist.SelectedIndex = i
+        Next
+        Assert.Equal(name, f.T_name.Text)
+    End Sub
+
+    <Fact>
+    Sub ChosenShipShowsItsStatsAndHoldBounds()
+        UI.Run(Sub()
+                   Dim f = OpenMaker()
+                   Choose(f, "大型福船")
+                   ' 耐 650 + default plating 柚木板 15 + FS hull 东亚大型船体 30.
+                   Assert.Equal(695, CInt(f.DG_Pro.Item(1, 0).Value))
+                   ' 总仓 900 at 造船R 20: 900*0.75 to 900*1.25; cabin 40 (必要船员) to 180, cargo 900-180-60.
+                   Assert.Equal("总仓 (675-1125)", f.L_range.Text)
+                   Assert.Equal(40D, f.NUD_cabinNUM.Minimum)
+                   Assert.Equal(180D, f.NUD_cabinNUM.Value)
+                   Assert.Equal(660, CInt(f.DG_Pro.Item(1, 9).Value))
+                   Assert.Equal(10, f.DG_formula.RowCount)
+                   Assert.Equal("中式帆船型", f.L_shiptype.Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub FilterBoxesAndSearchRemoveShips()
+        UI.Run(Sub()
+                   Dim f = OpenMaker()
+                   Assert.Equal(4, f.ShipBindingSource.Count) ' 有效性=0 is never listed
+                   f.CB_isCombined.Checked = False
+                   Assert.Equal(3, f.ShipBindingSource.Count)
+                   For Each r As DataRowView In f.ShipBindingSource.List
+                       Assert.Equal(0, CInt(r("动力")))
+                   Next
+                   f.TB_search.Text = "188" ' lottery NO
+                   Assert.Equal(1, f.ShipBindingSource.Count)
+                   Assert.Equal("改良太阳王号", f.T_name.Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub PenaltyAndCorrectionChangeTheResult()
+        UI.Run(Sub()
+                   Dim f = OpenMaker()
+                   Choose(f, "轻型卡拉维尔")
+                   Dim r0 = CInt(f.DG_Pro.Item(5, 1).Value)
+                   ' 125 of 100 is 25%, 5 over 造船R 20: 纵 -25, and 转 12 takes punish row 7, column 25.
+                   f.NUD_rangeNUM.Value = f.NUD_rangeNUM.Maximum
+                   Assert.Equal(-25, CInt(f.DG_Pro.Item(6, 1).Value))
+                   Assert.Equal(r0 - 25, CInt(f.DG_Pro.Item(5, 1).Value))
+                   Assert.Equal(-8, CInt(f.DG_Pro.Item(6, 4).Value))
+                   f.CB_isPunish.Checked = False
+                   Assert.Equal(r0, CInt(f.DG_Pro.Item(5, 1).Value))
+                   f.DG_Pro.Item(7, 1).Value = 7
+                   Assert.Equal(r0 + 7, CInt(f.DG_Pro.Item(5, 1).Value))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub CultureListsTheCitiesDevelopedEnough()
+        UI.Run(Sub()
+                   Dim f = OpenMaker()
+                   Choose(f, "加莱赛战船")
+                   f.CB_culture.SelectedItem = "伊比利亚" ' 里斯本 1200 ≥ 1000; 塞维利亚 900 is not
+                   Assert.Equal(1, f.LB_city.Items.Count)
+                   Assert.Equal("里斯本", f.LB_city.Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub HullDoubleClickSearchesTheMakerList()
+        UI.Run(Sub()
+                   Dim f = OpenMaker()
+                   UI.Menu().B_hull.PerformClick()
+                   Dim h = UI.Forms.F_hull
+                   h.LB_hull.SelectedItem = "大型二层桨船"
+                   h.LB_ship.SelectedIndex = 0
+                   GetType(ListBox).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(h.LB_ship, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+                   Assert.Equal("加莱赛战船", f.TB_search.Text)
+                   Assert.Equal(1, f.ShipBindingSource.Count)
+                   h.Close()
+                   f.Close()
+               End Sub)
+    End Sub
+End Class
