@@ -199,6 +199,12 @@ Partial Public Class F_maker
             cb.SelectedIndex = 0
         Next
         isViewLimit = CB_viewLimit.Checked
+        '配方文件夹,最近的文件,标题,更新检查
+        forlumaPath = Application.StartupPath & "\formula\"
+        CreateDirtory(forlumaPath)
+        fTitle = Me.Text
+        readFileLog()
+        Timer1.Enabled = True
         shipFilter()
         start = True
         loadShip()
@@ -211,6 +217,7 @@ Partial Public Class F_maker
         LB_city.DisplayMember = Lang
         T_name.DataBindings.Clear()
         T_name.DataBindings.Add(New System.Windows.Forms.Binding("Text", ShipBindingSource, Lang, True))
+        fillParts()  '配件表
         If start = True Then
             shipFilter()
             fsCity()
@@ -345,6 +352,10 @@ Partial Public Class F_maker
         DG_formula.RowCount = streLimit
         ReDim Preserve partIDs(3, streLimit - 1)
         ReDim Preserve isChecked(streLimit - 1)
+        ReDim Rec(4, 0)  '换船后重新记录,复制剪切作废
+        recLocation = 0
+        isCopy = False
+        isCut = False
         For i = oldRows To streLimit - 1
             DG_formula.Item(0, i).Value = i + 1
             DG_formula.Item(1, i).Value = True
@@ -384,6 +395,7 @@ Partial Public Class F_maker
         upRange()
         CB_shiptype.SelectedValue = row("船型")
         L_shiptype.Text = CB_shiptype.Text
+        setEquip()
         calculateResults()
     End Sub
 
@@ -427,7 +439,7 @@ Partial Public Class F_maker
             End Select
             DG_Pro.Item(6, i).Value = punish
 
-            result = std + stre + streFixData(i)
+            result = std + stre + streFixData(i) + origSkillData(i)
             If CB_isG.Checked = True Then result += G
             If CB_isPunish.Checked = True Then result += punish
             If CB_isAddSail.Checked = True Then result += armData(i)
@@ -439,7 +451,7 @@ Partial Public Class F_maker
         '已用强化次数/强化上限
         Dim used As Integer = 0
         For i = 0 To DG_formula.RowCount - 1
-            If DG_formula.Item(1, i).Value = True And (partIDs(0, i) > 0 Or partIDs(1, i) > 0 Or partIDs(2, i) > 0 Or partIDs(3, i) > 0) Then used += 1
+            If DG_formula.Item(1, i).Value = True And (partIDs(0, i) > 0 Or partIDs(1, i) > 0 Or partIDs(2, i) > 0 Or partIDs(3, i) > 0 Or Val(DG_formula.Item(2, i).Value & "") > 0) Then used += 1
         Next
         L_streLimit.Text = used & "/" & streLimit
     End Sub
@@ -474,6 +486,7 @@ Partial Public Class F_maker
         For i = 0 To 6
             hullData(i, 1) = PanelingBindingSource.Current.row(i + 2)
         Next
+        setPanelPic()
     End Sub
 
     '船体数值,只在勾选船体时计算
