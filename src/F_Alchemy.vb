@@ -38,7 +38,8 @@ Public Class F_Alchemy
         AlchemyBindingSource.Filter = myFilter
     End Sub
 
-    Private Sub DGV_Alchemy_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_Alchemy.CellContentDoubleClick
+    ' CellDoubleClick: Mono never raises CellContentDoubleClick for a mouse double-click.
+    Private Sub DGV_Alchemy_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_Alchemy.CellDoubleClick
         Dim Head As Long, Num As Long
         ' The first two characters of 产物ID are read as a number; for "0512", Head is 5 and Num is
         ' 4, so the equipment form opens.

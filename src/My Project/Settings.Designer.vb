@@ -60,6 +60,42 @@ Namespace My
                 Me("gamedataHost") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.mapserver.example/")>  _
+        Public Property mapserverHost() As String
+            Get
+                Return CType(Me("mapserverHost"),String)
+            End Get
+            Set
+                Me("mapserverHost") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.mapserver.example/")>  _
+        Public Property picHost() As String
+            Get
+                Return CType(Me("picHost"),String)
+            End Get
+            Set
+                Me("picHost") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.mapserver.example/")>  _
+        Public Property updateHost() As String
+            Get
+                Return CType(Me("updateHost"),String)
+            End Get
+            Set
+                Me("updateHost") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

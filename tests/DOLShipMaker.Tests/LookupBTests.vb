@@ -4,6 +4,14 @@ Imports DOL_ShipMaker
 
 ' F_ass, F_crewequip, F_equip, F_fg and F_Alchemy, opened from F_menu on the rows of ship.db.
 Public Class LookupBTests
+    ' Pictures come from a closed local port unless a test starts the stand-in, so no test waits on
+    ' look-ups of the real hosts' names (the forms then show their offline label).
+    Sub New()
+        With DOL_ShipMaker.My.MySettings.Default
+            .assetsHost = "http://127.0.0.1:1/"
+            .gamedataHost = .assetsHost
+        End With
+    End Sub
     Private Shared Function Names(g As DataGridView, Optional col As Integer = 0) As String
         Return String.Join(",", g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(col).Value))
     End Function
@@ -78,7 +86,6 @@ Public Class LookupBTests
                    End Sub)
         Finally
             host.Kill()
-            s.Reload()
         End Try
     End Sub
 
@@ -177,7 +184,7 @@ Public Class LookupBTests
                    f.CB_Alchemy.Text = "变异"
                    Assert.Equal("把矿石变成别的矿石。|任务「变化的金属」", f.Label4.Text & "|" & f.Label2.Text)
                    ' A product that is not equipment opens nothing.
-                   DoubleClick(f.DGV_Alchemy, 0, "OnCellContentDoubleClick", New DataGridViewCellEventArgs(9, 0))
+                   DoubleClick(f.DGV_Alchemy, 0, "OnCellDoubleClick", New DataGridViewCellEventArgs(9, 0))
                    Assert.False(UI.Forms.F_equip.Visible)
                    f.CB_Alchemy.SelectedIndex = 0
                    f.T_Msearch.Text = "长剑"
@@ -185,7 +192,7 @@ Public Class LookupBTests
                    f.T_Msearch.Text = ""
                    f.T_search.Text = "圆盾"
                    Assert.Equal("2", Names(f.DGV_Alchemy))
-                   DoubleClick(f.DGV_Alchemy, 0, "OnCellContentDoubleClick", New DataGridViewCellEventArgs(9, 0))
+                   DoubleClick(f.DGV_Alchemy, 0, "OnCellDoubleClick", New DataGridViewCellEventArgs(9, 0))
                    Assert.Equal("0300001", UI.Forms.F_equip.T_search.Text)
                    Assert.Equal("圆盾", Names(UI.Forms.F_equip.DGV_equip))
                    UI.Forms.F_equip.Close()
