@@ -112,7 +112,9 @@ Public Class F_world
 
         Me.CityBindingSource.Filter = ""
 
-        loadImage = Image.FromFile(Application.StartupPath + "/map.jpg")
+        ' map.jpg lies beside the exe. The AppDomain base is that folder also under a test host,
+        ' where StartupPath names the host's folder.
+        loadImage = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "map.jpg"))
         tempImage = New Bitmap(Me.ClientRectangle.Width, Me.ClientRectangle.Height)
         tempGrap = Graphics.FromImage(tempImage)
 
@@ -988,7 +990,10 @@ Public Class F_world
                 If Not IsNumeric(strongArry(0)) Or Not IsNumeric(strongArry(1)) Then
 
                 Else
-
+                    ' The digits typed before the comma searched names and hid every city; a
+                    ' position lists and draws them all again.
+                    Me.CityBindingSource.Filter = ""
+                    redrawFont()
                     GPtoMP(strongArry(0), strongArry(1))
                 End If
             Else
@@ -1007,8 +1012,8 @@ Public Class F_world
 
                     Me.CityBindingSource.Filter = Lang & " like '%" & EscapeLike(TB_search.Text) & "%'"
                 End If
-                ' Draws only the listed cities and centres the first, also when it was already
-                ' the list's first row (then the list raises no change).
+                ' Draws only the listed cities; the list's change centred the first before, and
+                ' centring again puts back the marker this redraw wiped.
                 redrawFont()
                 doDrag()
                 LB_name_SelectedValueChanged(LB_name, e)
@@ -1134,7 +1139,8 @@ Public Class F_world
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Saves the base map with its layers at the current zoom. The track and heading layers are
         ' not included.
-        Dim strPath As String = Application.StartupPath & "/map1.png"
+        ' Beside the exe, as map.jpg; a "\" would become part of the file name under Mono.
+        Dim strPath As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "map1.png")
         loadPic.Save(strPath, Imaging.ImageFormat.Png)
     End Sub
 

@@ -178,7 +178,7 @@ Namespace shipDataSetTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("缩写", Global.System.Data.DbType.String, 0, "缩写", Global.System.Data.DataRowVersion.Current))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("文化圈", Global.System.Data.DbType.String, 0, "文化圈", Global.System.Data.DataRowVersion.Current))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("发展度", Global.System.Data.DbType.Int32, 0, "发展度", Global.System.Data.DataRowVersion.Current))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("ID", Global.System.Data.DbType.Int32, 0, "ID", Global.System.Data.DataRowVersion.Original))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("Original_ID", Global.System.Data.DbType.Int32, 0, "ID", Global.System.Data.DataRowVersion.Original))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -166,7 +166,7 @@ Namespace shipDataSetTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("坐标", Global.System.Data.DbType.String, 0, "坐标", Global.System.Data.DataRowVersion.Current))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("夏风", Global.System.Data.DbType.Int32, 0, "夏风", Global.System.Data.DataRowVersion.Current))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("冬风", Global.System.Data.DbType.Int32, 0, "冬风", Global.System.Data.DataRowVersion.Current))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("ID", Global.System.Data.DbType.Int32, 0, "ID", Global.System.Data.DataRowVersion.Original))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("Original_ID", Global.System.Data.DbType.Int32, 0, "ID", Global.System.Data.DataRowVersion.Original))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
