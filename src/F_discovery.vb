@@ -58,7 +58,9 @@ Public Class F_discovery
     Private Sub DiscoveryBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles DiscoveryBindingSource.CurrentChanged
         Try
             LB_quest.Items.Clear()
-            L_map.Text = ""
+            ' Clears the map through its binding (NO=1 is the blank row): a Text set here stayed blank
+            ' when CurrentChanged came again for the same row, as the map filter then did not change.
+            MapBindingSource.Filter = "NO=1"
             L_LV.Text = ""
             If DiscoveryBindingSource.Count < 1 Then
                 ' When nothing matches, the category shown is ID 16.

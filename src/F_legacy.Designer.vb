@@ -390,7 +390,7 @@ Partial Class F_legacy
         'LegacyPiecesBindingSource
         '
         Me.LegacyPiecesBindingSource.DataMember = "LegacyPieces"
-        Me.LegacyPiecesBindingSource.DataSource = Me.ShipDataSet1BindingSource
+        Me.LegacyPiecesBindingSource.DataSource = Me.ShipDataSet1
         '
         'ShipDataSet1BindingSource
         '

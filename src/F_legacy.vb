@@ -30,6 +30,13 @@ Public Class F_legacy
             ' 更新 DataGridView 列的 DataPropertyName
             DGV_LegacyTheme.Columns("名称").DataPropertyName = langColumnMap(str)
             DGV_LegacyPieces.Columns("名称1").DataPropertyName = langColumnMap(str)
+            ' Mono's DataGridView reads a column's DataPropertyName only when the column is added (or
+            ' the grid binds), so both columns are put back in their places to show the new language.
+            For Each c As DataGridViewColumn In {DGV_LegacyTheme.Columns("名称"), DGV_LegacyPieces.Columns("名称1")}
+                Dim g = c.DataGridView, i = c.Index
+                g.Columns.Remove(c)
+                g.Columns.Insert(i, c)
+            Next
         End If
     End Sub
 
@@ -43,6 +50,12 @@ Public Class F_legacy
         If DGV_LegacyPieces.CurrentCell.OwningColumn.Name = "有效" AndAlso DGV_LegacyPieces.IsCurrentCellDirty Then
             DGV_LegacyPieces.CommitEdit(DataGridViewDataErrorContexts.Commit)
         End If
+    End Sub
+
+    ' Mono's DataGridView never raises CurrentCellDirtyStateChanged, so a click on a 有效 box is also
+    ' committed here, once the box has toggled.
+    Private Sub DGV_LegacyPieces_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_LegacyPieces.CellContentClick
+        If DGV_LegacyPieces.Columns(e.ColumnIndex).Name = "有效" Then DGV_LegacyPieces.CommitEdit(DataGridViewDataErrorContexts.Commit)
     End Sub
 
     Private Sub DGV_LegacyPiecesBindingSource_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_LegacyPieces.CellValueChanged

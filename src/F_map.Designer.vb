@@ -84,7 +84,7 @@ Partial Class F_map
         Me.名称DataGridViewTextBoxColumn.HeaderText = "地图"
         Me.名称DataGridViewTextBoxColumn.Name = "名称DataGridViewTextBoxColumn"
         Me.名称DataGridViewTextBoxColumn.ReadOnly = True
-        Me.名称DataGridViewTextBoxColumn.Width = 220
+        Me.名称DataGridViewTextBoxColumn.Width = 160
         '
         '出处DataGridViewTextBoxColumn
         '
@@ -92,7 +92,7 @@ Partial Class F_map
         Me.出处DataGridViewTextBoxColumn.HeaderText = "出处"
         Me.出处DataGridViewTextBoxColumn.Name = "出处DataGridViewTextBoxColumn"
         Me.出处DataGridViewTextBoxColumn.ReadOnly = True
-        Me.出处DataGridViewTextBoxColumn.Width = 340
+        Me.出处DataGridViewTextBoxColumn.Width = 220
         '
         '所需技能DataGridViewTextBoxColumn
         '
@@ -100,7 +100,7 @@ Partial Class F_map
         Me.所需技能DataGridViewTextBoxColumn.HeaderText = "所需技能"
         Me.所需技能DataGridViewTextBoxColumn.Name = "所需技能DataGridViewTextBoxColumn"
         Me.所需技能DataGridViewTextBoxColumn.ReadOnly = True
-        Me.所需技能DataGridViewTextBoxColumn.Width = 180
+        Me.所需技能DataGridViewTextBoxColumn.Width = 120
         '
         'MapBindingSource
         '

@@ -46,7 +46,10 @@ Partial Class F_quest
         Me.CB_skillLV = New System.Windows.Forms.ComboBox()
         Me.GB_list = New System.Windows.Forms.GroupBox()
         Me.DGV_quest = New System.Windows.Forms.DataGridView()
-        Me.名称 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.任务名DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.繁体DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.日文DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ENDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.分类DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.类别DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.委托地点DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -304,7 +307,7 @@ Partial Class F_quest
         Me.DGV_quest.AutoGenerateColumns = False
         Me.DGV_quest.BackgroundColor = System.Drawing.SystemColors.Control
         Me.DGV_quest.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DGV_quest.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.名称, Me.分类DataGridViewTextBoxColumn, Me.类别DataGridViewTextBoxColumn, Me.委托地点DataGridViewTextBoxColumn, Me.难度DataGridViewTextBoxColumn, Me.需要技能DataGridViewTextBoxColumn, Me.获得道具DataGridViewTextBoxColumn})
+        Me.DGV_quest.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.任务名DataGridViewTextBoxColumn, Me.繁体DataGridViewTextBoxColumn, Me.日文DataGridViewTextBoxColumn, Me.ENDataGridViewTextBoxColumn, Me.分类DataGridViewTextBoxColumn, Me.类别DataGridViewTextBoxColumn, Me.委托地点DataGridViewTextBoxColumn, Me.难度DataGridViewTextBoxColumn, Me.需要技能DataGridViewTextBoxColumn, Me.获得道具DataGridViewTextBoxColumn})
         Me.DGV_quest.DataSource = Me.QuestBindingSource
         Me.DGV_quest.Location = New System.Drawing.Point(9, 30)
         Me.DGV_quest.MultiSelect = False
@@ -316,13 +319,40 @@ Partial Class F_quest
         Me.DGV_quest.Size = New System.Drawing.Size(846, 290)
         Me.DGV_quest.TabIndex = 0
         '
-        '名称
+        '任务名DataGridViewTextBoxColumn
         '
-        Me.名称.DataPropertyName = "任务名"
-        Me.名称.HeaderText = "任务名"
-        Me.名称.Name = "名称"
-        Me.名称.ReadOnly = True
-        Me.名称.Width = 190
+        Me.任务名DataGridViewTextBoxColumn.DataPropertyName = "任务名"
+        Me.任务名DataGridViewTextBoxColumn.HeaderText = "任务名"
+        Me.任务名DataGridViewTextBoxColumn.Name = "任务名DataGridViewTextBoxColumn"
+        Me.任务名DataGridViewTextBoxColumn.ReadOnly = True
+        Me.任务名DataGridViewTextBoxColumn.Width = 140
+        '
+        '繁体DataGridViewTextBoxColumn
+        '
+        Me.繁体DataGridViewTextBoxColumn.DataPropertyName = "繁体"
+        Me.繁体DataGridViewTextBoxColumn.HeaderText = "任务名"
+        Me.繁体DataGridViewTextBoxColumn.Name = "繁体DataGridViewTextBoxColumn"
+        Me.繁体DataGridViewTextBoxColumn.ReadOnly = True
+        Me.繁体DataGridViewTextBoxColumn.Visible = False
+        Me.繁体DataGridViewTextBoxColumn.Width = 140
+        '
+        '日文DataGridViewTextBoxColumn
+        '
+        Me.日文DataGridViewTextBoxColumn.DataPropertyName = "日文"
+        Me.日文DataGridViewTextBoxColumn.HeaderText = "任务名"
+        Me.日文DataGridViewTextBoxColumn.Name = "日文DataGridViewTextBoxColumn"
+        Me.日文DataGridViewTextBoxColumn.ReadOnly = True
+        Me.日文DataGridViewTextBoxColumn.Visible = False
+        Me.日文DataGridViewTextBoxColumn.Width = 140
+        '
+        'ENDataGridViewTextBoxColumn
+        '
+        Me.ENDataGridViewTextBoxColumn.DataPropertyName = "EN"
+        Me.ENDataGridViewTextBoxColumn.HeaderText = "任务名"
+        Me.ENDataGridViewTextBoxColumn.Name = "ENDataGridViewTextBoxColumn"
+        Me.ENDataGridViewTextBoxColumn.ReadOnly = True
+        Me.ENDataGridViewTextBoxColumn.Visible = False
+        Me.ENDataGridViewTextBoxColumn.Width = 140
         '
         '分类DataGridViewTextBoxColumn
         '
@@ -330,7 +360,7 @@ Partial Class F_quest
         Me.分类DataGridViewTextBoxColumn.HeaderText = "分类"
         Me.分类DataGridViewTextBoxColumn.Name = "分类DataGridViewTextBoxColumn"
         Me.分类DataGridViewTextBoxColumn.ReadOnly = True
-        Me.分类DataGridViewTextBoxColumn.Width = 60
+        Me.分类DataGridViewTextBoxColumn.Width = 45
         '
         '类别DataGridViewTextBoxColumn
         '
@@ -338,7 +368,7 @@ Partial Class F_quest
         Me.类别DataGridViewTextBoxColumn.HeaderText = "类别"
         Me.类别DataGridViewTextBoxColumn.Name = "类别DataGridViewTextBoxColumn"
         Me.类别DataGridViewTextBoxColumn.ReadOnly = True
-        Me.类别DataGridViewTextBoxColumn.Width = 60
+        Me.类别DataGridViewTextBoxColumn.Width = 45
         '
         '委托地点DataGridViewTextBoxColumn
         '
@@ -346,7 +376,7 @@ Partial Class F_quest
         Me.委托地点DataGridViewTextBoxColumn.HeaderText = "委托地点"
         Me.委托地点DataGridViewTextBoxColumn.Name = "委托地点DataGridViewTextBoxColumn"
         Me.委托地点DataGridViewTextBoxColumn.ReadOnly = True
-        Me.委托地点DataGridViewTextBoxColumn.Width = 100
+        Me.委托地点DataGridViewTextBoxColumn.Width = 75
         '
         '难度DataGridViewTextBoxColumn
         '
@@ -354,7 +384,7 @@ Partial Class F_quest
         Me.难度DataGridViewTextBoxColumn.HeaderText = "难度"
         Me.难度DataGridViewTextBoxColumn.Name = "难度DataGridViewTextBoxColumn"
         Me.难度DataGridViewTextBoxColumn.ReadOnly = True
-        Me.难度DataGridViewTextBoxColumn.Width = 50
+        Me.难度DataGridViewTextBoxColumn.Width = 40
         '
         '需要技能DataGridViewTextBoxColumn
         '
@@ -362,7 +392,7 @@ Partial Class F_quest
         Me.需要技能DataGridViewTextBoxColumn.HeaderText = "需要技能"
         Me.需要技能DataGridViewTextBoxColumn.Name = "需要技能DataGridViewTextBoxColumn"
         Me.需要技能DataGridViewTextBoxColumn.ReadOnly = True
-        Me.需要技能DataGridViewTextBoxColumn.Width = 150
+        Me.需要技能DataGridViewTextBoxColumn.Width = 110
         '
         '获得道具DataGridViewTextBoxColumn
         '
@@ -370,7 +400,7 @@ Partial Class F_quest
         Me.获得道具DataGridViewTextBoxColumn.HeaderText = "获得道具"
         Me.获得道具DataGridViewTextBoxColumn.Name = "获得道具DataGridViewTextBoxColumn"
         Me.获得道具DataGridViewTextBoxColumn.ReadOnly = True
-        Me.获得道具DataGridViewTextBoxColumn.Width = 190
+        Me.获得道具DataGridViewTextBoxColumn.Width = 110
         '
         'QuestBindingSource
         '
@@ -593,7 +623,10 @@ Partial Class F_quest
     Friend WithEvents CB_skillLV As ComboBox
     Friend WithEvents GB_list As GroupBox
     Friend WithEvents DGV_quest As DataGridView
-    Friend WithEvents 名称 As DataGridViewTextBoxColumn
+    Friend WithEvents 任务名DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents 繁体DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents 日文DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents ENDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
     Friend WithEvents 分类DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
     Friend WithEvents 类别DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
     Friend WithEvents 委托地点DataGridViewTextBoxColumn As DataGridViewTextBoxColumn

@@ -2,7 +2,10 @@ Public Class F_quest
     Dim Lang As String
     Public Sub changeLang(ByVal str As String)
         Lang = str
-        名称.DataPropertyName = NameColumn()
+        ' The grid has a name column per language and shows the current one.
+        For Each c As DataGridViewColumn In {任务名DataGridViewTextBoxColumn, 繁体DataGridViewTextBoxColumn, 日文DataGridViewTextBoxColumn, ENDataGridViewTextBoxColumn}
+            c.Visible = (c.DataPropertyName = NameColumn())
+        Next
         L_finding.DataBindings.Clear()
         L_finding.DataBindings.Add("Text", QuestBindingSource, FindingColumn())
         changeFilter()
@@ -62,10 +65,16 @@ Public Class F_quest
         GB_list.Text = "查询结果:" & QuestBindingSource.Count.ToString
     End Sub
 
-    Private Sub QuestBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles QuestBindingSource.CurrentChanged
-        ' Lists the conditions the selected quest has, one per line, e.g. "国籍条件：葡萄牙".
+    Private Sub QuestBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles QuestBindingSource.CurrentChanged, QuestBindingSource.ListChanged
+        ' Lists the conditions the selected quest has, one per line, e.g. "国籍条件：葡萄牙". When a search
+        ' finds nothing, only ListChanged comes, and every detail is blanked.
         L_condition.Text = ""
-        If QuestBindingSource.Current Is Nothing Then Exit Sub
+        If QuestBindingSource.Current Is Nothing Then
+            For Each l As Label In {L_place, L_client, L_skill, L_reward, L_finding, L_findingType, L_content}
+                l.Text = ""
+            Next
+            Exit Sub
+        End If
         Dim row = QuestBindingSource.Current.row
         For Each c As String In {"前提任务条件", "前提发现物条件", "国籍条件", "职业条件", "冒声望条件", "商声望条件", "战声望条件", "坏名声条件", "声望上限", "必要入港条件", "年代条件", "完成地图条件"}
             If row(c).ToString <> "" Then L_condition.Text &= c & "：" & row(c).ToString & vbCrLf

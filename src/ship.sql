@@ -78,7 +78,7 @@ CREATE VIEW hull查询 AS SELECT fsShip.船体, ship.中文, ship.繁体, ship.�
 CREATE VIEW "itemShop 查询" AS SELECT items.中文 AS items_中文, items.繁体 AS items_繁体, items.日文 AS items_日文, items.EN AS items_EN, itemType.中文 AS itemType_中文, itemType.繁体 AS itemType_繁体, itemType.日文 AS itemType_日文, itemType.EN AS itemType_EN, city.中文 AS city_中文, city.繁体 AS city_繁体, city.日文 AS city_日文, city.EN AS city_EN, itemShop.发展度, itemShop.年代, itemShop.说明, itemShop.cityID, items.type FROM itemShop JOIN items ON itemShop.itemID = items.ID JOIN itemType ON itemShop.typeID = itemType.ID JOIN city ON itemShop.cityID = city.ID;
 
 -- album
-INSERT INTO album VALUES (1, '伊比利亚的特产', '收集伊比利亚半岛出产的名产。', '酒馆老板 罗莎', '细剑', '0512345', 1);
+INSERT INTO album VALUES (1, '伊比利亚的特产', '收集伊比利亚半岛出产的名产。', '酒馆老板 罗莎', '细剑', '0512346', 1);
 INSERT INTO album VALUES (2, '北海的学识', '收集北海沿岸流传的书籍与器具。', '学者 哈里斯', '航海日志', '1000123', 3);
 
 -- albumS
@@ -129,7 +129,7 @@ INSERT INTO book VALUES (1800004, '※');
 
 -- booklist
 INSERT INTO booklist VALUES (1, '葡萄酒酿造', 1800001, '烹饪', '葡萄×2', '葡萄酒', '', '01600001');
-INSERT INTO booklist VALUES (2, '细剑锻造', 1800002, '铸造', '铁×2、木材×1', '细剑', '攻击力', '00512345');
+INSERT INTO booklist VALUES (2, '细剑锻造', 1800002, '铸造', '铁×2、木材×1', '细剑', '攻击力', '00512346');
 INSERT INTO booklist VALUES (3, '皮甲缝制', 1800002, '缝制', '皮革×3', '皮甲', '防御力', '00112345');
 INSERT INTO booklist VALUES (4, '外科医疗器具制作', 1800003, '工艺', '铁×1、布料×1', '外科医疗器具', '', '00700001');
 INSERT INTO booklist VALUES (5, '秘药调配', 1800004, '炼金术', '香草×2', '秘药', '', '00700002');

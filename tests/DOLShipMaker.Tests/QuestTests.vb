@@ -13,13 +13,20 @@ Public Class QuestTests
         Raise(g, "OnCellMouseDoubleClick", New DataGridViewCellMouseEventArgs(c, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
     End Sub
 
+    ' A click on a piece's 有效 box.
+    Private Shared Sub Tick(g As DataGridView, row As Integer)
+        g.CurrentCell = g.Rows(row).Cells("有效")
+        Raise(g, "OnCellContentClick", New DataGridViewCellEventArgs(g.CurrentCell.ColumnIndex, row))
+    End Sub
+
     Private Shared Function Cell(g As DataGridView, row As Integer, Optional col As Integer = 0) As String
         Return g.Rows(row).Cells(col).FormattedValue.ToString()
     End Function
 
     ' The quest names F_quest lists after a caller set its search.
     Private Shared Function Quests(f As F_quest) As String
-        Dim r = String.Join(",", f.DGV_quest.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(0).FormattedValue))
+        Dim c = f.DGV_quest.Columns.Cast(Of DataGridViewColumn).First(Function(x) x.Visible).Index
+        Dim r = String.Join(",", f.DGV_quest.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(c).FormattedValue))
         f.Close()
         Return r
     End Function
@@ -43,21 +50,24 @@ Public Class QuestTests
     End Sub
 
     <Fact>
-    Sub QuestAndMapTakeChineseNamesInAnyLanguage()
+    Sub LanguageChangeReachesQuestMapAndLegacy()
         UI.Run(Sub()
                    Dim m = UI.Menu()
                    m.B_quest.PerformClick()
                    m.B_map.PerformClick()
+                   m.B_legacy.PerformClick()
                    m.CB_Lang.SelectedIndex = 3
+                   Assert.Equal("Legacy of Atlantis", UI.Forms.F_legacy.DGV_LegacyTheme.Rows(0).Cells("名称").FormattedValue)
+                   UI.Forms.F_legacy.Close()
                    Dim f = UI.Forms.F_quest
                    f.T_searchName.Text = "极光之下"
                    Assert.Equal("Aurora", f.L_finding.Text)
                    Dim mf = UI.Forms.F_map
                    mf.T_discovery.Text = "Polaris"
                    Assert.Equal("羊皮纸星图", Cell(mf.DGV_map, 0))
-                   m.CB_Lang.SelectedIndex = 0
                    mf.Close()
                    Assert.Equal("Under the Aurora", Quests(f))
+                   m.CB_Lang.SelectedIndex = 0
                End Sub)
     End Sub
 
@@ -118,14 +128,15 @@ Public Class QuestTests
                    UI.Menu().B_legacy.PerformClick()
                    Dim f = UI.Forms.F_legacy
                    Dim d = f.DGV_LegacyDetail
-                   f.DGV_LegacyPieces.Rows(0).Cells("有效").Value = True
-                   f.DGV_LegacyPieces.Rows(1).Cells("有效").Value = True
+                   Assert.Equal("石板碎片", f.DGV_LegacyPieces.Rows(0).Cells("名称1").FormattedValue)
+                   Tick(f.DGV_LegacyPieces, 0)
+                   Tick(f.DGV_LegacyPieces, 1)
                    Assert.StartsWith("18.75", d.Rows(1).Cells("概率").Value)
                    Assert.StartsWith("12.50", d.Rows(3).Cells("概率").Value)
                    Assert.True(d.Rows(2).DefaultCellStyle.Font.Bold)
                    Assert.False(d.Rows(3).DefaultCellStyle.Font.Bold)
                    For i = 2 To 6
-                       f.DGV_LegacyPieces.Rows(i).Cells("有效").Value = True
+                       Tick(f.DGV_LegacyPieces, i)
                    Next
                    Assert.True(f.DGV_LegacyPieces.Rows(7).Cells("有效").ReadOnly)
                    f.Close()
@@ -159,9 +170,10 @@ Public Class QuestTests
                    f.CB_SaveToDB.Checked = True
                    For Each theme In {1, 0}
                        f.LegacyThemeBindingSource.Position = theme
-                       f.DGV_LegacyPieces.Rows(0).Cells("有效").Value = True
+                       Tick(f.DGV_LegacyPieces, 0)
                        CloseNextMessageBox()
                        f.BtnSaveCurrentTheme.PerformClick()
+                       f.DGV_LegacyPieces.EndEdit() ' as a click on the theme list does
                    Next
                    f.Close()
                    UI.Menu().B_legacy.PerformClick()
