@@ -43,6 +43,8 @@ Public Class F_Goods
 
     Public Sub updataGoods()
         Dim str As String = ""
+        ' The current type's ID, not LB_type2.SelectedValue: under Mono the list box drops its
+        ' selection when the type list is refiltered.
         If GoodsTypeBindingSource.Current.row("ID") >= 0 Then
             str = "type=" & GoodsTypeBindingSource.Current.row("ID") & " and "
         End If

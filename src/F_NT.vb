@@ -24,11 +24,13 @@ Public Class F_NT
         Next
         DGV_sort.ClearSelection()
 
-        ' Every building starts with a count of 1, mirrored into builtNUM by ID. start is set only
-        ' afterwards so these edits do not trigger recalculation during load.
+        ' Every building starts with a count of 1, mirrored into builtNUM by ID, and its tick from
+        ' 有效 into builtState. start is set only afterwards so these edits do not trigger
+        ' recalculation during load.
         For i = 0 To DGV_build.Rows.Count - 1
             DGV_build.Item(3, i).Value = 1
             builtNUM(DGV_build.Item(0, i).Value) = 1
+            builtState(DGV_build.Item(0, i).Value) = DGV_build.Item(2, i).Value
         Next
         start = True
     End Sub

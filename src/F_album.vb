@@ -17,8 +17,8 @@ Public Class F_album
     '选择影集时,更改AlbumS表 筛选
     Public Sub changeAlbum()
         If AlbumBindingSource.Count > 0 Then
-            ' SelectedValue follows the current album because the list box is bound to the same
-            ' binding source. With no albums, the old filters stay as they are.
+            ' The current album's ID, not LB_list1.SelectedValue: under Mono the list box drops its
+            ' selection when the list resets. With no albums, the old filters stay as they are.
             AlbumSBindingSource.Filter = "mID=" & AlbumBindingSource.Current.row("ID")
             cityBindingSource.Filter = "ID=" & AlbumBindingSource.Current.row("cityID")
         End If

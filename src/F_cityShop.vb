@@ -16,6 +16,8 @@ Public Class F_cityShop
         changeLang(F_menu.CB_Lang.Text)
 
         CityBindingSource.Filter = "type<6"
+        ' The current city's ID, here and below, not LB_city.SelectedValue: under Mono the list box
+        ' drops its selection when the city list is filled or refiltered.
         ItemShop查询BindingSource.Filter = "cityID=" & CityBindingSource.Current.row("ID")
 
     End Sub
@@ -31,9 +33,9 @@ Public Class F_cityShop
         ' Clearing the box leaves the last city filter in place.
         If T_city.Text <> "" Then
             Dim cityText As String = Replace(T_city.Text, "'", "''")
-            ' Single quotes are doubled to stay literal in the filter. AND binds tighter than OR,
-            ' so type<6 limits only the initials match, not the name match.
-            CityBindingSource.Filter = " (type<6 and 缩写 like '" & UCase(cityText) & "%' OR " & Lang & " like '%" & cityText & "%')"
+            ' Single quotes are doubled to stay literal in the filter. type<6 limits both the initials
+            ' and the name match.
+            CityBindingSource.Filter = " (type<6 and (缩写 like '" & UCase(cityText) & "%' OR " & Lang & " like '%" & cityText & "%'))"
 
         End If
     End Sub
@@ -63,7 +65,8 @@ Public Class F_cityShop
         End If
     End Sub
 
-    Private Sub DGV_items_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_items.CellContentDoubleClick
+    ' Handles CellDoubleClick: Mono's grid never raises CellContentDoubleClick.
+    Private Sub DGV_items_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_items.CellDoubleClick
         If ItemShop查询BindingSource.Count >= 1 Then
             ' Only the name column, index 0, opens the equipment search.
             If e.ColumnIndex <= 0 Then

@@ -29,10 +29,12 @@ Public Class F_land
             PB2.Refresh()
             Dim pic1 As String = Land查询BindingSource.Current.row("pic1") & ".JPG"
             Dim pic2 As String = Land查询BindingSource.Current.row("pic2") & ".JPG"
-            Dim link1 As String = "http://www.mapserver.example/DOL_ShipMaker/landmaps/" & pic1
-            Dim dir1 As String = Application.StartupPath & "\landmaps\" & pic1
-            Dim link2 As String = "http://www.mapserver.example/DOL_ShipMaker/landmaps/" & pic2
-            Dim dir2 As String = Application.StartupPath & "\landmaps\" & pic2
+            Dim link1 As String = My.Settings.mapserverHost & "DOL_ShipMaker/landmaps/" & pic1
+            Dim dir1 As String = Application.StartupPath & "/landmaps/" & pic1
+            Dim link2 As String = My.Settings.mapserverHost & "DOL_ShipMaker/landmaps/" & pic2
+            Dim dir2 As String = Application.StartupPath & "/landmaps/" & pic2
+            ' Mono's DownloadFile does not make the missing folder as .NET's does.
+            IO.Directory.CreateDirectory(Application.StartupPath & "/landmaps")
             ' Records which picture is in progress so the catch shows the matching "no picture"
             ' label.
             Dim current As Integer = 1
@@ -42,8 +44,9 @@ Public Class F_land
                     L_noPic1.Visible = False
                 Else
                     If pub.FileTrue(dir1) = False Then
-                        My.Computer.Network.DownloadFile(link1, dir1, "", "", True, 1000, True, FileIO.UICancelOption.DoNothing)
-                        PB1.Load(link1)
+                        ' No progress window (showUI False): Mono's one throws NullReferenceException.
+                        My.Computer.Network.DownloadFile(link1, dir1, "", "", False, 1000, True, FileIO.UICancelOption.DoNothing)
+                        PB1.Load(dir1)
                     Else
                         PB1.Load(dir1)
                     End If
@@ -55,8 +58,8 @@ Public Class F_land
                     L_noPic2.Visible = False
                 Else
                     If pub.FileTrue(dir2) = False Then
-                        My.Computer.Network.DownloadFile(link2, dir2, "", "", True, 500, True, FileIO.UICancelOption.DoNothing)
-                        PB2.Load(link2)
+                        My.Computer.Network.DownloadFile(link2, dir2, "", "", False, 500, True, FileIO.UICancelOption.DoNothing)
+                        PB2.Load(dir2)
                     Else
                         PB2.Load(dir2)
                     End If
