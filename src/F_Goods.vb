@@ -5,6 +5,7 @@ Public Class F_Goods
     Public Sub changeLang(ByVal str As String)
         Lang = str
         DGV_goods.Columns(0).DataPropertyName = Lang
+        reloadColumn(DGV_goods.Columns(0))
     End Sub
 
     Private Sub F_searchGoods_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -7,6 +7,9 @@ Public Class F_cityShop
         DGV_items.Columns(0).DataPropertyName = "items_" + Lang
         DGV_items.Columns(1).DataPropertyName = "itemType_" + Lang
         DGV_items.Columns(2).DataPropertyName = "city_" + Lang
+        For i As Integer = 0 To 2
+            reloadColumn(DGV_items.Columns(i))
+        Next
     End Sub
 
     Private Sub F_cityShip_Load(sender As Object, e As EventArgs) Handles MyBase.Load

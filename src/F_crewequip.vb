@@ -7,6 +7,7 @@ Public Class F_crewequip
         ' the filter is rebuilt: invalid rows and rows whose name there is '※' are hidden, and the
         ' combo and search conditions stay.
         DGV_crewEquip.Columns(0).DataPropertyName = Lang
+        reloadColumn(DGV_crewEquip.Columns(0))
         changeFilter()
     End Sub
 

@@ -4,6 +4,7 @@ Public Class F_equip
     Sub changeLang(ByVal str As String)
         Lang = str
         Me.DGV_equip.Columns.Item(0).DataPropertyName = Lang
+        reloadColumn(Me.DGV_equip.Columns.Item(0))
 
         Me.EquipBindingSource.Filter = Lang & "<>'※' and 有效=1"
         changeFilter()

@@ -30,13 +30,8 @@ Public Class F_legacy
             ' 更新 DataGridView 列的 DataPropertyName
             DGV_LegacyTheme.Columns("名称").DataPropertyName = langColumnMap(str)
             DGV_LegacyPieces.Columns("名称1").DataPropertyName = langColumnMap(str)
-            ' Mono's DataGridView reads a column's DataPropertyName only when the column is added (or
-            ' the grid binds), so both columns are put back in their places to show the new language.
-            For Each c As DataGridViewColumn In {DGV_LegacyTheme.Columns("名称"), DGV_LegacyPieces.Columns("名称1")}
-                Dim g = c.DataGridView, i = c.Index
-                g.Columns.Remove(c)
-                g.Columns.Insert(i, c)
-            Next
+            reloadColumn(DGV_LegacyTheme.Columns("名称"))
+            reloadColumn(DGV_LegacyPieces.Columns("名称1"))
         End If
     End Sub
 

@@ -1,6 +1,13 @@
 Imports System.Security.Cryptography
 Imports System.IO
 Module pub
+    ' Mono's DataGridView reads a column's DataPropertyName only when the column is added, so a
+    ' column whose DataPropertyName changed is put back in its place to show the new column.
+    Public Sub reloadColumn(ByVal c As DataGridViewColumn)
+        Dim g As DataGridView = c.DataGridView, i As Integer = c.Index
+        g.Columns.Remove(c)
+        g.Columns.Insert(i, c)
+    End Sub
     Public Sub CreateDirtory(ByVal path As String)
         If System.IO.File.Exists(path) = False Then
             Dim parts() As String = path.Split("\")

@@ -36,6 +36,8 @@ Public Class MenuTests
                    Dim f = UI.Forms.F_cityShop
                    m.CB_Lang.SelectedIndex = 3
                    Assert.Equal("Lisbon", f.LB_city.GetItemText(f.LB_city.Items(0)))
+                   Application.DoEvents()
+                   Assert.Equal("Lisbon", f.DGV_items.Rows(0).Cells(2).FormattedValue)
                    m.CB_Lang.SelectedIndex = 0
                    Assert.Equal("里斯本", f.LB_city.GetItemText(f.LB_city.Items(0)))
                    f.Close()
