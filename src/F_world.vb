@@ -1129,11 +1129,12 @@ Public Class F_world
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        ' Saves the grid's edits as they are; unlike Button2 it needs no clicked coordinate.
-        Me.SeaAreaBindingSource.EndEdit()
-        Me.SeaAreaTableAdapter.Update(Me.ShipDataSet.seaArea)
-        redrawFont()
-        doDrag()
+        If TextBox1.Text <> "" Then
+            Me.SeaAreaBindingSource.EndEdit()
+            Me.SeaAreaTableAdapter.Update(Me.ShipDataSet.seaArea)
+            redrawFont()
+            doDrag()
+        End If
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

@@ -1,19 +1,10 @@
 Imports DOL_ShipMaker
 
 Public Class GEquipTests
-    Private Shared Function Open(name As String) As F_maker
-        UI.Menu().B_maker.PerformClick()
-        Dim f = UI.Forms.F_maker
-        For i = 0 To f.LB_shiplist.Items.Count - 1
-            If f.LB_shiplist.GetItemText(f.LB_shiplist.Items(i)) = name Then f.LB_shiplist.SelectedIndex = i
-        Next
-        Return f
-    End Function
-
     <Fact>
     Sub GLevelAndSkillRaiseTheGColumnUpToGlimit()
         UI.Run(Sub()
-                   Dim f = Open("轻型卡拉维尔") ' 卡拉维尔型
+                   Dim f = UI.Maker("轻型卡拉维尔") ' 卡拉维尔型
                    Dim r6 = CInt(f.DG_Pro.Item(5, 6).Value)
                    f.CB_GLV.SelectedIndex = 8 ' 耐 32, 甲 8
                    f.CB_GSkill1.Text = "船体强化" ' 耐 +10, 甲 +2
@@ -30,7 +21,7 @@ Public Class GEquipTests
     <Fact>
     Sub TwoSailsSumIntoSailDataAndTheResult()
         UI.Run(Sub()
-                   Dim f = Open("轻型卡拉维尔") ' 2 main sails, 1 stern sail
+                   Dim f = UI.Maker("轻型卡拉维尔") ' 2 main sails, 1 stern sail
                    Dim r1 = CInt(f.DG_Pro.Item(5, 1).Value)
                    f.TabControl1.SelectedTab = f.TabPage4
                    f.CB_sail1.Text = "改良纵帆" ' 8/2/1
@@ -49,7 +40,7 @@ Public Class GEquipTests
     <Fact>
     Sub ArmourCountsTheShipsPlatesAndGodPlateIs25()
         UI.Run(Sub()
-                   Dim f = Open("大型福船") ' 3 plates
+                   Dim f = UI.Maker("大型福船") ' 3 plates
                    Dim r6 = CInt(f.DG_Pro.Item(5, 6).Value)
                    f.CB_arm1.Text = "铁装甲" ' 4/-1/-2/-2
                    f.CB_arm3.Text = "铜装甲" ' 3/0/-1/-1
@@ -65,7 +56,7 @@ Public Class GEquipTests
     <Fact>
     Sub ExclusiveSkillTakesAPlanRowAndAddsItsStats()
         UI.Run(Sub()
-                   Dim f = Open("轻型卡拉维尔")
+                   Dim f = UI.Maker("轻型卡拉维尔")
                    Dim r6 = CInt(f.DG_Pro.Item(5, 6).Value)
                    f.DG_formula.CurrentCell = f.DG_formula.Item(3, 2)
                    f.CB_origSkill.Text = "阻止直击" ' 甲 +5

@@ -179,44 +179,28 @@ Public Class LookupATests
         Using b As New Drawing.Bitmap(40, 30)
             b.Save(dir & "LAND002A.JPG", Drawing.Imaging.ImageFormat.Jpeg)
         End Using
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        l.Start()
-        Dim port = CType(l.LocalEndpoint, Net.IPEndPoint).Port
-        l.Stop()
-        Dim serve = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/pichost/serve.py"))
-        Dim host = Process.Start(New ProcessStartInfo("python3", """" & serve & """ " & port) With {.UseShellExecute = False})
-        Dim s = DOL_ShipMaker.My.MySettings.Default
         Try
-            s.mapserverHost = "http://127.0.0.1:" & port & "/"
-            For i = 1 To 50
-                Try
-                    Using New Net.Sockets.TcpClient("127.0.0.1", port)
-                    End Using
-                    Exit For
-                Catch ex As Net.Sockets.SocketException
-                    Threading.Thread.Sleep(100)
-                End Try
-            Next
-            UI.Run(Sub()
-                       UI.Menu().B_land.PerformClick()
-                       Dim f = UI.Forms.F_land
-                       Assert.Equal(4, f.LB_list.Items.Count)
-                       ' Not in landmaps: downloaded into it, then shown.
-                       Assert.True(IO.File.Exists(dir & "LAND001B.JPG"))
-                       Assert.Equal(160, f.PB2.Image.Width)
-                       f.T_search.Text = "伦敦"
-                       Assert.Equal(1, f.LB_list.Items.Count)
-                       Assert.Equal(40, f.PB1.Image.Width)
-                       Assert.Null(f.PB2.Image)
-                       Assert.False(f.L_noPic2.Visible)
-                       f.T_search.Text = "开普敦"
-                       Assert.Equal(160, f.PB1.Image.Width)
-                       Assert.True(f.L_noPic2.Visible)
-                       f.Close()
-                   End Sub)
+            UI.WithHost(Sub(h)
+                            DOL_ShipMaker.My.MySettings.Default.mapserverHost = h
+                            UI.Run(Sub()
+                                       UI.Menu().B_land.PerformClick()
+                                       Dim f = UI.Forms.F_land
+                                       Assert.Equal(4, f.LB_list.Items.Count)
+                                       ' Not in landmaps: downloaded into it, then shown.
+                                       Assert.True(IO.File.Exists(dir & "LAND001B.JPG"))
+                                       Assert.Equal(160, f.PB2.Image.Width)
+                                       f.T_search.Text = "伦敦"
+                                       Assert.Equal(1, f.LB_list.Items.Count)
+                                       Assert.Equal(40, f.PB1.Image.Width)
+                                       Assert.Null(f.PB2.Image)
+                                       Assert.False(f.L_noPic2.Visible)
+                                       f.T_search.Text = "开普敦"
+                                       Assert.Equal(160, f.PB1.Image.Width)
+                                       Assert.True(f.L_noPic2.Visible)
+                                       f.Close()
+                                   End Sub)
+                        End Sub)
         Finally
-            host.Kill()
-            s.Reload()
             IO.Directory.Delete(dir, True)
         End Try
     End Sub

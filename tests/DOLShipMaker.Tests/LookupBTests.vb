@@ -1,4 +1,3 @@
-Imports System.Net
 Imports System.Reflection
 Imports DOL_ShipMaker
 
@@ -46,47 +45,30 @@ Public Class LookupBTests
 
     <Fact>
     Sub PicturesComeFromThePictureHost()
-        Dim l As New Sockets.TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim port = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Dim serve = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/pichost/serve.py"))
-        Dim host = Process.Start(New ProcessStartInfo("python3", """" & serve & """ " & port) With {.UseShellExecute = False})
         Dim s = DOL_ShipMaker.My.MySettings.Default
-        Try
-            For i = 1 To 50
-                Try
-                    Using New Sockets.TcpClient("127.0.0.1", port)
-                    End Using
-                    Exit For
-                Catch ex As Sockets.SocketException
-                    Threading.Thread.Sleep(100)
-                End Try
-            Next
-            s.assetsHost = "http://127.0.0.1:" & port & "/"
-            s.gamedataHost = s.assetsHost
-            UI.Run(Sub()
-                       UI.Menu().B_ass.PerformClick()
-                       Dim a = UI.Forms.F_ass
-                       a.T_assName.Text = "阿尔瓦罗"
-                       Assert.Equal(s.assetsHost & "DOL_ShipMaker/asspic/ass001.png", a.PB1.ImageLocation)
-                       Assert.Equal(96, a.PB1.Image.Width)
-                       Assert.False(a.L_net.Visible)
-                       a.T_assName.Text = "玛丽亚"   ' her portrait is not on the host
-                       Assert.True(a.L_net.Visible)
-                       a.Close()
-                       UI.Menu().B_equip.PerformClick()
-                       Dim e = UI.Forms.F_equip
-                       e.T_search.Text = "圆盾"
-                       Assert.Equal(64, e.PB1.Image.Width)
-                       Assert.False(e.L_net.Visible)
-                       e.T_search.Text = "护身符"
-                       Assert.True(e.L_net.Visible)
-                       e.Close()
-                   End Sub)
-        Finally
-            host.Kill()
-        End Try
+        UI.WithHost(Sub(h)
+                        s.assetsHost = h
+                        s.gamedataHost = s.assetsHost
+                        UI.Run(Sub()
+                                   UI.Menu().B_ass.PerformClick()
+                                   Dim a = UI.Forms.F_ass
+                                   a.T_assName.Text = "阿尔瓦罗"
+                                   Assert.Equal(s.assetsHost & "DOL_ShipMaker/asspic/ass001.png", a.PB1.ImageLocation)
+                                   Assert.Equal(96, a.PB1.Image.Width)
+                                   Assert.False(a.L_net.Visible)
+                                   a.T_assName.Text = "玛丽亚"   ' her portrait is not on the host
+                                   Assert.True(a.L_net.Visible)
+                                   a.Close()
+                                   UI.Menu().B_equip.PerformClick()
+                                   Dim e = UI.Forms.F_equip
+                                   e.T_search.Text = "圆盾"
+                                   Assert.Equal(64, e.PB1.Image.Width)
+                                   Assert.False(e.L_net.Visible)
+                                   e.T_search.Text = "护身符"
+                                   Assert.True(e.L_net.Visible)
+                                   e.Close()
+                               End Sub)
+                    End Sub)
     End Sub
 
     <Fact>

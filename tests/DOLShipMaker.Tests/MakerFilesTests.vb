@@ -1,4 +1,3 @@
-Imports System.Net
 Imports System.Reflection
 Imports DOL_ShipMaker
 
@@ -15,51 +14,14 @@ Public Class MakerFilesTests
         Next
     End Sub
 
-    Private Shared Function OpenMaker() As F_maker
-        UI.Menu().B_maker.PerformClick()
-        Return UI.Forms.F_maker
-    End Function
-
-    Private Shared Sub Choose(f As F_maker, name As String)
-        For i = 0 To f.LB_shiplist.Items.Count - 1
-            If f.LB_shiplist.GetItemText(f.LB_shiplist.Items(i)) = name Then f.LB_shiplist.SelectedIndex = i
-        Next
-    End Sub
-
     Private Shared Function Results(f As F_maker) As String
         Return String.Join(",", Enumerable.Range(0, f.DG_Pro.RowCount).Select(Function(i) f.DG_Pro.Item(5, i).Value))
     End Function
 
-    ' Runs work with the picture/update stand-in serving on a free port; the settings are restored after.
-    Private Shared Sub WithHost(work As Action(Of String))
-        Dim l As New Sockets.TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim port = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Dim serve = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/pichost/serve.py"))
-        Dim host = Process.Start(New ProcessStartInfo("python3", """" & serve & """ " & port) With {.UseShellExecute = False})
-        Try
-            For i = 1 To 50
-                Try
-                    Using New Sockets.TcpClient("127.0.0.1", port)
-                    End Using
-                    Exit For
-                Catch ex As Sockets.SocketException
-                    Threading.Thread.Sleep(100)
-                End Try
-            Next
-            work("http://127.0.0.1:" & port & "/")
-        Finally
-            host.Kill()
-            DOL_ShipMaker.My.MySettings.Default.Reload()
-        End Try
-    End Sub
-
     <Fact>
     Sub SavedPlanOpensToTheSamePlanAndResult()
         UI.Run(Sub()
-                   Dim f = OpenMaker()
-                   Choose(f, "大型福船")
+                   Dim f = UI.Maker("大型福船")
                    f.NUD_rangeNUM.Value = f.NUD_rangeNUM.Maximum
                    f.CB_GLV.SelectedIndex = 2
                    f.Check_hull.Checked = False
@@ -77,7 +39,7 @@ Public Class MakerFilesTests
                    f.新建NToolStripMenuItem.PerformClick()
                    Assert.Equal("", f.DG_formula.Item(3, 0).Value)
                    Assert.Equal("DOL_ShipMaker", f.Text)
-                   Choose(f, "轻型卡拉维尔")
+                   f = UI.Maker("轻型卡拉维尔") ' the same open form, another ship chosen
                    f.openPlan(file)
                    Assert.Equal("大型福船", f.T_name.Text)
                    Assert.Equal(saved, Results(f))
@@ -93,14 +55,14 @@ Public Class MakerFilesTests
     <Fact>
     Sub RecentListKeepsTenAndSurvivesARestart()
         UI.Run(Sub()
-                   Dim f = OpenMaker()
+                   Dim f = UI.Maker()
                    Dim plan = Function(i As Integer) IO.Path.Combine(IO.Path.GetTempPath(), "plan" & i & ".txt")
                    For i = 1 To 11
                        f.savePlan(plan(i))
                    Next
                    f.退出XToolStripMenuItem.PerformClick()
                    Assert.False(f.Visible)
-                   f = OpenMaker()
+                   f = UI.Maker()
                    Dim items = f.filelgoTSMI.DropDownItems.Cast(Of ToolStripItem)()
                    Assert.Equal(10, items.Count(Function(t) t.Available))
                    Assert.Equal(plan(11), items(0).Text)
@@ -116,7 +78,7 @@ Public Class MakerFilesTests
     <Fact>
     Sub CtrlPCopiesAndSavesTheFormImage()
         UI.Run(Sub()
-                   Dim f = OpenMaker()
+                   Dim f = UI.Maker()
                    Clean("截图")
                    Dim shots = IO.Path.Combine(Dir, "截图")
                    GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(Keys.Control Or Keys.P)})
@@ -141,52 +103,51 @@ Public Class MakerFilesTests
     <Fact>
     Sub PicturesDownloadOnlyWhenAutoDownloadIsOn()
         Clean("shippic", "panelpic")
-        WithHost(Sub(h)
-                     DOL_ShipMaker.My.MySettings.Default.picHost = h
-                     UI.Run(Sub()
-                                Dim f = OpenMaker()
-                                Choose(f, "大型福船")
-                                f.CB_autoDLpic.Checked = False
-                                f.CB_paneling.SelectedValue = 3 ' 铁板, p3 is on the host
-                                Assert.True(f.B_getPic.Visible)
-                                f.CB_autoDLpic.Checked = True
-                                f.CB_paneling.SelectedValue = 1
-                                f.CB_paneling.SelectedValue = 3
-                                Assert.False(f.B_getPic.Visible)
-                                Assert.Equal(303, f.PB3.Image.Width)
-                                f.CB_paneling.SelectedValue = 2 ' p2 is not
-                                Assert.True(f.B_getPic.Visible)
-                                f.B_viewPic.PerformClick()
-                                Assert.True(f.PB2.Visible)
-                                Assert.Equal("上传者：示例服-船匠乙", f.L_uper.Text)
-                                GetType(Control).GetMethod("OnMouseLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.B_viewPic, {EventArgs.Empty})
-                                Assert.False(f.PB2.Visible Or f.L_uper.Visible)
-                                f.Close()
-                            End Sub)
-                     Clean("shippic", "panelpic")
-                 End Sub)
+        UI.WithHost(Sub(h)
+                        DOL_ShipMaker.My.MySettings.Default.picHost = h
+                        UI.Run(Sub()
+                                   Dim f = UI.Maker("大型福船")
+                                   f.CB_autoDLpic.Checked = False
+                                   f.CB_paneling.SelectedValue = 3 ' 铁板, p3 is on the host
+                                   Assert.True(f.B_getPic.Visible)
+                                   f.CB_autoDLpic.Checked = True
+                                   f.CB_paneling.SelectedValue = 1
+                                   f.CB_paneling.SelectedValue = 3
+                                   Assert.False(f.B_getPic.Visible)
+                                   Assert.Equal(303, f.PB3.Image.Width)
+                                   f.CB_paneling.SelectedValue = 2 ' p2 is not
+                                   Assert.True(f.B_getPic.Visible)
+                                   f.B_viewPic.PerformClick()
+                                   Assert.True(f.PB2.Visible)
+                                   Assert.Equal("上传者：示例服-船匠乙", f.L_uper.Text)
+                                   GetType(Control).GetMethod("OnMouseLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.B_viewPic, {EventArgs.Empty})
+                                   Assert.False(f.PB2.Visible Or f.L_uper.Visible)
+                                   f.Close()
+                               End Sub)
+                        Clean("shippic", "panelpic")
+                    End Sub)
     End Sub
 
     <Fact>
     Sub UpdateCheckFindsANewerVersionAndRejectsAWrongMD5()
-        WithHost(Sub(h)
-                     DOL_ShipMaker.My.MySettings.Default.updateHost = h
-                     UI.Run(Sub()
-                                Dim f = OpenMaker()
-                                f.Timer1.Stop()
-                                Assert.True(f.checkUpdate())
-                                f.dlUpdate()
-                                f.Timer2.Stop()
-                                Dim t = Now
-                                Do While f.webClient.IsBusy And (Now - t).TotalSeconds < 10
-                                    Application.DoEvents()
-                                Loop
-                                Assert.True(f.upFileOK())
-                                IO.File.AppendAllText(IO.Path.Combine(Dir, "update", "update_1.1.0.zip"), "x")
-                                Assert.False(f.upFileOK())
-                                f.Close()
-                            End Sub)
-                     Clean("update")
-                 End Sub)
+        UI.WithHost(Sub(h)
+                        DOL_ShipMaker.My.MySettings.Default.updateHost = h
+                        UI.Run(Sub()
+                                   Dim f = UI.Maker()
+                                   f.Timer1.Stop()
+                                   Assert.True(f.checkUpdate())
+                                   f.dlUpdate()
+                                   f.Timer2.Stop()
+                                   Dim t = Now
+                                   Do While f.webClient.IsBusy And (Now - t).TotalSeconds < 10
+                                       Application.DoEvents()
+                                   Loop
+                                   Assert.True(f.upFileOK())
+                                   IO.File.AppendAllText(IO.Path.Combine(Dir, "update", "update_1.1.0.zip"), "x")
+                                   Assert.False(f.upFileOK())
+                                   f.Close()
+                               End Sub)
+                        Clean("update")
+                    End Sub)
     End Sub
 End Class

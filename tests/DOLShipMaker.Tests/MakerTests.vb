@@ -2,23 +2,11 @@ Imports System.Reflection
 Imports DOL_ShipMaker
 
 Public Class MakerTests
-    Private Shared Function OpenMaker() As F_maker
-        UI.Menu().B_maker.PerformClick()
-        Return UI.Forms.F_maker
-    End Function
-
-    Private Shared Sub Choose(f As F_maker, name As String)
-        For i = 0 To f.LB_shiplist.Items.Count - 1
-            If f.LB_shiplist.GetItemText(f.LB_shiplist.Items(i)) = name Then f.LB_shiplist.SelectedIndex = i
-        Next
-        Assert.Equal(name, f.T_name.Text)
-    End Sub
-
     <Fact>
     Sub ChosenShipShowsItsStatsAndHoldBounds()
         UI.Run(Sub()
-                   Dim f = OpenMaker()
-                   Choose(f, "大型福船")
+                   Dim f = UI.Maker("大型福船")
+                   Assert.Equal("大型福船", f.T_name.Text)
                    ' 耐 650 + default plating 柚木板 15 + FS hull 东亚大型船体 30.
                    Assert.Equal(695, CInt(f.DG_Pro.Item(1, 0).Value))
                    ' 总仓 900 at 造船R 20: 900*0.75 to 900*1.25; cabin 40 (必要船员) to 180, cargo 900-180-60.
@@ -35,7 +23,7 @@ Public Class MakerTests
     <Fact>
     Sub FilterBoxesAndSearchRemoveShips()
         UI.Run(Sub()
-                   Dim f = OpenMaker()
+                   Dim f = UI.Maker()
                    Assert.Equal(4, f.ShipBindingSource.Count) ' 有效性=0 is never listed
                    f.CB_isCombined.Checked = False
                    Assert.Equal(3, f.ShipBindingSource.Count)
@@ -52,8 +40,7 @@ Public Class MakerTests
     <Fact>
     Sub PenaltyAndCorrectionChangeTheResult()
         UI.Run(Sub()
-                   Dim f = OpenMaker()
-                   Choose(f, "轻型卡拉维尔")
+                   Dim f = UI.Maker("轻型卡拉维尔")
                    Dim r0 = CInt(f.DG_Pro.Item(5, 1).Value)
                    ' 125 of 100 is 25%, 5 over 造船R 20: 纵 -25, and 转 12 takes punish row 7, column 25.
                    f.NUD_rangeNUM.Value = f.NUD_rangeNUM.Maximum
@@ -71,8 +58,7 @@ Public Class MakerTests
     <Fact>
     Sub CultureListsTheCitiesDevelopedEnough()
         UI.Run(Sub()
-                   Dim f = OpenMaker()
-                   Choose(f, "加莱赛战船")
+                   Dim f = UI.Maker("加莱赛战船")
                    f.CB_culture.SelectedItem = "伊比利亚" ' 里斯本 1200 ≥ 1000; 塞维利亚 900 is not
                    Assert.Equal(1, f.LB_city.Items.Count)
                    Assert.Equal("里斯本", f.LB_city.Text)
@@ -83,7 +69,7 @@ Public Class MakerTests
     <Fact>
     Sub HullDoubleClickSearchesTheMakerList()
         UI.Run(Sub()
-                   Dim f = OpenMaker()
+                   Dim f = UI.Maker()
                    UI.Menu().B_hull.PerformClick()
                    Dim h = UI.Forms.F_hull
                    h.LB_hull.SelectedItem = "大型二层桨船"

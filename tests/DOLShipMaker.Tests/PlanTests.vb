@@ -2,15 +2,6 @@ Imports System.Reflection
 Imports DOL_ShipMaker
 
 Public Class PlanTests
-    Private Shared Function OpenMaker(name As String) As F_maker
-        UI.Menu().B_maker.PerformClick()
-        Dim f = UI.Forms.F_maker
-        For i = 0 To f.LB_shiplist.Items.Count - 1
-            If f.LB_shiplist.GetItemText(f.LB_shiplist.Items(i)) = name Then f.LB_shiplist.SelectedIndex = i
-        Next
-        Return f
-    End Function
-
     ' Raises a control's event as a click or a key press does.
     Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
         Dim t As Type = If(TypeOf c Is Form, GetType(Control), GetType(DataGridView))
@@ -38,7 +29,7 @@ Public Class PlanTests
     <Fact>
     Sub FittingAPartAddsItsRangeAndUntickingTakesItOff()
         UI.Run(Sub()
-                   Dim f = OpenMaker("轻型卡拉维尔")
+                   Dim f = UI.Maker("轻型卡拉维尔")
                    Assert.Equal("3~5", f.DG_Part.Item(2, 0).Value) ' 纵帆帆布: 纵 3~5
                    Assert.Equal(2, f.DG_part2.RowCount) ' 炮门 family
                    Dim r0 = CInt(f.DG_Pro.Item(5, 1).Value)
@@ -57,7 +48,7 @@ Public Class PlanTests
     <Fact>
     Sub MovingARowDownTakesItsPartsAndTick()
         UI.Run(Sub()
-                   Dim f = OpenMaker("轻型卡拉维尔")
+                   Dim f = UI.Maker("轻型卡拉维尔")
                    Fit(f, f.DG_Part, "纵帆帆布", 0)
                    f.DG_formula.Item(1, 1).Value = False
                    Raise(f.DG_formula, "OnCellContentClick", New DataGridViewCellEventArgs(1, 1))
@@ -78,7 +69,7 @@ Public Class PlanTests
     <Fact>
     Sub CutThenPasteKeyMovesAPartWithinItsFamily()
         UI.Run(Sub()
-                   Dim f = OpenMaker("轻型卡拉维尔")
+                   Dim f = UI.Maker("轻型卡拉维尔")
                    Fit(f, f.DG_part2, "防浪板", 0)
                    Dim r5 = f.DG_Pro.Item(5, 5).Value
                    f.DG_formula.CurrentCell = f.DG_formula.Item(4, 0)
@@ -100,7 +91,7 @@ Public Class PlanTests
     <Fact>
     Sub UndoThenRedoReturnsToTheSamePlan()
         UI.Run(Sub()
-                   Dim f = OpenMaker("轻型卡拉维尔")
+                   Dim f = UI.Maker("轻型卡拉维尔")
                    Dim empty = Plan(f)
                    Fit(f, f.DG_Part, "纵帆帆布", 0)
                    Fit(f, f.DG_part3, "装甲板", 0)
@@ -124,7 +115,7 @@ Public Class PlanTests
     <Fact>
     Sub TallyCountsAPartUsedTwiceAsTwo()
         UI.Run(Sub()
-                   Dim f = OpenMaker("大型福船")
+                   Dim f = UI.Maker("大型福船")
                    Fit(f, f.DG_Part, "纵帆帆布", 0)
                    Fit(f, f.DG_Part, "纵帆帆布", 1)
                    Fit(f, f.DG_part2, "防浪板", 1)
@@ -140,11 +131,11 @@ Public Class PlanTests
     <Fact>
     Sub TwoShipsSideBySide()
         UI.Run(Sub()
-                   Dim f = OpenMaker("轻型卡拉维尔")
+                   Dim f = UI.Maker("轻型卡拉维尔")
                    Dim a = f.DG_Pro.Item(5, 0).Value
                    f.TabControl1.SelectedTab = f.TabPage6
                    f.B_AddA.PerformClick()
-                   f = OpenMaker("大型福船")
+                   f = UI.Maker("大型福船")
                    f.B_AddB.PerformClick()
                    Dim c = CType(f.Controls.Find("DG_contrast", True)(0), DataGridView)
                    Assert.Equal("轻型卡拉维尔", c.Item(1, 0).Value)

@@ -48,4 +48,41 @@ Friend Module UI
         If Not Forms.F_menu.Visible Then Forms.F_menu.Show()
         Return Forms.F_menu
     End Function
+
+    ' Opens F_maker from the menu; with ship, selects that ship in the list.
+    Public Function Maker(Optional ship As String = Nothing) As F_maker
+        Menu().B_maker.PerformClick()
+        Dim f = Forms.F_maker
+        If ship IsNot Nothing Then
+            For i = 0 To f.LB_shiplist.Items.Count - 1
+                If f.LB_shiplist.GetItemText(f.LB_shiplist.Items(i)) = ship Then f.LB_shiplist.SelectedIndex = i
+            Next
+        End If
+        Return f
+    End Function
+
+    ' Runs work with the picture/update stand-in serving on a free port; the settings are restored after.
+    Public Sub WithHost(work As Action(Of String))
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Dim port = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+        Dim serve = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/pichost/serve.py"))
+        Dim host = Process.Start(New ProcessStartInfo("python3", """" & serve & """ " & port) With {.UseShellExecute = False})
+        Try
+            For i = 1 To 50
+                Try
+                    Using New Net.Sockets.TcpClient("127.0.0.1", port)
+                    End Using
+                    Exit For
+                Catch ex As Net.Sockets.SocketException
+                    Thread.Sleep(100)
+                End Try
+            Next
+            work("http://127.0.0.1:" & port & "/")
+        Finally
+            host.Kill()
+            DOL_ShipMaker.My.MySettings.Default.Reload()
+        End Try
+    End Sub
 End Module
