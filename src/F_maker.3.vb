@@ -257,7 +257,7 @@ Partial Public Class F_maker
         Next
         DG_partCount.Rows.Clear()
         For i = 0 To count.Length - 1
-            If count(i) > 0 Then DG_partCount.Rows.Add(ShipDataSet.part.Rows(i).Item(Lang), count(i))
+            If count(i) > 0 Then DG_partCount.Rows(DG_partCount.Rows.Add(ShipDataSet.part.Rows(i).Item(Lang), count(i))).Tag = i + 1
         Next
     End Sub
 
@@ -265,7 +265,11 @@ Partial Public Class F_maker
     Private Sub 查询配方ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 查询配方ToolStripMenuItem.Click
         If DG_formula.CurrentCell Is Nothing OrElse DG_formula.CurrentCell.ColumnIndex < 3 Then Return
         Dim id As Int64 = partIDs(DG_formula.CurrentCell.ColumnIndex - 3, DG_formula.CurrentCell.RowIndex)
-        If id = 0 Then Return
+        If id > 0 Then showRecipe(id)
+    End Sub
+
+    '显示配件的配方
+    Sub showRecipe(ByVal id As Int64)
         Dim rows() As DataRow = ShipDataSet.formula.Select("partID=" & id)
         If rows.Length = 0 Then Return
         Dim row As DataRow = rows(0)

@@ -20,6 +20,8 @@ Partial Public Class F_maker
         CB_origSkill.SelectedIndex = 0  '专用技能也占配方的一行
         ReDim Rec(4, 0)
         recLocation = 0
+        isCopy = False
+        isCut = False
         shipName = ""
         Me.Text = fTitle
         calculateResults()
@@ -122,7 +124,7 @@ Partial Public Class F_maker
 
     '最近的文件:保存在程序目录的fileLog.txt,最多10个
     Sub readFileLog()
-        Dim path As String = Application.StartupPath & "\fileLog.txt"
+        Dim path As String = AppDomain.CurrentDomain.BaseDirectory & "\fileLog.txt"
         If FileTrue(path) Then
             Dim lines() As String = IO.File.ReadAllLines(path)
             Dim i As Integer
@@ -141,7 +143,7 @@ Partial Public Class F_maker
         For i = 0 To 9
             fileLog(i) = list(i)
         Next
-        IO.File.WriteAllLines(Application.StartupPath & "\fileLog.txt", fileLog)
+        IO.File.WriteAllLines(AppDomain.CurrentDomain.BaseDirectory & "\fileLog.txt", fileLog)
         showFileLog()
     End Sub
 
@@ -175,7 +177,7 @@ Partial Public Class F_maker
     Private Sub 截图并保存ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 截图并保存ToolStripMenuItem.Click
         Dim img As Bitmap = formImage()
         Clipboard.SetImage(img)
-        Dim file As String = Application.StartupPath & "\截图\" & T_name.Text & Format(Now, "_yyyyMMdd_HHmmss") & ".png"
+        Dim file As String = AppDomain.CurrentDomain.BaseDirectory & "\截图\" & T_name.Text & Format(Now, "_yyyyMMdd_HHmmss") & ".png"
         CreateDirtory(file)
         Using fs As New IO.FileStream(file, IO.FileMode.Create)
             img.Save(fs, Imaging.ImageFormat.Png)
@@ -207,16 +209,16 @@ Partial Public Class F_maker
 
     '帮助:随程序的文本
     Private Sub 使用说明MToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 使用说明MToolStripMenuItem.Click
-        MsgBox(IO.File.ReadAllText(Application.StartupPath & "\使用说明.txt"), , "使用说明")
+        MsgBox(IO.File.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "\使用说明.txt"), , "使用说明")
     End Sub
 
     Private Sub 更新履历LToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 更新履历LToolStripMenuItem.Click
-        MsgBox(IO.File.ReadAllText(Application.StartupPath & "\更新履历.txt"), , "更新履历")
+        MsgBox(IO.File.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "\更新履历.txt"), , "更新履历")
     End Sub
 
     '图片:程序目录下的文件夹里没有时,勾选自动下载则从图片服务器下载
     Function getPic(ByVal folder As String, ByVal pic As String, ByVal pb As PictureBox) As Boolean
-        saveFileName = Application.StartupPath & "\" & folder & "\" & pic & ".jpg"
+        saveFileName = AppDomain.CurrentDomain.BaseDirectory & "\" & folder & "\" & pic & ".jpg"
         dlUrl = My.Settings.picHost & "DOL_ShipMaker/" & folder & "/" & pic & ".jpg"
         If FileTrue(saveFileName) = False And CB_autoDLpic.Checked = True Then
             Try
@@ -281,7 +283,7 @@ Partial Public Class F_maker
     Function checkUpdate() As Boolean
         XmlFileName = "update.xml"
         XmlFileUrl = My.Settings.updateHost & "DOL_ShipMaker/update/" & XmlFileName
-        XmlFilePath = Application.StartupPath & "\update\" & XmlFileName
+        XmlFilePath = AppDomain.CurrentDomain.BaseDirectory & "\update\" & XmlFileName
         CreateDirtory(XmlFilePath)
         Try
             webClient.DownloadFile(XmlFileUrl, XmlFilePath)
@@ -297,7 +299,7 @@ Partial Public Class F_maker
         upFileMD5 = xml.SelectSingleNode("update/md5").InnerText
         verInto = xml.SelectSingleNode("update/info").InnerText
         upFileUrl = My.Settings.updateHost & "DOL_ShipMaker/update/" & upFileName
-        upFilePath = Application.StartupPath & "\update\" & upFileName
+        upFilePath = AppDomain.CurrentDomain.BaseDirectory & "\update\" & upFileName
         isNewVer = New Version(verNew) > My.Application.Info.Version
         Return isNewVer
     End Function

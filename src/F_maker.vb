@@ -176,7 +176,7 @@ Partial Public Class F_maker
         '有效果图的装材
         ReDim panelPicState(ShipDataSet.paneling.Rows.Count - 1)
         For i = 0 To ShipDataSet.paneling.Rows.Count - 1
-            panelPicState(i) = IO.File.Exists(Application.StartupPath & "\panelpic\" & ShipDataSet.paneling.Rows(i).Item("pic") & ".jpg")
+            panelPicState(i) = IO.File.Exists(AppDomain.CurrentDomain.BaseDirectory & "\panelpic\" & ShipDataSet.paneling.Rows(i).Item("pic") & ".jpg")
         Next
 
         changeLang(Lang)
@@ -200,7 +200,7 @@ Partial Public Class F_maker
         Next
         isViewLimit = CB_viewLimit.Checked
         '配方文件夹,最近的文件,标题,更新检查
-        forlumaPath = Application.StartupPath & "\formula\"
+        forlumaPath = AppDomain.CurrentDomain.BaseDirectory & "\formula\"
         CreateDirtory(forlumaPath)
         fTitle = Me.Text
         readFileLog()
@@ -572,18 +572,9 @@ Partial Public Class F_maker
 
     '船材统计中双击查看配方
     Private Sub DG_partCount_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+        ' Each tallied row keeps its part ID in Tag.
         If e.RowIndex < 0 Then Return
-        Dim name As String = DG_partCount.Item(0, e.RowIndex).Value & ""
-        Dim part() As DataRow = ShipDataSet.part.Select(Lang & "='" & name.Replace("'", "''") & "'")
-        If part.Length = 0 Then Return
-        Dim rows() As DataRow = ShipDataSet.formula.Select("partID=" & part(0).Item("ID"))
-        If rows.Length = 0 Then Return
-        Dim row As DataRow = rows(0)
-        Dim str As String = name & "：" & row("材料名字1") & row("材料数量1") & " + " & row("材料名字2") & row("材料数量2") & " + " & row("材料名字3") & row("材料数量3")
-        If IsDBNull(row("材料名字4")) = False Then
-            str &= " + " & row("材料名字4") & row("材料数量4")
-        End If
-        MsgBox(str, , "船材配方")
+        showRecipe(DG_partCount.Rows(e.RowIndex).Tag)
     End Sub
 
 End Class

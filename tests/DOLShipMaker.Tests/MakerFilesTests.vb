@@ -2,9 +2,9 @@ Imports System.Reflection
 Imports DOL_ShipMaker
 
 Public Class MakerFilesTests
-    ' The program writes beside the entry exe (Application.StartupPath; in a test run the test host's
-    ' folder), so each test removes what it made there.
-    Private Shared ReadOnly Dir As String = Application.StartupPath
+    ' F_maker writes beside the program (the AppDomain's base folder; in a test run the tests' output
+    ' folder), and each test removes what it made there.
+    Private Shared ReadOnly Dir As String = AppDomain.CurrentDomain.BaseDirectory
 
     Private Shared Sub Clean(ParamArray names() As String)
         For Each n In names
