@@ -35,7 +35,7 @@ Public Class F_Alchemy
             myFilter = myFilter & "成品 LIKE '%" & T_search.Text.Replace("'", "''") & "%'"
         End If
         ' An empty filter shows every row.
-        AlchemyBindingSource.Filter = myFilter
+        setFilter(AlchemyBindingSource, myFilter)
     End Sub
 
     ' CellDoubleClick: Mono never raises CellContentDoubleClick for a mouse double-click.

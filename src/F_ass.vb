@@ -22,7 +22,7 @@ Public Class F_ass
         If AssistantBindingSource.Count < 1 Then
             ' With no matching assistant, this filter stops the skill grid from showing the
             ' previous assistant's skills.
-            AssSkillBindingSource.Filter = "副官ID=0"
+            setFilter(AssSkillBindingSource, "副官ID=0")
         Else
             AssSkillBindingSource.Filter = "副官ID=" & AssistantBindingSource.Current.row("ID")
         End If
@@ -47,8 +47,7 @@ Public Class F_ass
                 str = str & "and 城市 like '%" & CB_city.Text & "%'"
             End If
         End If
-        AssistantBindingSource.Filter = str
-        AssistantBindingSource.Sort = "ID"
+        setFilter(AssistantBindingSource, str, "ID")
     End Sub
 
 
@@ -86,7 +85,7 @@ Public Class F_ass
 
     Private Sub AssSkillBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles AssSkillBindingSource.CurrentChanged
         If AssSkillBindingSource.Count < 1 Then
-            SkillBindingSource.Filter = "ID=0"
+            setFilter(SkillBindingSource, "ID=0")
         Else
             SkillBindingSource.Filter = "ID=" & AssSkillBindingSource.Current.row("技能ID")
         End If

@@ -38,7 +38,7 @@ Public Class F_crewequip
         If CB_Type3.SelectedIndex > 0 Then str &= " and 类型3='" & CB_Type3.Text & "'"
         If CB_crewEquipSkill.SelectedIndex > 0 Then str &= " and 所需技能='" & CB_crewEquipSkill.Text & "'"
         If Not T_search.Text = "" Then str &= " and " & Lang & " like '%" & EscapeLike(T_search.Text) & "%'"
-        crewEquipBindingSource.Filter = str & " and " & Lang & "<>'※'"
+        setFilter(crewEquipBindingSource, str & " and " & Lang & "<>'※'")
     End Sub
 
     ''' <summary>

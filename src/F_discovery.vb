@@ -51,7 +51,7 @@ Public Class F_discovery
             str += " and " & Lang & " like '%" & T_search.Text.Replace("'", "''") & "%'"
         End If
         ' Rows whose name in the current language is '※' are always hidden.
-        DiscoveryBindingSource.Filter = str & " and " & Lang & "<>'※'"
+        setFilter(DiscoveryBindingSource, str & " and " & Lang & "<>'※'")
         GB_nameList.Text = "查询结果:" & DiscoveryBindingSource.Count.ToString
     End Sub
 

@@ -86,7 +86,7 @@ Public Class F_equip
             End If
 
         End If
-        EquipBindingSource.Filter = filterStr
+        setFilter(EquipBindingSource, filterStr)
         T_num.Text = EquipBindingSource.Count
     End Sub
 
@@ -110,6 +110,12 @@ Public Class F_equip
     End Function
 
     Private Sub EquipBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles EquipBindingSource.CurrentChanged
+        If EquipBindingSource.Count < 1 Then
+            ' With nothing found, the previous equipment's sources and picture are cleared.
+            EquipSourceBindingSource.Filter = "equipID=''"
+            PB1.Image = Nothing
+            Exit Sub
+        End If
         EquipSourceBindingSource.Filter = "equipID=" & EquipBindingSource.Current("ID")
         viewPic_S()
     End Sub

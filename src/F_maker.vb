@@ -254,16 +254,15 @@ Partial Public Class F_maker
             If IsNumeric(TB_search.Text) Then find &= " or 抽奖NO=" & Val(TB_search.Text)  '抽奖NO
             str &= " and (" & find & ")"
         End If
-        ShipBindingSource.Filter = str
         ' The combo text is the column name; 名称 is the name in the current language. Stats sort
         ' from the largest.
+        Dim sort As String = CB_order.Text & " ASC"
         If CB_order.SelectedIndex <= 0 Then
-            ShipBindingSource.Sort = Lang & " ASC"
+            sort = Lang & " ASC"
         ElseIf CB_order.SelectedIndex >= 4 And CB_order.SelectedIndex <= 13 Then
-            ShipBindingSource.Sort = CB_order.Text & " DESC"
-        Else
-            ShipBindingSource.Sort = CB_order.Text & " ASC"
+            sort = CB_order.Text & " DESC"
         End If
+        setFilter(ShipBindingSource, str, sort)
     End Sub
 
     Private Sub shipFilter_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_LV1.ValueChanged, NUD_LV2.ValueChanged, NUD_LV3.ValueChanged, CB_isLight.CheckedChanged, CB_isStandard.CheckedChanged, CB_isHeavy.CheckedChanged, CB_isAdventure.CheckedChanged, CB_isTrade.CheckedChanged, CB_isBattle.CheckedChanged, CB_isSail.CheckedChanged, CB_isCombined.CheckedChanged, CB_isNC.CheckedChanged, CB_noNC.CheckedChanged, CB_findSkill1.SelectedIndexChanged, CB_findSkill2.SelectedIndexChanged, CB_order.SelectedIndexChanged, TB_search.TextChanged
@@ -363,7 +362,7 @@ Partial Public Class F_maker
         Next
 
         '装材,FS造船,船体
-        FsShipBindingSource.Filter = "船ID=" & row("ID")
+        setFilter(FsShipBindingSource, "船ID=" & row("ID"))
         CB_paneling.SelectedValue = row("初始材质")
         setPaneling()
         setHull()

@@ -23,7 +23,7 @@ Public Class F_pet
             ' clears the filter.
             str = "中文 like '%" & Replace(T_assName.Text, "'", "''") & "%'"
         End If
-        petBindingSource.Filter = str
+        setFilter(petBindingSource, str)
     End Sub
 
     Private Sub T_skill_TextChanged(sender As Object, e As EventArgs) Handles T_skill.TextChanged

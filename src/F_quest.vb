@@ -61,7 +61,7 @@ Public Class F_quest
             ' to that rank, and alone it adds nothing.
             str &= " and 需要技能 like '%" & CB_skill.Text & "(" & If(CB_skillLV.SelectedIndex > 0, CB_skillLV.Text & ")", "") & "%'"
         End If
-        QuestBindingSource.Filter = str
+        setFilter(QuestBindingSource, str)
         GB_list.Text = "查询结果:" & QuestBindingSource.Count.ToString
     End Sub
 

@@ -43,7 +43,7 @@ Public Class F_star
             End If
         End If
 
-        Me.starBindingSource.Filter = Filter
+        setFilter(Me.starBindingSource, Filter)
     End Sub
 
     Private Sub DGV_starSurvey_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DGV_starSurvey.CellMouseDoubleClick

@@ -8,6 +8,25 @@ Module pub
         g.Columns.Remove(c)
         g.Columns.Insert(i, c)
     End Sub
+    ' Mono's CurrencyManager, on a list reset, pushes the row at the old position to the bound
+    ' controls before it moves the position into the new list. When a Filter leaves fewer rows
+    ' than that position, the push throws (DataView swallows it): the list keeps its old rows,
+    ' position and details, and the next click on it throws. Mono also raises no CurrentChanged
+    ' when the list empties, and a bound ListBox loses its highlight on every reset. setFilter
+    ' resets the list with the bindings suspended, then brings the bound controls, the
+    ' CurrentChanged handlers and the highlight up to date. A sort, when given, is set with it.
+    Public Sub setFilter(ByVal bs As BindingSource, ByVal filter As String, Optional ByVal sort As String = Nothing)
+        bs.SuspendBinding()
+        bs.Filter = filter
+        If sort IsNot Nothing Then bs.Sort = sort
+        bs.ResumeBinding()
+        For Each b As Binding In bs.CurrencyManager.Bindings
+            If bs.Count = 0 Then b.Control.Text = "" Else b.ReadValue()
+        Next
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        If bs.Count = 0 Then GetType(BindingSource).GetMethod("OnCurrentChanged", flags).Invoke(bs, {EventArgs.Empty})
+        GetType(CurrencyManager).GetMethod("OnPositionChanged", flags).Invoke(bs.CurrencyManager, {EventArgs.Empty})
+    End Sub
     Public Sub CreateDirtory(ByVal path As String)
         If System.IO.File.Exists(path) = False Then
             Dim parts() As String = path.Split("\")

@@ -38,6 +38,21 @@ Public Class MakerTests
     End Sub
 
     <Fact>
+    Sub SearchFromALowerShipShowsTheFoundShipsAndTheListWorks()
+        UI.Run(Sub()
+                   Dim f = UI.Maker("轻型卡拉维尔") ' 4th of 4
+                   f.TB_search.Text = "DXFC"
+                   Assert.Equal(1, f.LB_shiplist.Items.Count)
+                   Assert.Equal(0, f.LB_shiplist.SelectedIndex)
+                   Assert.Equal("大型福船", f.T_name.Text)
+                   f.TB_search.Text = ""
+                   f.LB_shiplist.SelectedIndex = 2
+                   Assert.Equal(f.LB_shiplist.Text, f.T_name.Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub PenaltyAndCorrectionChangeTheResult()
         UI.Run(Sub()
                    Dim f = UI.Maker("轻型卡拉维尔")

@@ -111,6 +111,22 @@ Public Class QuestTests
     End Sub
 
     <Fact>
+    Sub DiscoverySearchThatFindsNothingClearsTheDetails()
+        UI.Run(Sub()
+                   UI.Menu().B_discovery.PerformClick()
+                   Dim f = UI.Forms.F_discovery
+                   f.LB_list.Text = "海盗的金币"
+                   Assert.NotEqual("", f.L_map.Text)
+                   f.T_search.Text = "zzz"
+                   Assert.Equal("查询结果:0", f.GB_nameList.Text)
+                   Assert.Equal("", f.L_name.Text)
+                   Assert.Equal("", f.L_map.Text)
+                   Assert.Equal("", f.L_LV.Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub DiscoveryTypesAfter15SkipId16()
         UI.Run(Sub()
                    UI.Menu().B_discovery.PerformClick()
