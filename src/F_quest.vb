@@ -35,6 +35,10 @@ Public Class F_quest
     End Sub
 
     Private Sub T_searchName_TextChanged(sender As Object, e As EventArgs) Handles T_searchName.TextChanged, T_searchFinding.TextChanged, T_getTool.TextChanged, CB_type.SelectedIndexChanged, CB_type2.SelectedIndexChanged, CB_city.SelectedIndexChanged, CB_star.SelectedIndexChanged, CB_findingType.SelectedIndexChanged, CB_skill.SelectedIndexChanged, CB_skillLV.SelectedIndexChanged
+        ' The tool search (F_work's link) empties the name box, so F_pet's and F_star's links set it anew, and a
+        ' search text or choice set after it, by a link or by hand, replaces it.
+        If sender Is T_getTool AndAlso T_getTool.Text <> "" Then T_searchName.Text = ""
+        If sender IsNot T_getTool AndAlso sender.Text <> "" Then T_getTool.Text = ""
         changeFilter()
     End Sub
 
@@ -50,7 +54,6 @@ Public Class F_quest
             Dim s As String = T_searchFinding.Text.Replace("'", "''")
             str &= " and (发现物 like '%" & s & "%' or " & FindingColumn() & " like '%" & s & "%')"
         End If
-        If T_getTool.Text <> "" Then str &= " and 获得道具 like '%" & T_getTool.Text.Replace("'", "''") & "%'"
         If CB_type.SelectedIndex > 0 Then str &= " and 分类='" & CB_type.Text & "'"
         If CB_type2.SelectedIndex > 0 Then str &= " and 类别='" & CB_type2.Text & "'"
         If CB_city.SelectedIndex > 0 Then str &= " and 委托地点='" & CB_city.Text & "'"
@@ -61,6 +64,8 @@ Public Class F_quest
             ' to that rank, and alone it adds nothing.
             str &= " and 需要技能 like '%" & CB_skill.Text & "(" & If(CB_skillLV.SelectedIndex > 0, CB_skillLV.Text & ")", "") & "%'"
         End If
+        ' F_work's link sets only T_getTool, which no caller's reset clears: it searches on its own.
+        If T_getTool.Text <> "" Then str = "有效性=1 and 获得道具 like '%" & T_getTool.Text.Replace("'", "''") & "%'"
         QuestBindingSource.Filter = str
         GB_list.Text = "查询结果:" & QuestBindingSource.Count.ToString
     End Sub

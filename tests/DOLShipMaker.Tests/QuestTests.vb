@@ -228,6 +228,24 @@ Public Class QuestTests
     End Sub
 
     <Fact>
+    Sub LinksIntoAnOpenQuestFormFindTheirQuestWhateverCameBefore()
+        UI.Run(Sub()
+                   UI.Menu().B_pet.PerformClick()
+                   UI.Menu().B_work.PerformClick()
+                   Dim p = UI.Forms.F_pet, w = UI.Forms.F_work
+                   ' F_quest stays open from link to link, as a user leaves it: 海鸥's quest by name, then 考古学者's by tool.
+                   DoubleClick(p.DGV_pet, 0)
+                   DoubleClick(w.DGV_work, 0)
+                   Assert.Equal("查询结果:1", UI.Forms.F_quest.GB_list.Text)
+                   Assert.Equal("考古学者的工具", Cell(UI.Forms.F_quest.DGV_quest, 0))
+                   DoubleClick(p.DGV_pet, 0)
+                   Assert.Equal("驯服海鸟", Quests(UI.Forms.F_quest))
+                   p.Close()
+                   w.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub StarSurveysOpenQuestOrMap()
         UI.Run(Sub()
                    UI.Menu().B_star.PerformClick()
