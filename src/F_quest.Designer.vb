@@ -272,7 +272,7 @@ Partial Class F_quest
         '
         Me.CB_skill.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.CB_skill.FormattingEnabled = True
-        Me.CB_skill.Items.AddRange(New Object() {"无", "考古学", "地理学", "宗教学", "生物学", "财宝鉴定", "美术", "天文学", "搜索", "视认", "开锁", "钓鱼", "驯养", "语言学", "保管", "炮术", "剑术"})
+        Me.CB_skill.Items.AddRange(New Object() {"无", "考古学", "地理学", "宗教学", "生物学", "财宝鉴定", "美术", "天文学", "搜索", "视认", "开锁", "钓鱼", "驯养", "语言学", "保管", "会计", "炮术", "剑术"})
         Me.CB_skill.Location = New System.Drawing.Point(110, 366)
         Me.CB_skill.Name = "CB_skill"
         Me.CB_skill.Size = New System.Drawing.Size(170, 32)
