@@ -1002,7 +1002,8 @@ Public Class F_world
                 A_byte = Asc(Strings.Left(TB_search.Text, 1))
                 ' If the first character is in ASCII 65..122, the 缩写 column is searched by
                 ' uppercase prefix, or the current language column (EN names) by substring.
-                ' Anything else matches a substring of the current language column.
+                ' Anything else matches a substring of the current language column or of 中文, because
+                ' other forms (F_album, F_Goods) send the Chinese name whatever the language.
                 If A_byte >= 65 And A_byte <= 122 Then
 
 
@@ -1010,7 +1011,7 @@ Public Class F_world
 
                 Else
 
-                    Me.CityBindingSource.Filter = Lang & " like '%" & EscapeLike(TB_search.Text) & "%'"
+                    Me.CityBindingSource.Filter = "中文 like '%" & EscapeLike(TB_search.Text) & "%' or " & Lang & " like '%" & EscapeLike(TB_search.Text) & "%'"
                 End If
                 ' Draws only the listed cities; the list's change centred the first before, and
                 ' centring again puts back the marker this redraw wiped.

@@ -147,6 +147,25 @@ Public Class LookupATests
     End Sub
 
     <Fact>
+    Sub AlbumCityLinkFindsTheCityInEN()
+        UI.Run(Sub()
+                   UI.Menu().B_album.PerformClick()
+                   Dim f = UI.Forms.F_album
+                   UI.Menu().CB_Lang.SelectedIndex = 3
+                   Try
+                       ' The link sends the Chinese name whatever the language.
+                       Raise(f.L_city, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.L_city.Links(0)))
+                       Dim w = UI.Forms.F_world
+                       Assert.Equal({"Lisbon"}, w.LB_name.Items.Cast(Of Object).Select(Function(i) w.LB_name.GetItemText(i)))
+                   Finally
+                       UI.Menu().CB_Lang.SelectedIndex = 0
+                       UI.Forms.F_world.Close()
+                       f.Close()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub RecipesBySkillProductBookAndMaterialWithSources()
         UI.Run(Sub()
                    UI.Menu().B_book.PerformClick()
