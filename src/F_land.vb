@@ -74,7 +74,7 @@ Public Class F_land
                     Else
                         L_noPic2.Visible = True
                     End If
-                ElseIf InStr(ex.Message, "www") Then
+                ElseIf TypeOf ex Is Net.WebException AndAlso CType(ex, Net.WebException).Response Is Nothing Then
                     MsgBox("您当前处于离线状态，无法下载查看图片。")
                 Else
                     MsgBox(ex.Message)
