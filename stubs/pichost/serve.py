@@ -1,7 +1,8 @@
-# Stand-in for the picture hosts the program loads pictures from (assets host, game-data host, ...),
-# which can't be had here. Serves the folder files/ beside this script over HTTP on 127.0.0.1;
-# files/ holds blank placeholder pictures in the paths the program requests. Point the My.Settings
-# host addresses (e.g. assetsHost, gamedataHost) at http://127.0.0.1:<port>/.
+# Stand-in for the picture hosts the program loads pictures from (assets host, game-data host, ...)
+# and for the update host F_maker reads update/update.xml and the update file from, which can't be had
+# here. Serves the folder files/ beside this script over HTTP on 127.0.0.1; files/ holds blank
+# placeholder pictures and the update files in the paths the program requests. Point the My.Settings
+# host addresses (assetsHost, gamedataHost, mapserverHost, picHost, updateHost) at http://127.0.0.1:<port>/.
 # Usage: python3 serve.py [port]   (default 8765)
 import functools
 import http.server
