@@ -93,11 +93,13 @@ Public Class MakerFilesTests
     End Sub
 
     <Fact>
-    Sub HelpTextsShipBesideTheProgram()
-        ' The build puts them beside DOLShipMaker.exe, here the test's own folder.
-        Dim exe = AppDomain.CurrentDomain.BaseDirectory
-        Assert.Contains("Ctrl+P", IO.File.ReadAllText(IO.Path.Combine(exe, "使用说明.txt")))
-        Assert.Contains("1.0.0", IO.File.ReadAllText(IO.Path.Combine(exe, "更新履历.txt")))
+    Sub HelpMenuShowsTheTextsBesideTheProgram()
+        UI.Run(Sub()
+                   Dim f = UI.Maker()
+                   Assert.Contains("Ctrl+P", UI.Message(Sub() f.使用说明MToolStripMenuItem.PerformClick()))
+                   Assert.Contains("1.0.0", UI.Message(Sub() f.更新履历LToolStripMenuItem.PerformClick()))
+                   f.Close()
+               End Sub)
     End Sub
 
     <Fact>

@@ -150,18 +150,6 @@ Public Class QuestTests
         Return CBool(t.Select("ID=" & id)(0)("有效"))
     End Function
 
-    ' Closes the message box the next click shows.
-    Private Shared Sub CloseNextMessageBox()
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each b In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
-                                   b.Close()
-                                   t.Stop()
-                               Next
-                           End Sub
-        t.Start()
-    End Sub
-
     <Fact>
     Sub LegacyTicksSavedAndCleared()
         UI.Run(Sub()
@@ -171,8 +159,7 @@ Public Class QuestTests
                    For Each theme In {1, 0}
                        f.LegacyThemeBindingSource.Position = theme
                        Tick(f.DGV_LegacyPieces, 0)
-                       CloseNextMessageBox()
-                       f.BtnSaveCurrentTheme.PerformClick()
+                       UI.Message(Sub() f.BtnSaveCurrentTheme.PerformClick())
                        f.DGV_LegacyPieces.EndEdit() ' as a click on the theme list does
                    Next
                    f.Close()

@@ -61,6 +61,22 @@ Friend Module UI
         Return f
     End Function
 
+    ' Runs work and returns the text of the message box it shows; the box (under Mono a modal form) is closed.
+    Public Function Message(work As Action) As String
+        Dim text = ""
+        Dim t As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each b In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                   text = CStr(b.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(b))
+                                   b.Close()
+                               Next
+                           End Sub
+        t.Start()
+        work()
+        t.Dispose()
+        Return text
+    End Function
+
     ' Runs work with the picture/update stand-in serving on a free port; the settings are restored after.
     Public Sub WithHost(work As Action(Of String))
         Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
