@@ -68,7 +68,7 @@ Partial Public Class F_maker
     Private Sub DG_formula_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG_formula.CellContentClick
         If start = False Or checking = True Or e.ColumnIndex <> 1 Or e.RowIndex < 0 Then Return
         checking = True
-        DG_formula.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        DG_formula.EndEdit()  ' Left in edit mode, the box would write its old value back when the current cell moves.
         Dim state As Boolean = DG_formula.Item(1, e.RowIndex).Value
         If state <> isChecked(e.RowIndex) Then
             addRec(1, e.RowIndex, If(isChecked(e.RowIndex), 1, 0), If(state, 1, 0))

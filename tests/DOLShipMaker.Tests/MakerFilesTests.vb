@@ -53,6 +53,25 @@ Public Class MakerFilesTests
     End Sub
 
     <Fact>
+    Sub ClickedTickAgreesWithTheResultWhenThePlanOpensAgain()
+        UI.Run(Sub()
+                   Dim f = UI.Maker("轻型卡拉维尔")
+                   f.changePart(1, 3, 0)
+                   f.savePlan(IO.Path.Combine(IO.Path.GetTempPath(), "轻型卡拉维尔.txt"))
+                   Dim saved = Results(f)
+                   f.DG_formula.CurrentCell = f.DG_formula.Item(1, 0) ' a click on row 1's 有效 box
+                   GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DG_formula, {New DataGridViewCellEventArgs(1, 0)})
+                   Assert.NotEqual(saved, Results(f))
+                   f.ToolStripMenuItem1.PerformClick() ' the same plan, from the recent list
+                   f.DG_formula.CurrentCell = f.DG_formula.Item(3, 1)
+                   Assert.True(CBool(f.DG_formula.Item(1, 0).Value))
+                   Assert.Equal(saved, Results(f))
+                   f.Close()
+                   Clean("fileLog.txt")
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub RecentListKeepsTenAndSurvivesARestart()
         UI.Run(Sub()
                    Dim f = UI.Maker()
