@@ -113,6 +113,20 @@ Public Class PlanTests
     End Sub
 
     <Fact>
+    Sub NewPlanLeavesNoEnhancement()
+        UI.Run(Sub()
+                   Dim f = UI.Maker("大型福船")
+                   Dim r0 = f.DG_Pro.Item(5, 0).Value
+                   Fit(f, f.DG_part2, "炮门加固", 0)
+                   Fit(f, f.DG_part2, "炮门加固", 1)
+                   Fit(f, f.DG_part3, "船舱扩建", 2)
+                   f.新建NToolStripMenuItem.PerformClick()
+                   Assert.Equal(r0, f.DG_Pro.Item(5, 0).Value)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub TallyCountsAPartUsedTwiceAsTwo()
         UI.Run(Sub()
                    Dim f = UI.Maker("大型福船")
