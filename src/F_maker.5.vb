@@ -71,6 +71,11 @@ Partial Public Class F_maker
     '读取配方,按保存的顺序还原
     Sub openPlan(ByVal path As String)
         shipData = IO.File.ReadAllLines(path)
+        ' The open dialog lists every .txt; a plan starts with 船=NO and four more setting lines.
+        If shipData.Length < 5 OrElse Not shipData(0).StartsWith("船=") OrElse Not IsNumeric(Mid(shipData(0), 3)) Then
+            MsgBox("不是配方文件：" & path)
+            Return
+        End If
         Dim v() As String = Split(Split(shipData(0), "=")(1), ",")
         Dim pos As Integer = ShipBindingSource.Find("NO", CDbl(v(0)))
         If pos < 0 Then  '被检索条件隐藏时清空船名检索

@@ -72,6 +72,24 @@ Public Class MakerFilesTests
     End Sub
 
     <Fact>
+    Sub AFileThatIsNotAPlanIsSaidSoAndThePlanStays()
+        UI.Run(Sub()
+                   Dim f = UI.Maker("轻型卡拉维尔")
+                   f.changePart(1, 3, 0)
+                   Dim saved = Results(f)
+                   Dim empty = IO.Path.Combine(IO.Path.GetTempPath(), "empty.txt")
+                   IO.File.WriteAllText(empty, "")
+                   For Each file In {IO.Path.Combine(Dir, "使用说明.txt"), empty}
+                       Assert.Equal("不是配方文件：" & file, UI.Message(Sub() f.openPlan(file)))
+                   Next
+                   Assert.Equal("纵帆帆布", f.DG_formula.Item(3, 0).Value)
+                   Assert.Equal(saved, Results(f))
+                   Assert.Equal("DOL_ShipMaker", f.Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub RecentListKeepsTenAndSurvivesARestart()
         UI.Run(Sub()
                    Dim f = UI.Maker()
