@@ -53,6 +53,7 @@ Friend Module UI
     Public Function Maker(Optional ship As String = Nothing) As F_maker
         Menu().B_maker.PerformClick()
         Dim f = Forms.F_maker
+        f.Timer1.Stop() ' its update check would show, 5 s on, a message box that no test closes
         If ship IsNot Nothing Then
             For i = 0 To f.LB_shiplist.Items.Count - 1
                 If f.LB_shiplist.GetItemText(f.LB_shiplist.Items(i)) = ship Then f.LB_shiplist.SelectedIndex = i
