@@ -53,6 +53,43 @@ Public Class MakerFilesTests
     End Sub
 
     <Fact>
+    Sub ClickedTickAgreesWithTheResultWhenThePlanOpensAgain()
+        UI.Run(Sub()
+                   Dim f = UI.Maker("轻型卡拉维尔")
+                   f.changePart(1, 3, 0)
+                   f.savePlan(IO.Path.Combine(IO.Path.GetTempPath(), "轻型卡拉维尔.txt"))
+                   Dim saved = Results(f)
+                   f.DG_formula.CurrentCell = f.DG_formula.Item(1, 0) ' a click on row 1's 有效 box
+                   GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DG_formula, {New DataGridViewCellEventArgs(1, 0)})
+                   Assert.NotEqual(saved, Results(f))
+                   f.ToolStripMenuItem1.PerformClick() ' the same plan, from the recent list
+                   f.DG_formula.CurrentCell = f.DG_formula.Item(3, 1)
+                   Assert.True(CBool(f.DG_formula.Item(1, 0).Value))
+                   Assert.Equal(saved, Results(f))
+                   f.Close()
+                   Clean("fileLog.txt")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub AFileThatIsNotAPlanIsSaidSoAndThePlanStays()
+        UI.Run(Sub()
+                   Dim f = UI.Maker("轻型卡拉维尔")
+                   f.changePart(1, 3, 0)
+                   Dim saved = Results(f)
+                   Dim empty = IO.Path.Combine(IO.Path.GetTempPath(), "empty.txt")
+                   IO.File.WriteAllText(empty, "")
+                   For Each file In {IO.Path.Combine(Dir, "使用说明.txt"), empty}
+                       Assert.Equal("不是配方文件：" & file, UI.Message(Sub() f.openPlan(file)))
+                   Next
+                   Assert.Equal("纵帆帆布", f.DG_formula.Item(3, 0).Value)
+                   Assert.Equal(saved, Results(f))
+                   Assert.Equal("DOL_ShipMaker", f.Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub RecentListKeepsTenAndSurvivesARestart()
         UI.Run(Sub()
                    Dim f = UI.Maker()
@@ -93,11 +130,13 @@ Public Class MakerFilesTests
     End Sub
 
     <Fact>
-    Sub HelpTextsShipBesideTheProgram()
-        ' The build puts them beside DOLShipMaker.exe, here the test's own folder.
-        Dim exe = AppDomain.CurrentDomain.BaseDirectory
-        Assert.Contains("Ctrl+P", IO.File.ReadAllText(IO.Path.Combine(exe, "使用说明.txt")))
-        Assert.Contains("1.0.0", IO.File.ReadAllText(IO.Path.Combine(exe, "更新履历.txt")))
+    Sub HelpMenuShowsTheTextsBesideTheProgram()
+        UI.Run(Sub()
+                   Dim f = UI.Maker()
+                   Assert.Contains("Ctrl+P", UI.Message(Sub() f.使用说明MToolStripMenuItem.PerformClick()))
+                   Assert.Contains("1.0.0", UI.Message(Sub() f.更新履历LToolStripMenuItem.PerformClick()))
+                   f.Close()
+               End Sub)
     End Sub
 
     <Fact>

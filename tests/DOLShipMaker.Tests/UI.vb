@@ -53,12 +53,29 @@ Friend Module UI
     Public Function Maker(Optional ship As String = Nothing) As F_maker
         Menu().B_maker.PerformClick()
         Dim f = Forms.F_maker
+        f.Timer1.Stop() ' its update check would show, 5 s on, a message box that no test closes
         If ship IsNot Nothing Then
             For i = 0 To f.LB_shiplist.Items.Count - 1
                 If f.LB_shiplist.GetItemText(f.LB_shiplist.Items(i)) = ship Then f.LB_shiplist.SelectedIndex = i
             Next
         End If
         Return f
+    End Function
+
+    ' Runs work and returns the text of the message box it shows; the box (under Mono a modal form) is closed.
+    Public Function Message(work As Action) As String
+        Dim text = ""
+        Dim t As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each b In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                   text = CStr(b.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(b))
+                                   b.Close()
+                               Next
+                           End Sub
+        t.Start()
+        work()
+        t.Dispose()
+        Return text
     End Function
 
     ' Runs work with the picture/update stand-in serving on a free port; the settings are restored after.
