@@ -226,26 +226,14 @@ Public Class LookupATests
 
     <Fact>
     Sub LandSaysOfflineWhenTheMapServerIsOutOfReach()
-        Dim said As New List(Of String)
         DOL_ShipMaker.My.MySettings.Default.mapserverHost = "http://127.0.0.1:1/"   ' a closed port
         Try
             UI.Run(Sub()
-                       ' Reads and closes each message box as it shows.
-                       Dim t As New Timer With {.Interval = 100}
-                       AddHandler t.Tick, Sub()
-                                              For Each b In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
-                                                  said.Add(b.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(b))
-                                                  b.Close()
-                                              Next
-                                          End Sub
-                       t.Start()
-                       UI.Menu().B_land.PerformClick()
-                       t.Stop()
+                       Assert.Equal("您当前处于离线状态，无法下载查看图片。", UI.Message(Sub() UI.Menu().B_land.PerformClick()))
                        UI.Forms.F_land.Close()
                    End Sub)
         Finally
             DOL_ShipMaker.My.MySettings.Default.Reload()
         End Try
-        Assert.Equal({"您当前处于离线状态，无法下载查看图片。"}, said.Distinct())
     End Sub
 End Class
