@@ -107,6 +107,18 @@ Partial Public Class F_maker
 
     Private components As System.ComponentModel.IContainer
 
+    'Form 重写 Dispose，以清理组件列表。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
     ''' <summary>
     ''' With no charset modifier the Declare uses ANSI, and the alias binds the ANSI entry point
     ''' too. The path is converted to the system ANSI code page, so characters outside that page do
