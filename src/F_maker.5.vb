@@ -207,6 +207,12 @@ Partial Public Class F_maker
         End If
     End Sub
 
+    ' The hull lookup, opened as F_menu's 船体 button opens it.
+    Private Sub 船体查询ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 船体查询ToolStripMenuItem.Click
+        F_hull.Show()
+        F_hull.Activate()
+    End Sub
+
     '帮助:随程序的文本
     Private Sub 使用说明MToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 使用说明MToolStripMenuItem.Click
         MsgBox(IO.File.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "\使用说明.txt"), , "使用说明")

@@ -67,11 +67,12 @@ Public Class MakerTests
     End Sub
 
     <Fact>
-    Sub HullDoubleClickSearchesTheMakerList()
+    Sub HullMenuOpensTheLookupThatSearchesTheMakerList()
         UI.Run(Sub()
                    Dim f = UI.Maker()
-                   UI.Menu().B_hull.PerformClick()
+                   f.船体查询ToolStripMenuItem.PerformClick()
                    Dim h = UI.Forms.F_hull
+                   Assert.True(h.Visible)
                    h.LB_hull.SelectedItem = "大型二层桨船"
                    h.LB_ship.SelectedIndex = 0
                    GetType(ListBox).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(h.LB_ship, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
