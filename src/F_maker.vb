@@ -219,7 +219,11 @@ Partial Public Class F_maker
         T_name.DataBindings.Add(New System.Windows.Forms.Binding("Text", ShipBindingSource, Lang, True))
         fillParts()  '配件表
         If start = True Then
+            ' The new language sorts the list anew; the ship being edited stays loaded and selected.
+            start = False
             shipFilter()
+            ShipBindingSource.Position = ShipBindingSource.Find("NO", CDbl(oldShipNO))
+            start = True
             fsCity()
         End If
     End Sub

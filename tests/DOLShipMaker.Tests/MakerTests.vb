@@ -38,6 +38,21 @@ Public Class MakerTests
     End Sub
 
     <Fact>
+    Sub LanguageChangeKeepsTheShipBeingEdited()
+        UI.Run(Sub()
+                   Dim f = UI.Maker("大型福船") ' second in the list; Improved Soleil Royal is second in EN
+                   f.NUD_rangeNUM.Value = 1000
+                   UI.Menu().CB_Lang.Text = "EN"
+                   Dim name = f.T_name.Text, range = f.NUD_rangeNUM.Value, ship = f.LB_shiplist.Text
+                   UI.Menu().CB_Lang.Text = "中文"
+                   Assert.Equal("Large Fuchuan", name)
+                   Assert.Equal("Large Fuchuan", ship)
+                   Assert.Equal(1000D, range)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub PenaltyAndCorrectionChangeTheResult()
         UI.Run(Sub()
                    Dim f = UI.Maker("轻型卡拉维尔")
