@@ -524,6 +524,7 @@ Partial Public Class F_maker
     'FS造船:材质即装材,地点
     Private Sub CB_fsPaneling_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_fsPaneling.SelectedValueChanged, CB_fsPaneling.TextChanged
         If start = False Or FsShipBindingSource.Current Is Nothing Then Return
+        FsShipBindingSource.Position = CB_fsPaneling.SelectedIndex  ' the combo moves it only after this event
         fsCity()
         Dim rows() As DataRow = ShipDataSet.paneling.Select("名称='" & FsShipBindingSource.Current.row("材质").Replace("'", "''") & "'")
         If rows.Length > 0 Then CB_paneling.SelectedValue = rows(0).Item("ID")

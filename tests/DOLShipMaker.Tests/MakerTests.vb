@@ -71,6 +71,18 @@ Public Class MakerTests
     End Sub
 
     <Fact>
+    Sub FsMaterialSetsItsPlatingHullAndCities()
+        UI.Run(Sub()
+                   Dim f = UI.Maker("轻型卡拉维尔")
+                   f.CB_fsPaneling.SelectedIndex = 1 ' 铜板 on 通用小型船体, built in 里斯本 only
+                   Assert.Equal(4, f.CB_paneling.SelectedValue)
+                   Assert.Equal(1, f.LB_fsCity.Items.Count)
+                   Assert.Equal(140, CInt(f.DG_Pro.Item(1, 0).Value)) ' 耐 120 + 铜板 12 + hull 8
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub CultureListsTheCitiesDevelopedEnough()
         UI.Run(Sub()
                    Dim f = UI.Maker("加莱赛战船")
