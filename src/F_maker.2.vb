@@ -129,6 +129,7 @@ Partial Public Class F_maker
     End Sub
 
     Sub setPunish() '计算惩罚数值 All
+        If ShipBindingSource.Current Is Nothing Then Return  ' no ship listed
         Dim percent, num As Long
         ' Percent is relative to the base hold; 210 of 200 is 5. At level 2 that leaves num 3,
         ' giving -15, -15 and -3.

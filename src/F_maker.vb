@@ -405,6 +405,7 @@ Partial Public Class F_maker
 
     '计算结果
     Sub calculateResults()
+        If ShipBindingSource.Current Is Nothing Then Return  ' no ship listed
         Dim n As Integer = DG_Pro.RowCount
         ' proLimit, proLimit2 and hull hold 耐…仓 from column 2, in DG_Pro row order.
         Dim limit As DataRow

@@ -53,6 +53,21 @@ Public Class MakerTests
     End Sub
 
     <Fact>
+    Sub SettingsChangeNoResultWithNoShipListed()
+        UI.Run(Sub()
+                   Dim f = UI.Maker()
+                   Dim r = CInt(f.DG_Pro.Item(5, 1).Value)
+                   f.CB_isNC.Checked = False
+                   f.CB_noNC.Checked = False
+                   f.CB_isG.Checked = Not f.CB_isG.Checked
+                   f.CB_rangePer.SelectedIndex = 13
+                   f.CB_isPunish.Checked = Not f.CB_isPunish.Checked
+                   Assert.Equal(r, CInt(f.DG_Pro.Item(5, 1).Value))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub PenaltyAndCorrectionChangeTheResult()
         UI.Run(Sub()
                    Dim f = UI.Maker("轻型卡拉维尔")
