@@ -219,11 +219,13 @@ Partial Public Class F_maker
         T_name.DataBindings.Add(New System.Windows.Forms.Binding("Text", ShipBindingSource, Lang, True))
         fillParts()  '配件表
         If start = True Then
-            ' The new language sorts the list anew; the ship being edited stays loaded and selected.
+            ' The new language sorts the list anew; the ship being edited stays loaded and selected,
+            ' unless the search hides it in the new language: then the listed ship loads.
             start = False
             shipFilter()
             ShipBindingSource.Position = ShipBindingSource.Find("NO", CDbl(oldShipNO))
             start = True
+            LB_shiplist_SelectedIndexChanged(Nothing, Nothing)
             fsCity()
         End If
     End Sub
