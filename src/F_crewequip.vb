@@ -41,21 +41,6 @@ Public Class F_crewequip
         setFilter(crewEquipBindingSource, str & " and " & Lang & "<>'※'")
     End Sub
 
-    ''' <summary>
-    ''' Wraps LIKE wildcards in brackets and doubles single quotes, e.g. "5%'s" becomes "5[%]''s".
-    ''' </summary>
-    Private Function EscapeLike(ByVal value As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In value
-            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
-                sb.Append("[").Append(c).Append("]")
-            Else
-                sb.Append(c)
-            End If
-        Next
-        Return sb.ToString().Replace("'", "''")
-    End Function
-
     Private Sub Label10_Click(sender As Object, e As EventArgs)
 
     End Sub

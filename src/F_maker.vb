@@ -255,7 +255,7 @@ Partial Public Class F_maker
         If CB_findSkill1.SelectedIndex > 0 Then str &= " and 技能 like '%," & CB_findSkill1.SelectedValue & ",%'"
         If CB_findSkill2.SelectedIndex > 0 Then str &= " and 技能 like '%," & CB_findSkill2.SelectedValue & ",%'"
         If TB_search.Text <> "" Then
-            Dim text As String = TB_search.Text.Replace("'", "''")
+            Dim text As String = EscapeLike(TB_search.Text)
             Dim find As String = Lang & " like '%" & text & "%' or 缩写 like '%" & text & "%'"  '船名或简拼
             If IsNumeric(TB_search.Text) Then find &= " or 抽奖NO=" & Val(TB_search.Text)  '抽奖NO
             str &= " and (" & find & ")"

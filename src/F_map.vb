@@ -21,7 +21,7 @@ Public Class F_map
         ' are searched. The maps shown are those the found discoveries name in 地图 (= map.NO).
         Dim nos As New List(Of String)
         If T_discovery.Text <> "" Then
-            Dim s As String = T_discovery.Text.Replace("'", "''")
+            Dim s As String = EscapeLike(T_discovery.Text)
             For Each r As DataRow In ShipDataSet.discovery.Select("有效性=1 and (中文 like '%" & s & "%' or " & Lang & " like '%" & s & "%')")
                 If r("地图").ToString <> "" Then nos.Add(r("地图").ToString)
             Next

@@ -43,14 +43,14 @@ Public Class F_quest
         Dim str As String = "有效性=1"
         ' Other forms pass Chinese names whatever the language, so the Chinese column is searched too.
         If T_searchName.Text <> "" Then
-            Dim s As String = T_searchName.Text.Replace("'", "''")
+            Dim s As String = EscapeLike(T_searchName.Text)
             str &= " and (任务名 like '%" & s & "%' or " & NameColumn() & " like '%" & s & "%')"
         End If
         If T_searchFinding.Text <> "" Then
-            Dim s As String = T_searchFinding.Text.Replace("'", "''")
+            Dim s As String = EscapeLike(T_searchFinding.Text)
             str &= " and (发现物 like '%" & s & "%' or " & FindingColumn() & " like '%" & s & "%')"
         End If
-        If T_getTool.Text <> "" Then str &= " and 获得道具 like '%" & T_getTool.Text.Replace("'", "''") & "%'"
+        If T_getTool.Text <> "" Then str &= " and 获得道具 like '%" & EscapeLike(T_getTool.Text) & "%'"
         If CB_type.SelectedIndex > 0 Then str &= " and 分类='" & CB_type.Text & "'"
         If CB_type2.SelectedIndex > 0 Then str &= " and 类别='" & CB_type2.Text & "'"
         If CB_city.SelectedIndex > 0 Then str &= " and 委托地点='" & CB_city.Text & "'"

@@ -27,6 +27,20 @@ Module pub
         If bs.Count = 0 Then GetType(BindingSource).GetMethod("OnCurrentChanged", flags).Invoke(bs, {EventArgs.Empty})
         GetType(CurrencyManager).GetMethod("OnPositionChanged", flags).Invoke(bs.CurrencyManager, {EventArgs.Empty})
     End Sub
+    ''' <summary>
+    ''' Wraps LIKE wildcards in brackets and doubles single quotes, e.g. "5%'s" becomes "5[%]''s".
+    ''' </summary>
+    Public Function EscapeLike(ByVal value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
+                sb.Append("[").Append(c).Append("]")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString().Replace("'", "''")
+    End Function
     Public Sub CreateDirtory(ByVal path As String)
         If System.IO.File.Exists(path) = False Then
             Dim parts() As String = path.Split("\")

@@ -38,6 +38,18 @@ Public Class MakerTests
     End Sub
 
     <Fact>
+    Sub SearchTakesLikeCharactersAsText()
+        UI.Run(Sub()
+                   Dim f = UI.Maker()
+                   f.TB_search.Text = "["
+                   Assert.Equal(0, f.ShipBindingSource.Count)
+                   f.TB_search.Text = "%"
+                   Assert.Equal(0, f.ShipBindingSource.Count)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub LanguageChangeKeepsTheShipBeingEdited()
         UI.Run(Sub()
                    Dim f = UI.Maker("大型福船") ' second in the list; Improved Soleil Royal is second in EN
