@@ -567,7 +567,8 @@ Partial Public Class F_maker
         If e.Index < 0 Then Return
         Dim cb As ComboBox = sender
         Dim textColor As Color = e.ForeColor
-        If cb Is CB_paneling AndAlso panelPicState(e.Index) = True Then textColor = Color.Blue
+        ' A selected item, drawn on the highlight, keeps e.ForeColor so that it can be read.
+        If cb Is CB_paneling AndAlso panelPicState(e.Index) = True AndAlso (e.State And DrawItemState.Selected) = 0 Then textColor = Color.Blue
         e.DrawBackground()
         TextRenderer.DrawText(e.Graphics, cb.GetItemText(cb.Items(e.Index)), e.Font, e.Bounds, textColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
         e.DrawFocusRectangle()

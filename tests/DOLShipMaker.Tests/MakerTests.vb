@@ -125,6 +125,29 @@ Public Class MakerTests
     End Sub
 
     <Fact>
+    Sub ChoicesInForceShowAndAHighlightedPicturePlatingCanBeRead()
+        Dim pics = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "panelpic")
+        IO.Directory.CreateDirectory(pics)
+        Using b As New Drawing.Bitmap(4, 4)
+            b.Save(IO.Path.Combine(pics, "p1.jpg"), Drawing.Imaging.ImageFormat.Jpeg) ' 橡木板 has a picture
+        End Using
+        UI.Run(Sub()
+                   Dim f = UI.Maker()
+                   Assert.Equal(0, f.LB_shiplist.SelectedIndex)
+                   f.LB_shiplist.SelectedIndex = 3
+                   Assert.Equal(0, f.CB_hull.SelectedIndex)
+                   Assert.Equal(0, f.CB_fsPaneling.SelectedIndex)
+                   Using bmp As New Drawing.Bitmap(200, 30), g = Drawing.Graphics.FromImage(bmp)
+                       Dim e As New DrawItemEventArgs(g, f.CB_paneling.Font, New Drawing.Rectangle(0, 0, 200, 30), 0, DrawItemState.Selected)
+                       GetType(ComboBox).GetMethod("OnDrawItem", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.CB_paneling, {e})
+                       Assert.Contains(e.ForeColor.ToArgb(), From x In Enumerable.Range(0, 200), y In Enumerable.Range(0, 30) Select bmp.GetPixel(x, y).ToArgb())
+                   End Using
+                   f.Close()
+               End Sub)
+        IO.Directory.Delete(pics, True)
+    End Sub
+
+    <Fact>
     Sub CultureListsTheCitiesDevelopedEnough()
         UI.Run(Sub()
                    Dim f = UI.Maker("加莱赛战船")
