@@ -202,7 +202,7 @@ Partial Public Class F_maker
     Private Sub F_maker_KeyDown_shot(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.P And e.Control Then
             截图并保存ToolStripMenuItem.PerformClick()
-        ElseIf e.KeyCode = Keys.P And e.Shift Then
+        ElseIf e.KeyCode = Keys.P And e.Shift And TypeOf ActiveControl IsNot TextBoxBase Then  ' a capital P typed in a text box or grid cell stays a letter
             截图ToolStripMenuItem.PerformClick()
         End If
     End Sub

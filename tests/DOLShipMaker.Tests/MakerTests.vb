@@ -159,6 +159,22 @@ Public Class MakerTests
     End Sub
 
     <Fact>
+    Sub ShiftPCopiesTheFormButNotWhileTyping()
+        UI.Run(Sub()
+                   Dim f = UI.Maker()
+                   Dim shiftP = Sub() GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(Keys.Shift Or Keys.P)})
+                   Clipboard.SetText("-")
+                   f.ActiveControl = f.TB_search
+                   shiftP()
+                   Assert.False(Clipboard.ContainsImage())
+                   f.ActiveControl = f.LB_shiplist
+                   shiftP()
+                   Assert.True(Clipboard.ContainsImage())
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub HullMenuOpensTheLookupThatSearchesTheMakerList()
         UI.Run(Sub()
                    Dim f = UI.Maker()
