@@ -147,6 +147,25 @@ Public Class LookupATests
     End Sub
 
     <Fact>
+    Sub AlbumCityLinkFindsTheCityInEN()
+        UI.Run(Sub()
+                   UI.Menu().B_album.PerformClick()
+                   Dim f = UI.Forms.F_album
+                   UI.Menu().CB_Lang.SelectedIndex = 3
+                   Try
+                       ' The link sends the Chinese name whatever the language.
+                       Raise(f.L_city, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.L_city.Links(0)))
+                       Dim w = UI.Forms.F_world
+                       Assert.Equal({"Lisbon"}, w.LB_name.Items.Cast(Of Object).Select(Function(i) w.LB_name.GetItemText(i)))
+                   Finally
+                       UI.Menu().CB_Lang.SelectedIndex = 0
+                       UI.Forms.F_world.Close()
+                       f.Close()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub RecipesBySkillProductBookAndMaterialWithSources()
         UI.Run(Sub()
                    UI.Menu().B_book.PerformClick()
@@ -203,5 +222,30 @@ Public Class LookupATests
         Finally
             IO.Directory.Delete(dir, True)
         End Try
+    End Sub
+
+    <Fact>
+    Sub LandSaysOfflineWhenTheMapServerIsOutOfReach()
+        Dim said As New List(Of String)
+        DOL_ShipMaker.My.MySettings.Default.mapserverHost = "http://127.0.0.1:1/"   ' a closed port
+        Try
+            UI.Run(Sub()
+                       ' Reads and closes each message box as it shows.
+                       Dim t As New Timer With {.Interval = 100}
+                       AddHandler t.Tick, Sub()
+                                              For Each b In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                                  said.Add(b.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(b))
+                                                  b.Close()
+                                              Next
+                                          End Sub
+                       t.Start()
+                       UI.Menu().B_land.PerformClick()
+                       t.Stop()
+                       UI.Forms.F_land.Close()
+                   End Sub)
+        Finally
+            DOL_ShipMaker.My.MySettings.Default.Reload()
+        End Try
+        Assert.Equal({"您当前处于离线状态，无法下载查看图片。"}, said.Distinct())
     End Sub
 End Class
