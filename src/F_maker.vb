@@ -231,7 +231,13 @@ Partial Public Class F_maker
         T_name.DataBindings.Add(New System.Windows.Forms.Binding("Text", ShipBindingSource, Lang, True))
         fillParts()  '配件表
         If start = True Then
+            ' The new language sorts the list anew; the ship being edited stays loaded and selected,
+            ' unless the search hides it in the new language: then the listed ship loads.
+            start = False
             shipFilter()
+            ShipBindingSource.Position = ShipBindingSource.Find("NO", CDbl(oldShipNO))
+            start = True
+            LB_shiplist_SelectedIndexChanged(Nothing, Nothing)
             fsCity()
         End If
     End Sub
@@ -261,7 +267,7 @@ Partial Public Class F_maker
         If CB_findSkill1.SelectedIndex > 0 Then str &= " and 技能 like '%," & CB_findSkill1.SelectedValue & ",%'"
         If CB_findSkill2.SelectedIndex > 0 Then str &= " and 技能 like '%," & CB_findSkill2.SelectedValue & ",%'"
         If TB_search.Text <> "" Then
-            Dim text As String = TB_search.Text.Replace("'", "''")
+            Dim text As String = EscapeLike(TB_search.Text)
             Dim find As String = Lang & " like '%" & text & "%' or 缩写 like '%" & text & "%'"  '船名或简拼
             If IsNumeric(TB_search.Text) Then find &= " or 抽奖NO=" & Val(TB_search.Text)  '抽奖NO
             str &= " and (" & find & ")"
@@ -412,6 +418,7 @@ Partial Public Class F_maker
 
     '计算结果
     Sub calculateResults()
+        If ShipBindingSource.Current Is Nothing Then Return  ' no ship listed
         Dim n As Integer = DG_Pro.RowCount
         ' proLimit, proLimit2 and hull hold 耐…仓 from column 2, in DG_Pro row order.
         Dim limit As DataRow
@@ -531,6 +538,7 @@ Partial Public Class F_maker
     'FS造船:材质即装材,地点
     Private Sub CB_fsPaneling_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_fsPaneling.SelectedValueChanged, CB_fsPaneling.TextChanged
         If start = False Or FsShipBindingSource.Current Is Nothing Then Return
+        FsShipBindingSource.Position = CB_fsPaneling.SelectedIndex  ' the combo moves it only after this event
         fsCity()
         Dim rows() As DataRow = ShipDataSet.paneling.Select("名称='" & FsShipBindingSource.Current.row("材质").Replace("'", "''") & "'")
         If rows.Length > 0 Then CB_paneling.SelectedValue = rows(0).Item("ID")
@@ -571,7 +579,8 @@ Partial Public Class F_maker
         If e.Index < 0 Then Return
         Dim cb As ComboBox = sender
         Dim textColor As Color = e.ForeColor
-        If cb Is CB_paneling AndAlso panelPicState(e.Index) = True Then textColor = Color.Blue
+        ' A selected item, drawn on the highlight, keeps e.ForeColor so that it can be read.
+        If cb Is CB_paneling AndAlso panelPicState(e.Index) = True AndAlso (e.State And DrawItemState.Selected) = 0 Then textColor = Color.Blue
         e.DrawBackground()
         TextRenderer.DrawText(e.Graphics, cb.GetItemText(cb.Items(e.Index)), e.Font, e.Bounds, textColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
         e.DrawFocusRectangle()

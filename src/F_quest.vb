@@ -47,11 +47,11 @@ Public Class F_quest
         Dim str As String = "有效性=1"
         ' Other forms pass Chinese names whatever the language, so the Chinese column is searched too.
         If T_searchName.Text <> "" Then
-            Dim s As String = T_searchName.Text.Replace("'", "''")
+            Dim s As String = EscapeLike(T_searchName.Text)
             str &= " and (任务名 like '%" & s & "%' or " & NameColumn() & " like '%" & s & "%')"
         End If
         If T_searchFinding.Text <> "" Then
-            Dim s As String = T_searchFinding.Text.Replace("'", "''")
+            Dim s As String = EscapeLike(T_searchFinding.Text)
             str &= " and (发现物 like '%" & s & "%' or " & FindingColumn() & " like '%" & s & "%')"
         End If
         If CB_type.SelectedIndex > 0 Then str &= " and 分类='" & CB_type.Text & "'"
@@ -65,7 +65,7 @@ Public Class F_quest
             str &= " and 需要技能 like '%" & CB_skill.Text & "(" & If(CB_skillLV.SelectedIndex > 0, CB_skillLV.Text & ")", "") & "%'"
         End If
         ' F_work's link sets only T_getTool, which no caller's reset clears: it searches on its own.
-        If T_getTool.Text <> "" Then str = "有效性=1 and 获得道具 like '%" & T_getTool.Text.Replace("'", "''") & "%'"
+        If T_getTool.Text <> "" Then str = "有效性=1 and 获得道具 like '%" & EscapeLike(T_getTool.Text) & "%'"
         setFilter(QuestBindingSource, str)
         GB_list.Text = "查询结果:" & QuestBindingSource.Count.ToString
     End Sub

@@ -38,6 +38,48 @@ Public Class MakerTests
     End Sub
 
     <Fact>
+    Sub SearchTakesLikeCharactersAsText()
+        UI.Run(Sub()
+                   Dim f = UI.Maker()
+                   f.TB_search.Text = "["
+                   Assert.Equal(0, f.ShipBindingSource.Count)
+                   f.TB_search.Text = "%"
+                   Assert.Equal(0, f.ShipBindingSource.Count)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub LanguageChangeKeepsTheShipBeingEdited()
+        UI.Run(Sub()
+                   Dim f = UI.Maker("大型福船") ' second in the list; Improved Soleil Royal is second in EN
+                   f.NUD_rangeNUM.Value = 1000
+                   UI.Menu().CB_Lang.Text = "EN"
+                   Dim name = f.T_name.Text, range = f.NUD_rangeNUM.Value, ship = f.LB_shiplist.Text
+                   UI.Menu().CB_Lang.Text = "中文"
+                   Assert.Equal("Large Fuchuan", name)
+                   Assert.Equal("Large Fuchuan", ship)
+                   Assert.Equal(1000D, range)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub SettingsChangeNoResultWithNoShipListed()
+        UI.Run(Sub()
+                   Dim f = UI.Maker()
+                   Dim r = CInt(f.DG_Pro.Item(5, 1).Value)
+                   f.CB_isNC.Checked = False
+                   f.CB_noNC.Checked = False
+                   f.CB_isG.Checked = Not f.CB_isG.Checked
+                   f.CB_rangePer.SelectedIndex = 13
+                   f.CB_isPunish.Checked = Not f.CB_isPunish.Checked
+                   Assert.Equal(r, CInt(f.DG_Pro.Item(5, 1).Value))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub SearchFromALowerShipShowsTheFoundShipsAndTheListWorks()
         UI.Run(Sub()
                    Dim f = UI.Maker("轻型卡拉维尔") ' 4th of 4
@@ -71,6 +113,41 @@ Public Class MakerTests
     End Sub
 
     <Fact>
+    Sub FsMaterialSetsItsPlatingHullAndCities()
+        UI.Run(Sub()
+                   Dim f = UI.Maker("轻型卡拉维尔")
+                   f.CB_fsPaneling.SelectedIndex = 1 ' 铜板 on 通用小型船体, built in 里斯本 only
+                   Assert.Equal(4, f.CB_paneling.SelectedValue)
+                   Assert.Equal(1, f.LB_fsCity.Items.Count)
+                   Assert.Equal(140, CInt(f.DG_Pro.Item(1, 0).Value)) ' 耐 120 + 铜板 12 + hull 8
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub ChoicesInForceShowAndAHighlightedPicturePlatingCanBeRead()
+        Dim pics = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "panelpic")
+        IO.Directory.CreateDirectory(pics)
+        Using b As New Drawing.Bitmap(4, 4)
+            b.Save(IO.Path.Combine(pics, "p1.jpg"), Drawing.Imaging.ImageFormat.Jpeg) ' 橡木板 has a picture
+        End Using
+        UI.Run(Sub()
+                   Dim f = UI.Maker()
+                   Assert.Equal(0, f.LB_shiplist.SelectedIndex)
+                   f.LB_shiplist.SelectedIndex = 3
+                   Assert.Equal(0, f.CB_hull.SelectedIndex)
+                   Assert.Equal(0, f.CB_fsPaneling.SelectedIndex)
+                   Using bmp As New Drawing.Bitmap(200, 30), g = Drawing.Graphics.FromImage(bmp)
+                       Dim e As New DrawItemEventArgs(g, f.CB_paneling.Font, New Drawing.Rectangle(0, 0, 200, 30), 0, DrawItemState.Selected)
+                       GetType(ComboBox).GetMethod("OnDrawItem", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.CB_paneling, {e})
+                       Assert.Contains(e.ForeColor.ToArgb(), From x In Enumerable.Range(0, 200), y In Enumerable.Range(0, 30) Select bmp.GetPixel(x, y).ToArgb())
+                   End Using
+                   f.Close()
+               End Sub)
+        IO.Directory.Delete(pics, True)
+    End Sub
+
+    <Fact>
     Sub CultureListsTheCitiesDevelopedEnough()
         UI.Run(Sub()
                    Dim f = UI.Maker("加莱赛战船")
@@ -82,11 +159,28 @@ Public Class MakerTests
     End Sub
 
     <Fact>
-    Sub HullDoubleClickSearchesTheMakerList()
+    Sub ShiftPCopiesTheFormButNotWhileTyping()
         UI.Run(Sub()
                    Dim f = UI.Maker()
-                   UI.Menu().B_hull.PerformClick()
+                   Dim shiftP = Sub() GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(Keys.Shift Or Keys.P)})
+                   Clipboard.SetText("-")
+                   f.ActiveControl = f.TB_search
+                   shiftP()
+                   Assert.False(Clipboard.ContainsImage())
+                   f.ActiveControl = f.LB_shiplist
+                   shiftP()
+                   Assert.True(Clipboard.ContainsImage())
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub HullMenuOpensTheLookupThatSearchesTheMakerList()
+        UI.Run(Sub()
+                   Dim f = UI.Maker()
+                   f.船体查询ToolStripMenuItem.PerformClick()
                    Dim h = UI.Forms.F_hull
+                   Assert.True(h.Visible)
                    h.LB_hull.SelectedItem = "大型二层桨船"
                    h.LB_ship.SelectedIndex = 0
                    GetType(ListBox).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(h.LB_ship, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
