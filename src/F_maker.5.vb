@@ -53,6 +53,7 @@ Partial Public Class F_maker
 
     '保存配方:船NO,仓位,G强化,装材,船体,每行的有效,专用技能和4个配件ID
     Sub savePlan(ByVal path As String)
+        If ShipBindingSource.Current Is Nothing Then Return  ' no ship listed
         Dim str As String = "船=" & ShipBindingSource.Current.row("NO") & vbCrLf
         str &= "仓位=" & NUD_makeShipLV.Value & "," & NUD_cabinNUM.Value & "," & NUD_cannonNUM.Value & "," & NUD_rangeNUM.Value & vbCrLf
         str &= "G=" & CB_shiptype.SelectedValue & "," & CB_GLV.SelectedIndex & "," & CB_GSkill1.SelectedIndex & "," & CB_GSkill2.SelectedIndex & "," & CB_GSkill3.SelectedIndex & "," & CB_GSkill4.SelectedIndex & vbCrLf
@@ -248,6 +249,7 @@ Partial Public Class F_maker
 
     '船只图片与上传者,鼠标离开隐藏
     Private Sub B_viewPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_viewPic.Click
+        If ShipBindingSource.Current Is Nothing Then Return  ' no ship listed
         Dim pic As String = ShipBindingSource.Current.row("pic") & ""
         PB2.Visible = getPic("shippic", pic, PB2)
         Dim uper() As DataRow = ShipDataSet.uper.Select("pic='" & pic.Replace("'", "''") & "'")

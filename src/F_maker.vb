@@ -562,7 +562,7 @@ Partial Public Class F_maker
 
     '文化圈内可造船的城市
     Private Sub CB_culture_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_culture.SelectedIndexChanged, CB_culture.TextChanged
-        If start = False Or CB_culture.SelectedIndex < 0 Then Return
+        If start = False Or CB_culture.SelectedIndex < 0 Or ShipBindingSource.Current Is Nothing Then Return
         CityBindingSource.Filter = "文化圈='" & CB_culture.Text.Replace("'", "''") & "' and 发展度>=" & ShipBindingSource.Current.row("发展度")
     End Sub
 

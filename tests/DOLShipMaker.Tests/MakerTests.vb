@@ -75,6 +75,11 @@ Public Class MakerTests
                    f.CB_rangePer.SelectedIndex = 13
                    f.CB_isPunish.Checked = Not f.CB_isPunish.Checked
                    Assert.Equal(r, CInt(f.DG_Pro.Item(5, 1).Value))
+                   ' Nor do the culture, the ship picture and saving.
+                   f.CB_culture.SelectedIndex = f.CB_culture.Items.Count - 1
+                   f.B_viewPic.PerformClick()
+                   f.savePlan(IO.Path.Combine(IO.Path.GetTempPath(), "noship.txt"))
+                   Assert.False(IO.File.Exists(IO.Path.Combine(IO.Path.GetTempPath(), "noship.txt")))
                    f.Close()
                End Sub)
     End Sub
