@@ -70,7 +70,7 @@ Public Class F_quest
         GB_list.Text = "查询结果:" & QuestBindingSource.Count.ToString
     End Sub
 
-    Private Sub QuestBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles QuestBindingSource.CurrentChanged, QuestBindingSource.ListChanged
+    Private Sub QuestBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles QuestBindingSource.CurrentChanged
         ' Lists the conditions the selected quest has, one per line, e.g. "国籍条件：葡萄牙". When a search
         ' finds nothing, every detail is blanked.
         L_condition.Text = ""
