@@ -53,7 +53,7 @@ Public Class F_Goods
         If T_search.Text <> "" Then
             ' Quotes are doubled so the search text stays inside the filter literal, e.g. O'Neil
             ' becomes 'O''Neil'.
-            str += Lang + " like'%" + T_search.Text.Replace("'", "''") + "%' and "
+            str += Lang + " like'%" + EscapeLike(T_search.Text) + "%' and "
         End If
 
         ' Either branch ends the string, so the trailing "and " from the earlier clauses is always
