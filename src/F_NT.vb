@@ -193,17 +193,15 @@ Public Class F_NT
                 ' The ID comes from the current item, which assumes the edited cell is in the
                 ' current row.
                 ID = NTbuildBindingSource.Current.row("ID")
-                If builtState(ID) Then
-                    ' Non-numeric input is replaced by 0 before it is read as a Long.
-                    If (Not IsNumeric(DGV_build.CurrentCell.Value)) Then
-                        DGV_build.CurrentCell.Value = 0
-                    End If
-                    Dim d As Long
-                    d = DGV_build.CurrentCell.Value
-                    If (builtNUM(ID) <> d) Then
-                        builtNUM(ID) = d
-                        getDataTotal()
-                    End If
+                ' Non-numeric input is replaced by 0 before it is read as a Long.
+                If (Not IsNumeric(DGV_build.CurrentCell.Value)) Then
+                    DGV_build.CurrentCell.Value = 0
+                End If
+                Dim d As Long
+                d = DGV_build.CurrentCell.Value
+                If (builtNUM(ID) <> d) Then
+                    builtNUM(ID) = d
+                    If builtState(ID) Then getDataTotal()
                 End If
             End If
         End If
