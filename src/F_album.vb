@@ -19,7 +19,7 @@ Public Class F_album
         If AlbumBindingSource.Count > 0 Then
             ' The current album's ID, not LB_list1.SelectedValue: under Mono the list box drops its
             ' selection when the list resets. With no albums, the old filters stay as they are.
-            AlbumSBindingSource.Filter = "mID=" & AlbumBindingSource.Current.row("ID")
+            setFilter(AlbumSBindingSource, "mID=" & AlbumBindingSource.Current.row("ID"))
             cityBindingSource.Filter = "ID=" & AlbumBindingSource.Current.row("cityID")
         End If
     End Sub
@@ -50,6 +50,7 @@ Public Class F_album
     '根据影集成品，更改Albums表
     Public Sub changeItem()
         If AlbumSBindingSource.Count < 1 Then
+            DGV_sList.Rows.Clear()
             Exit Sub
         End If
         ' The per-type cases below write by absolute row index (i or 0), which only holds on a
