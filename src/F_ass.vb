@@ -59,7 +59,7 @@ Public Class F_ass
             ' Only the first two space-separated terms are used, joined with or.
             tmp = Split(T_skill.Text, " ")
             str = "技能名 like '%" & Replace(tmp(0), "'", "''") & "%'"
-            If tmp.Count > 1 Then
+            If tmp.Count > 1 AndAlso tmp(1) <> "" Then
                 str = str & " or 技能名 like '%" & Replace(tmp(1), "'", "''") & "%'"
             End If
         End If
@@ -72,6 +72,7 @@ Public Class F_ass
     End Sub
 
     Private Sub DataGridView1_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseDoubleClick
+        If AssSkillBindingSource1.Current Is Nothing Then Exit Sub
 
         ' Clear the city first so it cannot hide the chosen assistant. The name filter matches
         ' substrings, so other names containing this one also appear.
@@ -99,9 +100,11 @@ Public Class F_ass
                 PB1.Visible = True
                 L_net.Visible = False
             Catch ex As Exception
+                PB1.Visible = False
                 L_net.Visible = True
             End Try
-
+        Else
+            PB1.Visible = False
         End If
     End Sub
 
