@@ -16,15 +16,15 @@ Public Class F_book
             cmd = cmd & " and 技能 like '%" & CB_skill.Text & "%'"
         End If
         If T_bookName.Text <> "" Then
-            cmd = cmd & " and book_name like '%" & Replace(T_bookName.Text, "'", "''") & "%'"
+            cmd = cmd & " and book_name like '%" & EscapeLike(T_bookName.Text) & "%'"
         End If
         If T_material.Text <> "" Then
-            cmd = cmd & " and 材料 like '%" & Replace(T_material.Text, "'", "''") & "%'"
+            cmd = cmd & " and 材料 like '%" & EscapeLike(T_material.Text) & "%'"
         End If
         If T_product.Text <> "" Then
-            cmd = cmd & " and 成品 like '%" & Replace(T_product.Text, "'", "''") & "%'"
+            cmd = cmd & " and 成品 like '%" & EscapeLike(T_product.Text) & "%'"
         End If
-        Booklist查询BindingSource.Filter = cmd
+        setFilter(Booklist查询BindingSource, cmd)
     End Sub
 
     Private Sub B_search_Click(sender As Object, e As EventArgs) Handles B_search.Click
@@ -36,9 +36,11 @@ Public Class F_book
     End Sub
 
     Private Sub Booklist查询BindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles Booklist查询BindingSource.CurrentChanged
-        ' With no matching row Current is Nothing, so the source filter keeps the previous book.
+        ' With no matching row Current is Nothing, so the source filter shows no rows.
         If Booklist查询BindingSource.Count >= 1 Then
             BookSourceBindingSource.Filter = "bookID='" & Booklist查询BindingSource.Current.row("bookID") & "'"
+        Else
+            BookSourceBindingSource.Filter = "1=0"
         End If
     End Sub
 
