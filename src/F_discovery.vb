@@ -48,7 +48,7 @@ Public Class F_discovery
             str += " and 出处='" & CB_found.Text & "'"
         End If
         If T_search.Text <> "" Then
-            str += " and " & Lang & " like '%" & T_search.Text.Replace("'", "''") & "%'"
+            str += " and " & Lang & " like '%" & EscapeLike(T_search.Text) & "%'"
         End If
         ' Rows whose name in the current language is '※' are always hidden.
         setFilter(DiscoveryBindingSource, str & " and " & Lang & "<>'※'")
