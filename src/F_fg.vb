@@ -30,6 +30,9 @@ Public Class F_fg
         Me.inv_all = 0
         Me.occ_addAll = 0
         Me.occ_newAll = 0
+        If Not IsNumeric(Me.T_fzOld.Text) Then
+            Me.T_fzOld.Text = 0
+        End If
         Me.fz_old = Int(Me.T_fzOld.Text)
         For i = 0 To 6
             inv_all += inv(i)
