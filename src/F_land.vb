@@ -41,7 +41,7 @@ Public Class F_land
             Try
                 ' An empty pic column leaves only ".JPG", meaning this slot has no picture.
                 If pic1 = ".JPG" Then
-                    L_noPic1.Visible = False
+                    L_noPic1.Visible = True
                 Else
                     If pub.FileTrue(dir1) = False Then
                         ' No progress window (showUI False): Mono's one throws NullReferenceException.
@@ -55,7 +55,7 @@ Public Class F_land
 
                 current = 2
                 If pic2 = ".JPG" Then
-                    L_noPic2.Visible = False
+                    L_noPic2.Visible = True
                 Else
                     If pub.FileTrue(dir2) = False Then
                         My.Computer.Network.DownloadFile(link2, dir2, "", "", False, 500, True, FileIO.UICancelOption.DoNothing)

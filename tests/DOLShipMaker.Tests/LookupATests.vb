@@ -212,6 +212,8 @@ Public Class LookupATests
                                        Assert.Equal(1, f.LB_list.Items.Count)
                                        Assert.Equal(40, f.PB1.Image.Width)
                                        Assert.Null(f.PB2.Image)
+                                       Assert.True(f.L_noPic2.Visible)
+                                       f.T_search.Text = "里斯本"
                                        Assert.False(f.L_noPic2.Visible)
                                        f.T_search.Text = "开普敦"
                                        Assert.Equal(160, f.PB1.Image.Width)
