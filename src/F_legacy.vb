@@ -76,6 +76,11 @@ Public Class F_legacy
         End Select
     End Function
 
+    Private Function CellToDouble(value As Object) As Double
+        If value Is Nothing OrElse IsDBNull(value) Then Return 0
+        Return CDbl(value)
+    End Function
+
     Private Sub RefreshLegacyPiecesAndDetail()
         Dim total(6) As Double
         Dim validCount As Integer = 0
@@ -84,25 +89,25 @@ Public Class F_legacy
             If Not row.IsNewRow Then
                 Dim isValid = Convert.ToBoolean(If(row.Cells("有效").Value, False))
                 ' Empty cells count as zero weight.
-                Dim sumVal = CDbl(If(row.Cells("正中").Value, 0)) +
-                            CDbl(If(row.Cells("正上").Value, 0)) +
-                            CDbl(If(row.Cells("右上").Value, 0)) +
-                            CDbl(If(row.Cells("右下").Value, 0)) +
-                            CDbl(If(row.Cells("正下").Value, 0)) +
-                            CDbl(If(row.Cells("左下").Value, 0)) +
-                            CDbl(If(row.Cells("左上").Value, 0))
+                Dim sumVal = CellToDouble(row.Cells("正中").Value) +
+                            CellToDouble(row.Cells("正上").Value) +
+                            CellToDouble(row.Cells("右上").Value) +
+                            CellToDouble(row.Cells("右下").Value) +
+                            CellToDouble(row.Cells("正下").Value) +
+                            CellToDouble(row.Cells("左下").Value) +
+                            CellToDouble(row.Cells("左上").Value)
 
                 row.DefaultCellStyle.BackColor = GetRowColor(sumVal)
 
                 If isValid Then
                     validCount += 1
-                    total(0) += CDbl(If(row.Cells("正中").Value, 0))
-                    total(1) += CDbl(If(row.Cells("正上").Value, 0))
-                    total(2) += CDbl(If(row.Cells("右上").Value, 0))
-                    total(3) += CDbl(If(row.Cells("右下").Value, 0))
-                    total(4) += CDbl(If(row.Cells("正下").Value, 0))
-                    total(5) += CDbl(If(row.Cells("左下").Value, 0))
-                    total(6) += CDbl(If(row.Cells("左上").Value, 0))
+                    total(0) += CellToDouble(row.Cells("正中").Value)
+                    total(1) += CellToDouble(row.Cells("正上").Value)
+                    total(2) += CellToDouble(row.Cells("右上").Value)
+                    total(3) += CellToDouble(row.Cells("右下").Value)
+                    total(4) += CellToDouble(row.Cells("正下").Value)
+                    total(5) += CellToDouble(row.Cells("左下").Value)
+                    total(6) += CellToDouble(row.Cells("左上").Value)
                 End If
             End If
         Next
