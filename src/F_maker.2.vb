@@ -13,18 +13,18 @@ Partial Public Class F_maker
             If .Item("部位1") > 0 Then  '第一第二第三部位
                 streData(.Item("部位1") - 1, 0) -= Convert.ToInt32(.Item("下限1"))  '相应位置减去该配件
                 streData(.Item("部位1") - 1, 1) -= Convert.ToInt32(.Item("上限1"))
-                streData(.Item("部位1") - 1, 2) -= (Convert.ToInt32(.Item("下限1")) + Convert.ToInt32(.Item("上限1"))) / 2
+                streData(.Item("部位1") - 1, 2) -= Math.Round((Convert.ToInt32(.Item("下限1")) + Convert.ToInt32(.Item("上限1"))) / 2, MidpointRounding.AwayFromZero)
             End If
             If .Item("部位2") > 0 Then
                 streData(.Item("部位2") - 1, 0) -= Convert.ToInt32(.Item("下限2"))
                 streData(.Item("部位2") - 1, 1) -= Convert.ToInt32(.Item("上限2"))
-                streData(.Item("部位2") - 1, 2) -= (Convert.ToInt32(.Item("下限2")) + Convert.ToInt32(.Item("上限2"))) / 2
+                streData(.Item("部位2") - 1, 2) -= Math.Round((Convert.ToInt32(.Item("下限2")) + Convert.ToInt32(.Item("上限2"))) / 2, MidpointRounding.AwayFromZero)
             End If
 
             If .Item("部位3") > 0 Then
                 streData(.Item("部位3") - 1, 0) -= Convert.ToInt32(.Item("下限3"))
                 streData(.Item("部位3") - 1, 1) -= Convert.ToInt32(.Item("上限3"))
-                streData(.Item("部位3") - 1, 2) -= (Convert.ToInt32(.Item("下限3")) + Convert.ToInt32(.Item("上限3"))) / 2
+                streData(.Item("部位3") - 1, 2) -= Math.Round((Convert.ToInt32(.Item("下限3")) + Convert.ToInt32(.Item("上限3"))) / 2, MidpointRounding.AwayFromZero)
             End If
         End With
     End Sub
@@ -35,19 +35,19 @@ Partial Public Class F_maker
             If .Item("部位1") > 0 Then  '第一第二第三部位
                 streData(.Item("部位1") - 1, 0) += Convert.ToInt32(.Item("下限1"))
                 streData(.Item("部位1") - 1, 1) += Convert.ToInt32(.Item("上限1"))
-                ' The mean is worked in Double, then rounded to Long when stored; lower 3 and
-                ' upper 4 add 3.5.
-                streData(.Item("部位1") - 1, 2) += (Convert.ToInt32(.Item("下限1")) + Convert.ToInt32(.Item("上限1"))) / 2
+                ' The mean is rounded half away from zero before it is added; lower 3 and
+                ' upper 4 add 4.
+                streData(.Item("部位1") - 1, 2) += Math.Round((Convert.ToInt32(.Item("下限1")) + Convert.ToInt32(.Item("上限1"))) / 2, MidpointRounding.AwayFromZero)
             End If
             If .Item("部位2") > 0 Then
                 streData(.Item("部位2") - 1, 0) += Convert.ToInt32(.Item("下限2"))
                 streData(.Item("部位2") - 1, 1) += Convert.ToInt32(.Item("上限2"))
-                streData(.Item("部位2") - 1, 2) += (Convert.ToInt32(.Item("下限2")) + Convert.ToInt32(.Item("上限2"))) / 2
+                streData(.Item("部位2") - 1, 2) += Math.Round((Convert.ToInt32(.Item("下限2")) + Convert.ToInt32(.Item("上限2"))) / 2, MidpointRounding.AwayFromZero)
             End If
             If .Item("部位3") > 0 Then
                 streData(.Item("部位3") - 1, 0) += Convert.ToInt32(.Item("下限3"))
                 streData(.Item("部位3") - 1, 1) += Convert.ToInt32(.Item("上限3"))
-                streData(.Item("部位3") - 1, 2) += (Convert.ToInt32(.Item("下限3")) + Convert.ToInt32(.Item("上限3"))) / 2
+                streData(.Item("部位3") - 1, 2) += Math.Round((Convert.ToInt32(.Item("下限3")) + Convert.ToInt32(.Item("上限3"))) / 2, MidpointRounding.AwayFromZero)
             End If
         End With
     End Sub
@@ -111,7 +111,11 @@ Partial Public Class F_maker
     '计算总仓惩罚百分比
     Private Sub NUD_makeShipLV_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_makeShipLV.ValueChanged
         ' Controls fire ValueChanged while the form is being set up, before the arrays exist.
-        If start = True Then setMakeShipLV()
+        If start = True Then
+            setMakeShipLV()
+            setPunish()
+            calculateResults()
+        End If
     End Sub
 
     '按键选择

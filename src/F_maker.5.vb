@@ -17,7 +17,7 @@ Partial Public Class F_maker
             Next
             checkRow(i, True)
         Next
-        ReDim streData(DG_Pro.RowCount - 1, 2)  ' The rounded means taken back by delPart can leave a remainder; an empty plan has none.
+        ReDim streData(DG_Pro.RowCount - 1, 2)
         CB_origSkill.SelectedIndex = 0  '专用技能也占配方的一行
         ReDim Rec(4, 0)
         recLocation = 0
