@@ -124,7 +124,7 @@ Partial Public Class F_maker
     ''' too. The path is converted to the system ANSI code page, so characters outside that page do
     ''' not reach the file system unchanged. A nonzero result means the path exists.
     ''' </summary>
-    Private Declare Function PathFileExists Lib "shlwapi.dll" Alias "PathFileExistsA" (ByVal pszPath As String) As Long
+    Private Declare Function PathFileExists Lib "shlwapi.dll" Alias "PathFileExistsA" (ByVal pszPath As String) As Integer
 
 
     Private Sub F_maker_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
