@@ -46,6 +46,7 @@ Public Class F_pet
 
     Private Sub DataGridView1_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseDoubleClick
         ' Setting the pet name box refilters the pet list through its TextChanged handler.
+        If PetSkillBindingSource1.Current Is Nothing Then Exit Sub
         T_assName.Text = PetSkillBindingSource1.Current.row("中文")
     End Sub
 
