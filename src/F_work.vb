@@ -37,7 +37,7 @@ Public Class F_work
         If DGV_work.RowCount < 1 Then
             Return
         End If
-        Dim tooltext As String = WorkBindingSource.Current.row("转职道具") 'get 1st tool
+        Dim tooltext As String = WorkBindingSource.Current.row("转职道具").ToString() 'get 1st tool
         If tooltext = "" Then
             Return 'return silently if no tool name(not their job)
         End If
