@@ -77,6 +77,11 @@ Public Class F_world
         If isStart Then
             ' A minimized form has zero client height, and a zero-size Bitmap throws.
             If Me.ClientRectangle.Height > 0 Then
+                fGrap.Dispose()
+                tempGrap.Dispose()
+                If tempGrap2 IsNot Nothing Then tempGrap2.Dispose()
+                tempImage.Dispose()
+                tempImage2.Dispose()
                 fGrap = Me.CreateGraphics
 
                 ' The buffers follow the client size because doDrag copies exactly one client area
@@ -418,14 +423,14 @@ Public Class F_world
                         ' rootPic1 holds the whole track at zoom 1 (game units / 4). It is
                         ' rescaled into rootPic for the current zoom.
                         rootGrap1.DrawLine(Pens.White, New Point(CInt(pointNow.X / 4), CInt(pointNow.Y / 4)), New Point(CInt(pointLast.X / 4), CInt(pointLast.Y / 4)))
-
-                        '单张航线动态方法，原理是实时载入北边，然后把新画的航线画在上面，然后画到主航线上
-                        Dim wW As Integer = loadImage.Width * zoom
-                        Dim wH As Integer = loadImage.Height * zoom
-                        rootGrap.DrawImage(rootPic1, New Rectangle(0, 0, wW, wH),
-                                                        New Rectangle(0, 0, loadImage.Width, loadImage.Height), GraphicsUnit.Pixel)
-
                     End If
+
+                    '单张航线动态方法，原理是实时载入北边，然后把新画的航线画在上面，然后画到主航线上
+                    Dim wW As Integer = loadImage.Width * zoom
+                    Dim wH As Integer = loadImage.Height * zoom
+                    rootGrap.DrawImage(rootPic1, New Rectangle(0, 0, wW, wH),
+                                                    New Rectangle(0, 0, loadImage.Width, loadImage.Height), GraphicsUnit.Pixel)
+
                     Dim p_arrow2 As Image = My.Resources.triangle
                     If p_arrow2 IsNot Nothing Then
                         Dim matSave As GraphicsState = lineGrap.Save()  '保存Graphics状态  
@@ -444,6 +449,7 @@ Public Class F_world
 
 
                         doDrag()
+                        p_arrow2.Dispose()
                     End If
 
                 End If
@@ -638,12 +644,14 @@ Public Class F_world
         g_red.TranslateTransform(16 / 2, 16 / 2)
         g_red.RotateTransform(angle1)
         g_red.TranslateTransform(-16 / 2, -16 / 2)
+        g_red.Clear(Color.Transparent)
         g_red.DrawImage(My.Resources.red, 0, 0)
 
         g_blue.ResetTransform()
         g_blue.TranslateTransform(16 / 2, 16 / 2)
         g_blue.RotateTransform(angle2)
         g_blue.TranslateTransform(-16 / 2, -16 / 2)
+        g_blue.Clear(Color.Transparent)
         g_blue.DrawImage(My.Resources.blue, 0, 0)
     End Sub
 
@@ -654,6 +662,8 @@ Public Class F_world
     ''' </summary>
     Sub redrawFont()
 
+        If loadGrap IsNot Nothing Then loadGrap.Dispose()
+        If loadPic IsNot Nothing Then loadPic.Dispose()
         loadPic = New Bitmap(loadImage, loadImage.Width * zoom, loadImage.Height * zoom)
         loadGrap = Graphics.FromImage(loadPic)
 
@@ -677,6 +687,8 @@ Public Class F_world
 
 
         If Lang = "日文" Then
+            font.Dispose()
+            font2.Dispose()
             font = New Font("MS UI Gothic", 9, FontStyle.Regular)
             font2 = New Font("MS UI Gothic", 9, FontStyle.Bold)
         End If
@@ -793,6 +805,9 @@ Public Class F_world
 
         ' From here fbrush is replaced with fixed brushes indexed by city type, so city types must
         ' stay within 0 to 9.
+        For i = 0 To ColorBindingSource.Count - 1
+            fbrush(i).Dispose()
+        Next
         fbrush(0) = Brushes.Yellow
         fbrush(1) = Brushes.Khaki
         fbrush(2) = Brushes.White
@@ -868,6 +883,8 @@ Public Class F_world
             Next
 
         End If
+        font.Dispose()
+        font2.Dispose()
     End Sub
 
 #Region "鼠标操作"
@@ -1160,6 +1177,10 @@ Public Class F_world
             offsetPoint.X = offsetPoint.X / zoom * TrackBar1.Value / 4
             offsetPoint.Y = offsetPoint.Y / zoom * TrackBar1.Value / 4
             zoom = TrackBar1.Value / 4
+            rootGrap.Clear(Color.Transparent)
+            rootGrap.DrawImage(rootPic1, New Rectangle(0, 0, CInt(loadImage.Width * zoom), CInt(loadImage.Height * zoom)),
+                                            New Rectangle(0, 0, loadImage.Width, loadImage.Height), GraphicsUnit.Pixel)
+            lineGrap.Clear(Color.Transparent)
             redrawFont()
             doDrag()
         End If

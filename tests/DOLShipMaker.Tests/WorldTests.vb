@@ -54,11 +54,12 @@ Public Class WorldTests
     Sub MapOpensWithLayersAndEachBoxTogglesItsLayer()
         UI.Run(Sub()
                    Dim f = Open()
-                   ' The wind arrows are blank art; a solid one shows where the layer stamps them.
+                   ' The wind arrows are blank art; a solid one shows where the layer stamps them, and
+                   ' rotateArrow draws into another bitmap so that it stays solid.
                    Dim arrow As New Bitmap(16, 16)
                    Graphics.FromImage(arrow).Clear(Color.Red)
                    GetType(F_world).GetField("p_red", NP).SetValue(f, arrow)
-                   GetType(F_world).GetField("g_red", NP).SetValue(f, Graphics.FromImage(arrow))
+                   GetType(F_world).GetField("g_red", NP).SetValue(f, Graphics.FromImage(New Bitmap(16, 16)))
                    f.redrawFont()
                    ' Box, then a box (map pixels at zoom 1) on what its layer draws first.
                    Dim layers = {(f.CB_city, 3922, 767, 3, 3), (f.CB_checkSea, 3795, 752, 50, 10), (f.CB_wind, 3780, 772, 6, 5),
