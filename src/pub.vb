@@ -61,8 +61,12 @@ Module pub
         '声明一个MD5加密对象
         Dim md5Hasher As New MD5CryptoServiceProvider()
         '计算文件的 MD5 值来校验文件的完整性
-        Dim hash() As Byte = md5Hasher.ComputeHash(oFileStream)
-        oFileStream.Close()
+        Dim hash() As Byte
+        Try
+            hash = md5Hasher.ComputeHash(oFileStream)
+        Finally
+            oFileStream.Close()
+        End Try
         Dim md5 As String = ""
         Dim i As Integer
         For i = 0 To hash.Length - 1
