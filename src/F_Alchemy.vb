@@ -26,13 +26,13 @@ Public Class F_Alchemy
             If myFilter <> "" Then
                 myFilter = myFilter & " AND "
             End If
-            myFilter = myFilter & "基本素材名称（对象） LIKE '%" & T_Msearch.Text.Replace("'", "''") & "%'"
+            myFilter = myFilter & "基本素材名称（对象） LIKE '%" & EscapeLike(T_Msearch.Text) & "%'"
         End If
         If T_search.Text.Trim <> "" Then
             If myFilter <> "" Then
                 myFilter = myFilter & " AND "
             End If
-            myFilter = myFilter & "成品 LIKE '%" & T_search.Text.Replace("'", "''") & "%'"
+            myFilter = myFilter & "成品 LIKE '%" & EscapeLike(T_search.Text) & "%'"
         End If
         ' An empty filter shows every row.
         setFilter(AlchemyBindingSource, myFilter)
@@ -40,6 +40,7 @@ Public Class F_Alchemy
 
     ' CellDoubleClick: Mono never raises CellContentDoubleClick for a mouse double-click.
     Private Sub DGV_Alchemy_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_Alchemy.CellDoubleClick
+        If AlchemyBindingSource.Current Is Nothing Then Exit Sub
         Dim Head As Long, Num As Long
         ' The first two characters of 产物ID are read as a number; for "0512", Head is 5 and Num is
         ' 4, so the equipment form opens.

@@ -38,7 +38,7 @@ Public Class F_ass
         str = ""
         If T_assName.Text <> "" Then
             ' Quotes are doubled so a name containing ' still gives a valid filter string.
-            str = "姓名 like '%" & Replace(T_assName.Text, "'", "''") & "%'"
+            str = "姓名 like '%" & EscapeLike(T_assName.Text) & "%'"
         End If
         If CB_city.Text <> "无" Then
             If str = "" Then
@@ -58,9 +58,9 @@ Public Class F_ass
         If T_skill.Text <> "" Then
             ' Only the first two space-separated terms are used, joined with or.
             tmp = Split(T_skill.Text, " ")
-            str = "技能名 like '%" & Replace(tmp(0), "'", "''") & "%'"
+            str = "技能名 like '%" & EscapeLike(tmp(0)) & "%'"
             If tmp.Count > 1 AndAlso tmp(1) <> "" Then
-                str = str & " or 技能名 like '%" & Replace(tmp(1), "'", "''") & "%'"
+                str = str & " or 技能名 like '%" & EscapeLike(tmp(1)) & "%'"
             End If
         End If
 

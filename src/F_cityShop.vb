@@ -29,16 +29,18 @@ Public Class F_cityShop
     Private Sub CityBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles CityBindingSource.CurrentChanged
         If CityBindingSource.Count >= 1 Then
             ItemShop查询BindingSource.Filter = "cityID=" & CityBindingSource.Current.row("ID")
+        Else
+            ItemShop查询BindingSource.Filter = "cityID=0"
         End If
     End Sub
 
     Sub changeCityFilter()
         ' Clearing the box leaves the last city filter in place.
         If T_city.Text <> "" Then
-            Dim cityText As String = Replace(T_city.Text, "'", "''")
+            Dim cityText As String = EscapeLike(T_city.Text)
             ' Single quotes are doubled to stay literal in the filter. type<6 limits both the initials
             ' and the name match.
-            CityBindingSource.Filter = " (type<6 and (缩写 like '" & UCase(cityText) & "%' OR " & Lang & " like '%" & cityText & "%'))"
+            setFilter(CityBindingSource, " (type<6 and (缩写 like '" & UCase(cityText) & "%' OR " & Lang & " like '%" & cityText & "%'))")
 
         End If
     End Sub
@@ -47,10 +49,12 @@ Public Class F_cityShop
         If T_item.Text <> "" Then
             ' This replaces the city filter, so matches come from every city, not the selected
             ' one.
-            ItemShop查询BindingSource.Filter = "items_" & Lang & " like '%" & Replace(T_item.Text, "'", "''") & "%'"
+            ItemShop查询BindingSource.Filter = "items_" & Lang & " like '%" & EscapeLike(T_item.Text) & "%'"
 
-        Else
+        ElseIf CityBindingSource.Count >= 1 Then
             ItemShop查询BindingSource.Filter = "cityID=" & CityBindingSource.Current.row("ID")
+        Else
+            ItemShop查询BindingSource.Filter = "cityID=0"
         End If
     End Sub
 

@@ -130,6 +130,7 @@ Public Class F_equip
                 Me.PB1.Load(netpic)
                 L_net.Visible = False
             Catch ex As Exception
+                PB1.Image = Nothing
                 L_net.Visible = True
             End Try
 

@@ -17,7 +17,7 @@ Public Class F_land
     Private Sub T_search_TextChanged(sender As Object, e As EventArgs) Handles T_search.TextChanged
         ' Lang doubles as the filter's column name, and single quotes are doubled so a search text
         ' containing an apostrophe still forms a valid filter.
-        Land查询BindingSource.Filter = Lang & " like '%" & T_search.Text.Replace("'", "''") & "%'"
+        Land查询BindingSource.Filter = Lang & " like '%" & EscapeLike(T_search.Text) & "%'"
     End Sub
 
     Public Sub viewPic()

@@ -21,7 +21,7 @@ Public Class F_pet
         If T_assName.Text <> "" Then
             ' Doubling quotes keeps an apostrophe in a name from breaking the filter; empty text
             ' clears the filter.
-            str = "中文 like '%" & Replace(T_assName.Text, "'", "''") & "%'"
+            str = "中文 like '%" & EscapeLike(T_assName.Text) & "%'"
         End If
         setFilter(petBindingSource, str)
     End Sub
@@ -32,9 +32,9 @@ Public Class F_pet
             ' Only the first two space-separated words count, joined with or; "a b c" matches 技能名
             ' containing a or b.
             Dim s() As String = Split(T_skill.Text, " ")
-            str = "技能名 like '%" & Replace(s(0), "'", "''") & "%'"
-            If s.Count > 1 Then
-                str = str & " or 技能名 like '%" & Replace(s(1), "'", "''") & "%'"
+            str = "技能名 like '%" & EscapeLike(s(0)) & "%'"
+            If s.Count > 1 AndAlso s(1) <> "" Then
+                str = str & " or 技能名 like '%" & EscapeLike(s(1)) & "%'"
             End If
         End If
         PetSkillBindingSource1.Filter = str

@@ -33,7 +33,7 @@ Public Class F_star
         If Me.T_starName.Text <> "" Then
             ' Lang is used as the column name here, so it must match a column of the star table.
             ' Quotes are doubled so typed text cannot break the filter expression.
-            Filter = Filter & Lang & " like'%" & Me.T_starName.Text.Replace("'", "''") & "%'"
+            Filter = Filter & Lang & " like'%" & EscapeLike(Me.T_starName.Text) & "%'"
         End If
         If Me.CB_Area.Text <> "全部" Then
             If Filter = "" Then

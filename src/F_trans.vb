@@ -26,7 +26,7 @@ Public Class F_trans
         If T_starName.Text <> "" Then
             ' Lang is used as the column name here, so it must match a trans column such as 中文 or
             ' EN. Doubling single quotes keeps typed text inside the quoted pattern.
-            str &= Lang & " like'%" & T_starName.Text.Replace("'", "''") & "%'"
+            str &= Lang & " like'%" & EscapeLike(T_starName.Text) & "%'"
         End If
 
         If CB_type.Text <> "全部" Then
