@@ -60,6 +60,11 @@ Public Class LookupATests
                    Raise(f.DGV_items, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
                    Assert.Equal("细剑", UI.Forms.F_equip.T_search.Text)
                    UI.Forms.F_equip.Close()
+                   ' No city found: no items, also once the item box is cleared.
+                   f.T_city.Text = "东京"
+                   Assert.Equal(0, f.DGV_items.RowCount)
+                   f.T_item.Text = ""
+                   Assert.Equal(0, f.DGV_items.RowCount)
                    f.Close()
                End Sub)
     End Sub
@@ -119,6 +124,16 @@ Public Class LookupATests
                    f.DGV_good.CurrentCell = f.DGV_good.Item(1, 0)
                    Raise(f.DGV_good, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
                    Assert.Equal(Drawing.Color.GreenYellow, f.DGV_good.Rows(0).DefaultCellStyle.BackColor)
+                   ' A count set while unticked holds once ticked again: 牧场 at 0 enables no wool.
+                   Dim tick = Sub()
+                                  g.CurrentCell = g.Item(2, row("牧场"))
+                                  Raise(g, "OnCellContentClick", New DataGridViewCellEventArgs(2, g.CurrentCell.RowIndex))
+                              End Sub
+                   tick()
+                   g.CurrentCell = g.Item(3, row("牧场"))
+                   g.CurrentCell.Value = 0
+                   tick()
+                   Assert.Equal("1:60:48%", top())
                    f.Close()
                End Sub)
     End Sub
@@ -182,6 +197,11 @@ Public Class LookupATests
                    f.B_search.PerformClick()
                    Assert.Equal("葡萄酒酿造", Col(f.DGV_list, 1))
                    Assert.Equal("书库,任务", Col(f.DGV_source, 0))
+                   ' A wildcard character is searched as text: no recipe, and so no sources.
+                   f.T_material.Text = "葡萄*"
+                   f.B_search.PerformClick()
+                   Assert.Equal(0, f.DGV_list.RowCount)
+                   Assert.Equal(0, f.DGV_source.RowCount)
                    f.T_material.Text = ""
                    f.T_product.Text = "细剑"
                    Raise(f.DGV_list, "OnCellMouseDoubleClick", New DataGridViewCellMouseEventArgs(0, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))

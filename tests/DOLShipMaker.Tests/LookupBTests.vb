@@ -39,6 +39,9 @@ Public Class LookupBTests
                    Assert.Equal("无", f.CB_city.Text)
                    Assert.Equal("约翰·霍克伍德", Names(f.DGV_ass))
                    Assert.Equal("炮术,速射", Names(f.DGV_assSkill, 1))
+                   ' A trailing space adds no second, empty term that matches every skill.
+                   f.T_skill.Text = "测量 "
+                   Assert.Equal("阿尔瓦罗·科斯塔,玛丽亚·贝林", Names(f.DataGridView1))
                    f.Close()
                End Sub)
     End Sub
@@ -153,6 +156,10 @@ Public Class LookupBTests
                    ' and the total 105 is scaled: 75 * 100 / 115 = 65, 30 * 100 / 115 = 26.
                    Assert.Equal("3000", f.T_fzNew.Text)
                    Assert.Equal("65,26,0,0,0,0,0", Names(f.DGV, 3))
+                   ' An empty old development counts as 0: 30000000 / 10000 = 3000.
+                   f.T_fzOld.Text = ""
+                   f.Button1.PerformClick()
+                   Assert.Equal("3000", f.T_fzNew.Text)
                    f.Close()
                End Sub)
     End Sub

@@ -113,6 +113,13 @@ Public Class MakerTests
                    Assert.Equal(r0, CInt(f.DG_Pro.Item(5, 1).Value))
                    f.DG_Pro.Item(7, 1).Value = 7
                    Assert.Equal(r0 + 7, CInt(f.DG_Pro.Item(5, 1).Value))
+                   ' 造船R redoes the penalty also when the hold stays within the bounds: 110 of 100
+                   ' is 10%, 5 over 造船R 5 and 4 over 6.
+                   f.NUD_makeShipLV.Value = 5
+                   f.NUD_rangeNUM.Value = 110
+                   Assert.Equal(-25, CInt(f.DG_Pro.Item(6, 1).Value))
+                   f.NUD_makeShipLV.Value = 6
+                   Assert.Equal(-20, CInt(f.DG_Pro.Item(6, 1).Value))
                    f.Close()
                End Sub)
     End Sub
