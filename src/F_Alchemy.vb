@@ -12,7 +12,7 @@ Public Class F_Alchemy
 
     End Sub
 
-    Private Sub CB_equipType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Alchemy.SelectedIndexChanged, T_Msearch.TextChanged, T_search.TextChanged
+    Private Sub CB_Alchemy_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Alchemy.SelectedIndexChanged, T_Msearch.TextChanged, T_search.TextChanged
         changeFilter()
     End Sub
 
@@ -39,7 +39,7 @@ Public Class F_Alchemy
     End Sub
 
     ' CellDoubleClick: Mono never raises CellContentDoubleClick for a mouse double-click.
-    Private Sub DGV_Alchemy_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_Alchemy.CellDoubleClick
+    Private Sub DGV_Alchemy_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_Alchemy.CellDoubleClick
         If AlchemyBindingSource.Current Is Nothing Then Exit Sub
         Dim Head As Long, Num As Long
         ' The first two characters of 产物ID are read as a number; for "0512", Head is 5 and Num is

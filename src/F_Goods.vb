@@ -8,7 +8,7 @@ Public Class F_Goods
         reloadColumn(DGV_goods.Columns(0))
     End Sub
 
-    Private Sub F_searchGoods_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub F_Goods_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Me.CityGoodsTableAdapter.Fill(Me.ShipDataSet.cityGoods)
         Me.CityTableAdapter.Fill(Me.ShipDataSet.city)

@@ -12,7 +12,7 @@ Public Class F_cityShop
         Next
     End Sub
 
-    Private Sub F_cityShip_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub F_cityShop_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ItemShop_查询TableAdapter.Fill(ShipDataSet.itemShop_查询)
         CityTableAdapter.Fill(ShipDataSet.city)
 
@@ -73,7 +73,7 @@ Public Class F_cityShop
     End Sub
 
     ' Handles CellDoubleClick: Mono's grid never raises CellContentDoubleClick.
-    Private Sub DGV_items_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_items.CellDoubleClick
+    Private Sub DGV_items_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_items.CellDoubleClick
         If ItemShop查询BindingSource.Count >= 1 Then
             ' Only the name column, index 0, opens the equipment search.
             If e.ColumnIndex <= 0 Then

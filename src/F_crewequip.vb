@@ -24,7 +24,7 @@ Public Class F_crewequip
         Me.isStart = True
     End Sub
 
-    Private Sub CB_T_search_Text_SelectedIndexChanged(sender As Object, e As EventArgs) Handles T_search.TextChanged, CB_Type1.SelectedIndexChanged, CB_Type2.SelectedIndexChanged, CB_Type3.SelectedIndexChanged, CB_crewEquipSkill.SelectedIndexChanged, CB_Type.SelectedIndexChanged
+    Private Sub T_search_TextChanged(sender As Object, e As EventArgs) Handles T_search.TextChanged, CB_Type1.SelectedIndexChanged, CB_Type2.SelectedIndexChanged, CB_Type3.SelectedIndexChanged, CB_crewEquipSkill.SelectedIndexChanged, CB_Type.SelectedIndexChanged
         If isStart Then changeFilter()
     End Sub
 

@@ -9,7 +9,7 @@ Public Class F_equip
         Me.EquipBindingSource.Filter = Lang & "<>'※' and 有效=1"
         changeFilter()
     End Sub
-    Private Sub F_requip_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub F_equip_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Me.EquipSourceTableAdapter.Fill(Me.ShipDataSet.equipSource)
         Me.EquipTableAdapter.Fill(Me.ShipDataSet.equip)

@@ -39,7 +39,7 @@ Public Class F_legacy
         BtnSaveCurrentTheme.Enabled = CB_SaveToDB.Checked
     End Sub
 
-    Private Sub DGV_LegacyPiecesBindingSource_CurrentCellDirtyStateChanged(sender As Object, e As EventArgs) Handles DGV_LegacyPieces.CurrentCellDirtyStateChanged
+    Private Sub DGV_LegacyPieces_CurrentCellDirtyStateChanged(sender As Object, e As EventArgs) Handles DGV_LegacyPieces.CurrentCellDirtyStateChanged
         ' Commits a checkbox click at once, so CellValueChanged fires now rather than when the
         ' cell loses focus.
         If DGV_LegacyPieces.CurrentCell.OwningColumn.Name = "有效" AndAlso DGV_LegacyPieces.IsCurrentCellDirty Then
@@ -53,7 +53,7 @@ Public Class F_legacy
         If DGV_LegacyPieces.Columns(e.ColumnIndex).Name = "有效" Then DGV_LegacyPieces.CommitEdit(DataGridViewDataErrorContexts.Commit)
     End Sub
 
-    Private Sub DGV_LegacyPiecesBindingSource_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_LegacyPieces.CellValueChanged
+    Private Sub DGV_LegacyPieces_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_LegacyPieces.CellValueChanged
         If DGV_LegacyPieces.Columns(e.ColumnIndex).Name = "有效" Then
             RefreshLegacyPiecesAndDetail()
         End If

@@ -8,7 +8,7 @@ Public Class F_pet
 
     End Sub
 
-    Private Sub AssistantBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles petBindingSource.CurrentChanged
+    Private Sub petBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles petBindingSource.CurrentChanged
         If petBindingSource.Current Is Nothing Then Exit Sub
         ' ID is appended unquoted, so 宠物ID is compared as a number.
         PetSkillBindingSource.Filter = "宠物ID=" & petBindingSource.Current.row("ID")
@@ -50,11 +50,11 @@ Public Class F_pet
         T_assName.Text = PetSkillBindingSource1.Current.row("中文")
     End Sub
 
-    Private Sub DGV_assSkill_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_PetSkill.CellContentClick
+    Private Sub DGV_PetSkill_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_PetSkill.CellContentClick
 
     End Sub
 
-    Private Sub AssSkillBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles PetSkillBindingSource.CurrentChanged
+    Private Sub PetSkillBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles PetSkillBindingSource.CurrentChanged
         If PetSkillBindingSource.Current Is Nothing Then Exit Sub
         ' Narrows skill to one row so L_disc shows the selected skill's description.
         SkillBindingSource.Filter = "ID=" & PetSkillBindingSource.Current.row("技能ID")
@@ -77,7 +77,7 @@ Public Class F_pet
         End If
     End Sub
 
-    Private Sub Label20_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles Label6.MouseDoubleClick
+    Private Sub Label6_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles Label6.MouseDoubleClick
         If Label6.Text <> "" Then
             F_book.Visible = True
             F_book.T_product.Text = Label6.Text

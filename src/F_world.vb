@@ -73,7 +73,7 @@ Public Class F_world
         tempImage.Dispose()
     End Sub
 
-    Private Sub F_map_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub F_world_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         If isStart Then
             ' A minimized form has zero client height, and a zero-size Bitmap throws.
             If Me.ClientRectangle.Height > 0 Then
@@ -98,7 +98,7 @@ Public Class F_world
 
     End Sub
 
-    Private Sub F_map_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub F_world_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' Tables are filled before changeLang below, because redrawFont reads every binding source
         ' and builds brushes from the color table.
@@ -282,7 +282,7 @@ Public Class F_world
         rootPic1.Dispose()
         rootGrap.Dispose()
         rootGrap1.Dispose()
-        ' The new bitmaps must keep the sizes used in F_map_Load, because upXY scales rootPic1
+        ' The new bitmaps must keep the sizes used in F_world_Load, because upXY scales rootPic1
         ' into rootPic by them. The cleared track shows after the next doDrag.
         rootPic = New Bitmap(loadImage.Width * 2, loadImage.Height * 2)
         rootGrap = Graphics.FromImage(rootPic)
@@ -578,7 +578,7 @@ Public Class F_world
     ''' The button text is the on/off state. Starting only begins the window search, and Timer_up
     ''' starts once a game window is found.
     ''' </summary>
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles B_dh.Click
+    Private Sub B_dh_Click(sender As Object, e As EventArgs) Handles B_dh.Click
         If B_dh.Text = "开启导向" Then
             B_dh.Text = "停止"
             Timer_check.Enabled = True
@@ -614,7 +614,7 @@ Public Class F_world
 #End Region
 
 
-    Private Sub F_map_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub F_world_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         drawPic()
     End Sub
 
@@ -939,7 +939,7 @@ Public Class F_world
     End Sub
 
 
-    Private Sub F_map_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub F_world_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         isDrag = True
         oldPoint.X = e.X
         oldPoint.Y = e.Y
@@ -960,7 +960,7 @@ Public Class F_world
         End If
     End Sub
 
-    Private Sub F_map_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub F_world_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         Dim moveP As Point
 
         If isDrag Then
@@ -974,7 +974,7 @@ Public Class F_world
         End If
     End Sub
 
-    Private Sub F_map_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub F_world_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         isDrag = False
     End Sub
 
@@ -989,7 +989,7 @@ Public Class F_world
         fGrap.DrawEllipse(Pens.Yellow, New Rectangle(specPoint.X - 8, specPoint.Y - 8, 17, 17))
     End Sub
 
-    Private Sub TB_setPoint_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_search.TextChanged
+    Private Sub TB_search_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_search.TextChanged
 
 
         ' An empty box removes the filter. The filter also decides which cities redrawFont draws.
@@ -1062,7 +1062,7 @@ Public Class F_world
     End Function
 
     Private Sub LB_name_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LB_name.SelectedValueChanged
-        ' Binding raises selection changes while the form loads, so this waits for F_map_Load to
+        ' Binding raises selection changes while the form loads, so this waits for F_world_Load to
         ' finish. SelectedValue is the "x,y" from 坐标.
         If isStart Then
             If LB_name.SelectedValue <> "" Then
@@ -1229,7 +1229,7 @@ Public Class F_world
     End Sub
 
 
-    Private Sub Button5_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles B_help.Click
+    Private Sub B_help_Click(ByVal sender As Object, ByVal e As EventArgs) Handles B_help.Click
         If RB_help.Visible Then
             RB_help.Visible = False
         Else
