@@ -51,10 +51,9 @@ Public Class F_cityShop
             ' one.
             ItemShop查询BindingSource.Filter = "items_" & Lang & " like '%" & EscapeLike(T_item.Text) & "%'"
 
-        ElseIf CityBindingSource.Count >= 1 Then
-            ItemShop查询BindingSource.Filter = "cityID=" & CityBindingSource.Current.row("ID")
         Else
-            ItemShop查询BindingSource.Filter = "cityID=0"
+            ' The current city's items, or none when no city is listed.
+            CityBindingSource_CurrentChanged(CityBindingSource, EventArgs.Empty)
         End If
     End Sub
 
